@@ -1,4 +1,4 @@
-Partial Public Class CaltaDex
+Partial Public Class NCDLib
     Partial Public Class ReactorV2
         ''' <summary>
         ''' Looks up the translator name for a data source name. Matching is on the whole string,

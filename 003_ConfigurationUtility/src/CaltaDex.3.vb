@@ -1,8 +1,8 @@
 Imports System
 Imports System.Windows.Forms
-Imports ALDAVOComponent
+Imports NCD
 
-Partial Public Class CaltaDex
+Partial Public Class NCDLib
 
     Partial Public Class ReactorV2
 

@@ -8,9 +8,9 @@ Imports System.Drawing
 Imports System.Windows.Forms
 Imports System.IO.Ports
 
-Imports ALDAVO
+Imports NCD
 
-Partial Public Class CaltaDex
+Partial Public Class NCDLib
 #Region "Reactor Related Classes"
 #Region "Master Event List"
     Partial Public Class ReactorV2
@@ -482,7 +482,7 @@ Partial Public Class CaltaDex
         ''' Tries the port's current rate first, then 57600, then 9600. If all fail, the function
         ''' ends without Return, so it yields False and leaves BaudRate at 9600.
         ''' </summary>
-        Public Shared Function Discover_Baud_Rate(ByRef _aldavo As ALDAVOComponent) As Boolean
+        Public Shared Function Discover_Baud_Rate(ByRef _aldavo As NCD.NCDComponent) As Boolean
             Dim reply As Boolean = False
             Dim reply_byte As Integer = 0
             reply_byte = Test_2WAY_RAW(_aldavo)
@@ -511,7 +511,7 @@ Partial Public Class CaltaDex
                 Return reply
             End If
         End Function
-        Public Shared Function Test_Compatibility(ByRef _aldavo As ALDAVOComponent) As Boolean
+        Public Shared Function Test_Compatibility(ByRef _aldavo As NCD.NCDComponent) As Boolean
             Dim reply As Boolean = False
             Dim reply_byte As Integer = 0
             Dim p0 As Integer
@@ -549,7 +549,7 @@ Partial Public Class CaltaDex
         ''' <summary>
         ''' Purges, sends &amp;HFE &amp;H21, and returns the single reply byte as an Integer.
         ''' </summary>
-        Public Shared Function Test_2WAY_RAW(ByRef _aldavo As ALDAVOComponent) As Integer
+        Public Shared Function Test_2WAY_RAW(ByRef _aldavo As NCD.NCDComponent) As Integer
             Dim reply_byte As Integer = 0
 
             _aldavo.Purge()
@@ -560,7 +560,7 @@ Partial Public Class CaltaDex
             reply_byte = _aldavo.ReadByte
             Return reply_byte
         End Function
-        Public Shared Function Test_For_Configuration_Mode(ByRef _aldavo As ALDAVOComponent) As Boolean
+        Public Shared Function Test_For_Configuration_Mode(ByRef _aldavo As NCD.NCDComponent) As Boolean
             Dim reply As Boolean = False
             Dim reply_byte As Integer
             Dim count As Integer = 0
@@ -774,7 +774,7 @@ Partial Public Class CaltaDex
 #End Region
 #Region "Read/write device EEPROM"
 
-        Public Function To_Chip(ByRef _aldavo As ALDAVOComponent, ByRef _block As Byte) As Boolean
+        Public Function To_Chip(ByRef _aldavo As NCD.NCDComponent, ByRef _block As Byte) As Boolean
             Dim rtn As Boolean
             Dim reply_byte As Integer
             Dim count As Integer = 0
@@ -825,7 +825,7 @@ Partial Public Class CaltaDex
             Loop While count < 4
             Return rtn
         End Function
-        Public Function To_ChipFast(ByRef _aldavo As ALDAVOComponent, ByRef _block As Byte) As Boolean
+        Public Function To_ChipFast(ByRef _aldavo As NCD.NCDComponent, ByRef _block As Byte) As Boolean
             Dim rtn As Boolean
             Dim reply_byte As Integer
             Dim count As Integer = 0
@@ -866,7 +866,7 @@ Partial Public Class CaltaDex
             Loop While count < 4
             Return rtn
         End Function
-        Public Shared Function To_EEPROM_Chip(ByRef _aldavo As ALDAVOComponent, _blockId As Integer, blockData() As Byte) As Boolean
+        Public Shared Function To_EEPROM_Chip(ByRef _aldavo As NCD.NCDComponent, _blockId As Integer, blockData() As Byte) As Boolean
             Dim rtn As Boolean
             Dim reply_byte As Integer
             Dim count As Integer = 0
@@ -907,7 +907,7 @@ Partial Public Class CaltaDex
             Loop While count < 4
             Return rtn
         End Function
-        Public Shared Function To_EEPROM_ChipFast(ByRef _aldavo As ALDAVOComponent, _blockId As Integer, blockData() As Byte) As Boolean
+        Public Shared Function To_EEPROM_ChipFast(ByRef _aldavo As NCD.NCDComponent, _blockId As Integer, blockData() As Byte) As Boolean
             Dim rtn As Boolean
             Dim reply_byte As Integer
             Dim count As Integer = 0
@@ -945,7 +945,7 @@ Partial Public Class CaltaDex
             Loop While count < 4
             Return rtn
         End Function
-        Public Function To_Chip_PROTECTED(ByRef _aldavo As ALDAVOComponent, ByRef _block As Byte) As Boolean
+        Public Function To_Chip_PROTECTED(ByRef _aldavo As NCD.NCDComponent, ByRef _block As Byte) As Boolean
             Dim rtn As Boolean
             Dim reply_byte As Integer
             Dim count As Integer = 0

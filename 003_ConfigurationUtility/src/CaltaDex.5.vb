@@ -2,7 +2,7 @@
 
 #End Region
 
-Partial Public Class CaltaDex
+Partial Public Class NCDLib
     Partial Public Class EEPROMIO
 
 #Region "EEPROM Methods"
@@ -257,7 +257,7 @@ Partial Public Class CaltaDex
             ' end.
             _ncd.Purge()
 
-            WriteBytes(_ncd, 2, {0, 2, _blockId})
+            WriteBytes(_ncd, 2, {0, 2, CByte(_blockId)})
             _ncd.SetTcpWritePace(2)
             _ncd.Flush()
 

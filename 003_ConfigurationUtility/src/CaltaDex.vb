@@ -1,5 +1,5 @@
-Imports ALDAVO
-Partial Public Class CaltaDex
+Imports NCD
+Partial Public Class NCDLib
 
     ''' <summary>
     ''' These trace strings are shared by all calls and are reset at the start of each write or
@@ -9,7 +9,7 @@ Partial Public Class CaltaDex
     Private Shared LastRecString As String
     Private Shared StringFormat As Integer = 0
 
-    Public Shared Sub WriteBytes(ByRef aldavoObj As ALDAVO.ALDAVOComponent, ByVal sleep As Integer, ByVal ParamArray data() As Byte)
+    Public Shared Sub WriteBytes(ByRef aldavoObj As NCD.NCDComponent, ByVal sleep As Integer, ByVal ParamArray data() As Byte)
         For i As Integer = 0 To data.Length - 1
             aldavoObj.WriteByte(data(i))
             ' This pauses after every byte, including the last one.
@@ -40,7 +40,7 @@ Partial Public Class CaltaDex
         Return String.Format("0x{0:X2} ", num)
     End Function
 
-    Public Shared Function WriteBytesAPI(ByRef aldavoObj As ALDAVO.ALDAVOComponent, ByVal UsingAPI As Boolean, ByVal ParamArray data() As Byte) As Boolean
+    Public Shared Function WriteBytesAPI(ByVal aldavoObj As NCD.NCDComponent, ByVal UsingAPI As Boolean, ByVal ParamArray data() As Byte) As Boolean
         LastSendString = ""
         ' Discards stale input so the reply read after this command belongs to it.
         aldavoObj.Purge()
@@ -84,7 +84,7 @@ Partial Public Class CaltaDex
         Return True
     End Function
 
-    Public Shared Function ReadBytesAPI(ByRef aldavoObj As ALDAVO.ALDAVOComponent, ByVal UsingAPI As Boolean, ByVal bytesCount As Integer) As Byte()
+    Public Shared Function ReadBytesAPI(ByRef aldavoObj As NCD.NCDComponent, ByVal UsingAPI As Boolean, ByVal bytesCount As Integer) As Byte()
         LastRecString = ""
         aldavoObj.Sleep(1)
         Dim result() As Byte
@@ -143,7 +143,7 @@ Partial Public Class CaltaDex
         Return result
     End Function
 
-    Public Shared Function ReadUnknownNumberOfBytesAPI(ByRef aldavoObj As ALDAVO.ALDAVOComponent, ByVal UsingAPI As Boolean) As Byte()
+    Public Shared Function ReadUnknownNumberOfBytesAPI(ByRef aldavoObj As NCD.NCDComponent, ByVal UsingAPI As Boolean) As Byte()
         LastRecString = ""
         Dim result() As Byte
         Dim count As Integer
@@ -196,7 +196,7 @@ Partial Public Class CaltaDex
     ''' <summary>
     ''' Returns -1 on any failed read, otherwise 0 to 255.
     ''' </summary>
-    Public Shared Function ReadByteAPI(ByRef aldavoObj As ALDAVO.ALDAVOComponent, ByVal UsingAPI As Boolean) As Integer
+    Public Shared Function ReadByteAPI(ByRef aldavoObj As NCD.NCDComponent, ByVal UsingAPI As Boolean) As Integer
         Dim result As Integer = -1
         Dim data() As Byte = ReadBytesAPI(aldavoObj, UsingAPI, 1)
         If data Is Nothing Then
@@ -206,7 +206,7 @@ Partial Public Class CaltaDex
         Return result
     End Function
 
-    Public Shared Function StoreExtendedEEPROMonCPU(ByRef aldavoObj As ALDAVO.ALDAVOComponent, ByVal Start As Integer, ByVal ParamArray Bytes() As Byte) As Object
+    Public Shared Function StoreExtendedEEPROMonCPU(ByVal aldavoObj As NCD.NCDComponent, ByVal Start As Integer, ByVal ParamArray Bytes() As Byte) As Object
         Dim packet() As Byte
         Dim lsb As Integer
         ' Only bits 0 to 15 of Start are used. For Start = &H1234, msb = &H12 and lsb = &H34. The
@@ -231,7 +231,16 @@ Partial Public Class CaltaDex
         End If
     End Function
 
-    Public Shared Function ReadExtendedEEPROMonCPU(ByRef aldavoObj As ALDAVO.ALDAVOComponent, ByVal Start As Integer, ByVal Length As Integer) As Byte()
+    ' Array literals with Integer elements ({254, 100 + n, bank}) bind here; each element goes out as one byte.
+    Public Shared Function WriteBytesAPI(ByVal aldavoObj As NCD.NCDComponent, ByVal UsingAPI As Boolean, ByVal ParamArray data() As Integer) As Boolean
+        Return WriteBytesAPI(aldavoObj, UsingAPI, System.Array.ConvertAll(data, Function(d) CByte(d)))
+    End Function
+
+    Public Shared Function StoreExtendedEEPROMonCPU(ByVal aldavoObj As NCD.NCDComponent, ByVal Start As Integer, ByVal ParamArray Bytes() As Integer) As Object
+        Return StoreExtendedEEPROMonCPU(aldavoObj, Start, System.Array.ConvertAll(Bytes, Function(d) CByte(d)))
+    End Function
+
+    Public Shared Function ReadExtendedEEPROMonCPU(ByRef aldavoObj As NCD.NCDComponent, ByVal Start As Integer, ByVal Length As Integer) As Byte()
         Dim lsb As Integer
         Dim msb As Integer = CInt((Start And &HFF00) / 256)
         lsb = Start And &HFF
@@ -297,7 +306,7 @@ Partial Public Class CaltaDex
         Public Const CON_ReactorTLEE As Integer = 5
         Public Const CON_RemoteAccess As Integer = 6
         Public Const MAX_DATA_SIZE As Integer = 33024
-        Public Shared Sub SaveTLEEBlock(ByRef _aldavo As ALDAVO.ALDAVOComponent, ByVal _BlockID As Integer, ByVal F As System.Array)
+        Public Shared Sub SaveTLEEBlock(ByRef _aldavo As NCD.NCDComponent, ByVal _BlockID As Integer, ByVal F As System.Array)
             Dim Sum As Integer = 0
             ' This clamps the caller's array in place, and F needs at least 16 elements.
             For x As Integer = 0 To 15
@@ -312,13 +321,13 @@ Partial Public Class CaltaDex
             ' Unlike the EEPROM address, the block ID is sent LSB first, then MSB. The last byte
             ' is the low byte of the sum of the 16 values. For sixteen values of 20: 320 And &HFF
             ' = 64.
-            CaltaDex.WriteBytesAPI(_aldavo, True, &H0, &H4, CaltaDex.Math.GetLSB(_BlockID), CaltaDex.Math.GetMSB(_BlockID), F(0), F(1), F(2), F(3), F(4), F(5), F(6), F(7), F(8), F(9), F(10), F(11), F(12), F(13), F(14), F(15), Sum)
+            NCDLib.WriteBytesAPI(_aldavo, True, &H0, &H4, NCDLib.Math.GetLSB(_BlockID), NCDLib.Math.GetMSB(_BlockID), F(0), F(1), F(2), F(3), F(4), F(5), F(6), F(7), F(8), F(9), F(10), F(11), F(12), F(13), F(14), F(15), Sum)
         End Sub
-        Public Shared Function LoadTLEEBlock(ByRef _aldavo As ALDAVO.ALDAVOComponent, ByVal _BlockID As Integer)
+        Public Shared Function LoadTLEEBlock(ByRef _aldavo As NCD.NCDComponent, ByVal _BlockID As Integer)
             Dim Sum As Integer = 0
-            CaltaDex.WriteBytesAPI(_aldavo, True, &H0, &H3, CaltaDex.Math.GetLSB(_BlockID), CaltaDex.Math.GetMSB(_BlockID))
+            NCDLib.WriteBytesAPI(_aldavo, True, &H0, &H3, NCDLib.Math.GetLSB(_BlockID), NCDLib.Math.GetMSB(_BlockID))
             ' The reply is expected as 16 data bytes followed by their 8-bit sum.
-            Dim F() As Byte = CaltaDex.ReadBytesAPI(_aldavo, True, 17)
+            Dim F() As Byte = NCDLib.ReadBytesAPI(_aldavo, True, 17)
             If F IsNot Nothing Then
                 For N As Integer = 0 To 15
                     Sum += F(N)
