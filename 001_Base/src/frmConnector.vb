@@ -8,7 +8,7 @@ Public Class frmConnector
     ''' <summary>
     ''' Nothing in this class assigns it. Load already reads the controller through it.
     ''' </summary>
-    Public ALDAVOComponent1 As ALDAVO.ALDAVOComponent
+    Public NCDComponent1 As NCD.NCDComponent
     ''' <summary>
     ''' Read once, when the form is created.
     ''' </summary>
@@ -26,7 +26,7 @@ Public Class frmConnector
     Dim SecondaryArray As New ArrayList
     Private Sub frmConnector_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Per the warning label, this command reboots the controller. It is sent on every close.
-        ALDAVOLib.WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H21, &H8C, &H63})
+        NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H21, &H8C, &H63})
     End Sub
     Private Sub frmConnector_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Must run first, because the selection loaders index PrimaryArray and SecondaryArray.
@@ -63,7 +63,7 @@ Public Class frmConnector
     Public Sub LoadDefaultMenuSelections_A()
         ' Each read is 16 bytes, one per relay. If it returns Nothing, that half is skipped and
         ' the boxes keep their current state.
-        Dim PrimaryValues() As Byte = ALDAVOLib.ReadExtendedEEPROMonCPU(ALDAVOComponent1, 952, 16)
+        Dim PrimaryValues() As Byte = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, 952, 16)
         If PrimaryValues IsNot Nothing Then
             For i = 0 To 15
                 ' These list items are Object, so the calls are late bound. A stored byte above 48
@@ -80,7 +80,7 @@ Public Class frmConnector
             Next
         End If
         ' The bit bytes sit 16 after the choice bytes.
-        Dim SecondaryValues() As Byte = ALDAVOLib.ReadExtendedEEPROMonCPU(ALDAVOComponent1, 968, 16)
+        Dim SecondaryValues() As Byte = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, 968, 16)
         If SecondaryValues IsNot Nothing Then
             For i = 0 To 15
                 ' A stored value above 7 is past the eight bit entries and throws.
@@ -90,7 +90,7 @@ Public Class frmConnector
     End Sub
     Public Sub LoadDefaultMenuSelections_B()
         ' Bank B memory, 32 bytes after bank A, laid out the same way.
-        Dim PrimaryValues() As Byte = ALDAVOLib.ReadExtendedEEPROMonCPU(ALDAVOComponent1, 984, 16)
+        Dim PrimaryValues() As Byte = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, 984, 16)
         If PrimaryValues IsNot Nothing Then
             For i = 0 To 15
                 PrimaryArray(i).selectedindex = PrimaryValues(i)
@@ -101,7 +101,7 @@ Public Class frmConnector
                 End If
             Next
         End If
-        Dim SecondaryValues() As Byte = ALDAVOLib.ReadExtendedEEPROMonCPU(ALDAVOComponent1, 1000, 16)
+        Dim SecondaryValues() As Byte = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, 1000, 16)
         If SecondaryValues IsNot Nothing Then
             For i = 0 To 15
                 SecondaryArray(i).selectedindex = SecondaryValues(i)
@@ -303,12 +303,12 @@ Public Class frmConnector
             ' Bank A keeps relay choices at controller memory 952 to 967, one byte per relay. The
             ' byte is the selected list index. Example: Primary5 on bank A writes to 952 + 4 =
             ' 956.
-            ALDAVOLib.StoreExtendedEEPROMonCPU(ALDAVOComponent1, 952 + RelayNumber, New Byte() {RelayValue})
+            NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, 952 + RelayNumber, New Byte() {RelayValue})
             If RelayValue <= 32 Then SecondaryArray(RelayNumber).visible = False Else SecondaryArray(RelayNumber).visible = True
         Else
             ' Bank B uses 984 to 999, 32 bytes after bank A. Example: Primary5 here is relay 21
             ' and writes to 988.
-            ALDAVOLib.StoreExtendedEEPROMonCPU(ALDAVOComponent1, 984 + RelayNumber, New Byte() {RelayValue})
+            NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, 984 + RelayNumber, New Byte() {RelayValue})
             If RelayValue <= 32 Then SecondaryArray(RelayNumber).visible = False Else SecondaryArray(RelayNumber).visible = True
         End If
         ' Runs after every single stored byte, so the controller is told about each change
@@ -316,7 +316,7 @@ Public Class frmConnector
         ReloadLimits()
     End Sub
     Public Sub ReloadLimits()
-        ALDAVOLib.WriteBytesAPI(ALDAVOComponent1, True, New Byte() {&HE9, &H68}) 'receive individual limits
+        NCDLib.WriteBytesAPI(NCDComponent1, True, New Byte() {&HE9, &H68}) 'receive individual limits
     End Sub
     Private Sub SecondaryChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Secondary1.SelectedIndexChanged, Secondary10.SelectedIndexChanged, Secondary11.SelectedIndexChanged, Secondary12.SelectedIndexChanged, Secondary13.SelectedIndexChanged, Secondary14.SelectedIndexChanged, Secondary15.SelectedIndexChanged, Secondary16.SelectedIndexChanged, Secondary2.SelectedIndexChanged, Secondary3.SelectedIndexChanged, Secondary4.SelectedIndexChanged, Secondary5.SelectedIndexChanged, Secondary6.SelectedIndexChanged, Secondary7.SelectedIndexChanged, Secondary8.SelectedIndexChanged, Secondary9.SelectedIndexChanged
         If LoadingForm = True Then Exit Sub
@@ -324,7 +324,7 @@ Public Class frmConnector
         Dim RelayValue As Integer = sender.SelectedIndex
         ' Counter-bit bytes sit 16 bytes after the matching choice bytes: 968 to 983 for bank A
         ' and 1000 to 1015 for bank B. The stored value is the bit number, 0 to 7.
-        If SelectFirst.Checked = True Then ALDAVOLib.StoreExtendedEEPROMonCPU(ALDAVOComponent1, 968 + RelayNumber, New Byte() {RelayValue}) Else ALDAVOLib.StoreExtendedEEPROMonCPU(ALDAVOComponent1, 1000 + RelayNumber, New Byte() {RelayValue})
+        If SelectFirst.Checked = True Then NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, 968 + RelayNumber, New Byte() {RelayValue}) Else NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, 1000 + RelayNumber, New Byte() {RelayValue})
         ReloadLimits()
     End Sub
     Private Sub SelectFirst_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectFirst.CheckedChanged

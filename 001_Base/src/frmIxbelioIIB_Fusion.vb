@@ -66,7 +66,7 @@ Partial Public Class frmIxbelioIIB_Fusion
     ''' any handler must be attached with AddHandler. It stays Nothing until code assigns it, since
     ''' neither the constructor nor this declaration creates it.
     ''' </summary>
-    Public ALDAVOComponent1 As ALDAVO.ALDAVOComponent
+    Public ALDAVOComponent1 As NCD.NCDComponent
     ''' <summary>
     ''' Both flags start False for every new form, and being Public they can be set from outside it.
     ''' </summary>
@@ -91,7 +91,7 @@ Partial Public Class frmIxbelioIIB_Fusion
     ''' <summary>
     ''' config also starts as Nothing and must be assigned before any member of it is used.
     ''' </summary>
-    Private config As AldavoBaseConfig
+    Private config As NcdBaseConfig
 
     ''' <summary>
     ''' Created with the form, so timerEvents is never Nothing here and starts empty. Each form

@@ -574,7 +574,7 @@ Partial Public Class frmProXRFusion
     End Sub
 
     Private Sub btnRelayTimers_Click(sender As System.Object, e As System.EventArgs) Handles btnRelayTimers.Click
-        Dim frmRelayTimersForm As New frmProXRTimers
+        Dim frmRelayTimersForm As New frmTimerSamples
         frmRelayTimersForm.NCDComponent1 = NCDComponent1
         frmRelayTimersForm.ShowDialog()
     End Sub

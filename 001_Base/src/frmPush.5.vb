@@ -136,11 +136,6 @@ Partial Public Class frmPush
         ' without a null check.
         If LoadDeviceID Is Nothing Then
             LoadDeviceID = New Byte(16) {}
-            LoadDeviceID(0) = 0
-            LoadDeviceID(1) = 0
-            LoadDeviceID(2) = 0
-            LoadDeviceID(3) = 0
-            LoadDeviceID(4) = 0
             Exit Function
         End If
     End Function

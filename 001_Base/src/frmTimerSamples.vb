@@ -1,5 +1,5 @@
-Imports ALDAVO.ALDAVOComponent
-Imports ConfigurationUtility.ALDAVOLib
+Imports NCD.NCDComponent
+Imports ConfigurationUtility.NCDLib
 
 Public Class frmTimerSamples
     '
@@ -7,7 +7,7 @@ Public Class frmTimerSamples
     '
 
 
-    Public ALDAVOComponent1 As ALDAVO.ALDAVOComponent
+    Public NCDComponent1 As NCD.NCDComponent
     ''' <summary>
     ''' This is read once when the form is created, so a later change to APISupport does not reach
     ''' this form.
@@ -34,7 +34,7 @@ Public Class frmTimerSamples
             TXByte(1 + I) ' End Relay State
             TXByte(I) ' Output Timer
 
-            WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H32, 90 + I, &H0, &H0, 1 + I, I}) ' Store timer value
+            WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H32, 90 + I, &H0, &H0, 1 + I, I}) ' Store timer value
             Response = Confirm() '
             RXByte(Response) '
             Refresh()
@@ -46,7 +46,7 @@ Public Class frmTimerSamples
         TXByte(&HFF) ' Bank 1
         TXByte(&HFF) ' Activate the first 8 timers
 
-        WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H32, &H83, &HFF, &HFF}) ' Activate Timer 0-7
+        WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H32, &H83, &HFF, &HFF}) ' Activate Timer 0-7
         Response = Confirm()
         RXByte(Response)
     End Sub
@@ -101,7 +101,7 @@ Public Class frmTimerSamples
     ''' Confirm.
     ''' </summary>
     Function Confirm()
-        Return ReadByteAPI(ALDAVOComponent1, UsingAPI)
+        Return ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
 
     Private Sub Test2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Test2.Click
@@ -123,7 +123,7 @@ Public Class frmTimerSamples
             TXByte(1 + I) ' End Relay State
             TXByte(I) ' Output Timer
 
-            WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H32, 90 + I, &H0, &H0, 1 + I, I}) '
+            WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H32, 90 + I, &H0, &H0, 1 + I, I}) '
             Response = Confirm() '
             RXByte(Response) '
             Refresh()
@@ -135,13 +135,13 @@ Public Class frmTimerSamples
         TXByte(0) ' Bank 2
         TXByte(&HFF) ' Activate Relays 8-15
 
-        WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H32, &H83, 0, &HFF})
+        WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H32, &H83, 0, &HFF})
         Response = Confirm() '
         RXByte(Response)
         ' X counts down 255 to 0 and goes into a Byte array, so it must stay within 0 to 255.
         For X = 255 To 0 Step -1
             ' Deactivate the bank 2 relays X, then handle serial communications
-            WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H8C, X, 1})
+            WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H8C, X, 1})
             Response = Confirm()
             ' The only pacing between commands is this count of 12000 DoEvents calls, so the delay
             ' depends on machine speed. While it runs, other buttons can fire and send their own
@@ -173,7 +173,7 @@ Public Class frmTimerSamples
         TXByte(0) ' Timer Bank 1
         TXByte(0)
 
-        WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H32, &H83, 0, 0})
+        WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H32, &H83, 0, 0})
         Response = Confirm()
         RXByte(Response)
     End Sub
@@ -187,7 +187,7 @@ Public Class frmTimerSamples
         TXByte(1)
         TXByte(1)
 
-        WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H8C, 1, 1})
+        WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H8C, 1, 1})
         Response = Confirm()
         RXByte(Response)
         TXNew("Store as Power-Up Default State: ")
@@ -195,7 +195,7 @@ Public Class frmTimerSamples
         TXByte(142)
         TXByte(1)
 
-        WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H8E, 1})
+        WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H8E, 1})
         Response = Confirm()
         RXByte(Response)
     End Sub
@@ -212,7 +212,7 @@ Public Class frmTimerSamples
         TXByte(5)
         TXByte(0) ' End State
         ' This matches Test4 except for the third byte, 50 here and 70 there.
-        WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H32, &H32, &H0, &H0, &H5, &H0})
+        WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H32, &H32, &H0, &H0, &H5, &H0})
         Response = Confirm()
         RXByte(Response)
     End Sub
@@ -226,7 +226,7 @@ Public Class frmTimerSamples
         TXByte(0)
         TXByte(1)
 
-        WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H8C, 0, 1})
+        WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H8C, 0, 1})
         Response = Confirm()
         RXByte(Response)
         TXNew("Store as Power-Up Default State: ")
@@ -234,7 +234,7 @@ Public Class frmTimerSamples
         TXByte(142)
         TXByte(1)
 
-        WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H8E, 1})
+        WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H8E, 1})
         Response = Confirm()
         RXByte(Response)
     End Sub
@@ -249,7 +249,7 @@ Public Class frmTimerSamples
         TXByte(0)
         TXByte(5)
         TXByte(0) ' End State
-        WriteBytesAPI(ALDAVOComponent1, UsingAPI, New Byte() {&HFE, &H32, &H46, &H0, &H0, &H5, &H0})
+        WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H32, &H46, &H0, &H0, &H5, &H0})
         Response = Confirm()
         RXByte(Response)
     End Sub

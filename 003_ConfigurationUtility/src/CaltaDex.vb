@@ -236,6 +236,11 @@ Partial Public Class NCDLib
         Return WriteBytesAPI(aldavoObj, UsingAPI, System.Array.ConvertAll(data, Function(d) CByte(d)))
     End Function
 
+    ' Array literals of late-bound values ({TxBytes.Item(1).Text(), ...}) bind here.
+    Public Shared Function WriteBytesAPI(ByVal aldavoObj As NCD.NCDComponent, ByVal UsingAPI As Boolean, ByVal data() As Object) As Boolean
+        Return WriteBytesAPI(aldavoObj, UsingAPI, System.Array.ConvertAll(data, Function(d) CByte(d)))
+    End Function
+
     Public Shared Function StoreExtendedEEPROMonCPU(ByVal aldavoObj As NCD.NCDComponent, ByVal Start As Integer, ByVal ParamArray Bytes() As Integer) As Object
         Return StoreExtendedEEPROMonCPU(aldavoObj, Start, System.Array.ConvertAll(Bytes, Function(d) CByte(d)))
     End Function
