@@ -46,6 +46,8 @@ Partial Public Class frmInputRuleMaker
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents Label27 As System.Windows.Forms.Label
     Friend WithEvents Label28 As System.Windows.Forms.Label
+    Public NCDComponent1 As NCD.NCDComponent
+    Public UsingAPI As Boolean = frmBASE.APISupport
 
     ''' <summary>
     ''' Reads each channel with its own command at the resolution BIT8 selects, and repeats while

@@ -1,0 +1,3 @@
+Public Class frmProgress
+
+End Class
