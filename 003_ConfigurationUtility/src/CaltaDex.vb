@@ -175,6 +175,7 @@ Partial Public Class NCDLib
             End If
             LastRecString &= GetShowString(checksum)
         Else
+            list.Add(0)
             For i As Integer = 0 To 255
                 value = aldavoObj.ReadByte()
                 If value = -1 Then
@@ -183,6 +184,7 @@ Partial Public Class NCDLib
                 list.Add(value)
                 LastRecString &= GetShowString(value)
             Next
+            count = list.Count - 1
         End If
         ' The result has count + 1 elements. A count of 0 gives the one-byte array {0}.
         result = New Byte(count) {}
