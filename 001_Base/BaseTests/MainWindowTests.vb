@@ -1,11 +1,30 @@
 Public Class MainWindowTests
 
     <Fact>
-    Public Sub ConnectReadsTheIdentityBlock()
+    Public Sub ConnectSetsTheCapabilitiesFromTheIdentityBlock()
         OnUI(Sub()
                  Dim Main As frmBASE = Connect()
-                 Assert.StartsWith("Connected, API mode", Main.lblStatus.Text)
-                 Assert.True(frmBASE.APISupport)
+                 Assert.Equal("Connected, API mode, Fusion class, TLEE module installed.", Main.lblStatus.Text)
+                 Assert.True(frmBASE.APISupport And frmBASE.APICapable And frmBASE.FusionClassController)
+                 ' Port 1 configuration (EEPROM 243) names the modules the data source lists offer.
+                 Assert.Equal(frmBASE.A, frmBASE.EE_config_x1)
+                 Assert.Equal(frmBASE.A, frmBASE.UXPPort1Config)
+                 Assert.Equal(frmBASE.C, frmBASE.NodeCapabilities4)
+                 Assert.Equal(Main.Height - Main.ClientSize.Height, frmBASE.OSOffset)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RelayScreenTurnsARelayOnAndReadsItBack()
+        OnUI(Sub()
+                 Dim F = Open(Of frmProXRIndividualRelays)(Connect())
+                 F.TurnOnSelected.Value = 3
+                 F.ReadSelected.Value = 3
+                 Assert.Equal("ON", F.TextBox5.Text)
+                 F.TurnOffSelected.Value = 3
+                 F.ReadSelected.Value = 4
+                 F.ReadSelected.Value = 3
+                 Assert.Equal("OFF", F.TextBox5.Text)
              End Sub)
     End Sub
 
