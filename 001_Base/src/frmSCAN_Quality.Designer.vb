@@ -160,7 +160,7 @@ Partial Class frmSCAN_Quality
         Me.Relay1.Location = New System.Drawing.Point(13, 19)
         Me.Relay1.Name = "Relay1"
         Me.Relay1.Size = New System.Drawing.Size(72, 17)
-        Me.Relay1.Text = "1 Inputs"
+        Me.Relay1.Text = "1 Input"
         '
         'Relay2
         '
@@ -438,21 +438,21 @@ Partial Class frmSCAN_Quality
         '
         Me.Reset.Location = New System.Drawing.Point(253, 266)
         Me.Reset.Name = "Reset"
-        Me.Reset.Size = New System.Drawing.Size(78, 30)
+        Me.Reset.Size = New System.Drawing.Size(159, 30)
         Me.Reset.Text = "Reset Test"
         '
         'Change
         '
-        Me.Change.Location = New System.Drawing.Point(334, 266)
+        Me.Change.Location = New System.Drawing.Point(253, 302)
         Me.Change.Name = "Change"
-        Me.Change.Size = New System.Drawing.Size(78, 30)
+        Me.Change.Size = New System.Drawing.Size(159, 30)
         Me.Change.Text = "Change Boards"
         '
         'Clear
         '
-        Me.Clear.Location = New System.Drawing.Point(334, 302)
+        Me.Clear.Location = New System.Drawing.Point(253, 338)
         Me.Clear.Name = "Clear"
-        Me.Clear.Size = New System.Drawing.Size(78, 30)
+        Me.Clear.Size = New System.Drawing.Size(159, 30)
         Me.Clear.Text = "Clear Results"
         '
         'Label13
