@@ -107,7 +107,8 @@ Partial Public Class Server
             Dim n As Integer = Needed(buf)
             If n = -1 Then
                 If idle < Gap Then Exit While
-                n = buf.Count
+                buf.RemoveRange(0, HandleRaw(s, buf.ToArray()))
+                Continue While
             ElseIf n = 0 OrElse buf.Count < n Then
                 If idle < Patience Then Exit While
                 buf.Clear()
@@ -119,21 +120,34 @@ Partial Public Class Server
         End While
     End Sub
 
-    Private Sub Handle(s As Socket, cmd() As Byte)
+    ''' <summary>Answers the raw command at the head of cmd and gives its length: the longest head
+    ''' that is a known command (several raw commands sent in one breath are taken apart), else all
+    ''' of cmd, answered 85.</summary>
+    Private Function HandleRaw(s As Socket, cmd() As Byte) As Integer
+        Dim known As Boolean
         current = s
-        currentApi = cmd(0) = 170
-        If cmd(0) = 170 Then
-            Dim sum As Integer = 0
-            For i As Integer = 0 To cmd.Length - 2
-                sum += cmd(i)
-            Next
-            If sum Mod 256 <> cmd(cmd.Length - 1) Then Return
-            Dim payload(cmd.Length - 4) As Byte
-            Array.Copy(cmd, 2, payload, 0, payload.Length)
-            Send(s, True, Dispatch(payload))
-        Else
-            Send(s, False, Dispatch(cmd))
-        End If
+        currentApi = False
+        For k As Integer = cmd.Length To 2 Step -1
+            Dim r() As Byte = Dispatch(cmd.Take(k).ToArray(), known)
+            If known Then Send(s, False, r) : Return k
+        Next
+        Send(s, False, One(85))
+        Return cmd.Length
+    End Function
+
+    ''' <summary>Answers an API frame (a bad checksum gets no answer) or a block command of known length.</summary>
+    Private Sub Handle(s As Socket, cmd() As Byte)
+        If cmd(0) <> 170 Then HandleRaw(s, cmd) : Return
+        Dim sum As Integer = 0
+        For i As Integer = 0 To cmd.Length - 2
+            sum += cmd(i)
+        Next
+        If sum Mod 256 <> cmd(cmd.Length - 1) Then Return
+        Dim payload(cmd.Length - 4) As Byte
+        Array.Copy(cmd, 2, payload, 0, payload.Length)
+        current = s
+        currentApi = True
+        Send(s, True, Dispatch(payload))
     End Sub
 
     ''' <summary>Sends a reply framed as the command came (API frame when api); Nothing sends nothing.</summary>
@@ -159,15 +173,21 @@ Partial Public Class Server
         End Try
     End Sub
 
-    ''' <summary>Gives the reply to one command (payload without framing); Nothing = no reply.</summary>
-    Private Function Dispatch(cmd() As Byte) As Byte()
+    ''' <summary>Gives the reply to one command (payload without framing); Nothing = no reply. known
+    ''' tells whether an area took it (an unknown command changes nothing and is answered 85).</summary>
+    Private Function Dispatch(cmd() As Byte, Optional ByRef known As Boolean = False) As Byte()
         Dim reply() As Byte = Nothing
+        known = True
         If cmd.Length = 0 Then Return Nothing
         SyncLock state
-            If TryEeprom(cmd, reply) OrElse TryRelays(cmd, reply) OrElse TryTlee(cmd, reply) OrElse
-               TryReactor(cmd, reply) OrElse TryClock(cmd, reply) OrElse TryDimmers(cmd, reply) OrElse
-               TrySecurity(cmd, reply) Then Return reply
+            Try
+                If TryEeprom(cmd, reply) OrElse TryRelays(cmd, reply) OrElse TryTlee(cmd, reply) OrElse
+                   TryReactor(cmd, reply) OrElse TryClock(cmd, reply) OrElse TryDimmers(cmd, reply) OrElse
+                   TrySecurity(cmd, reply) Then Return reply
+            Catch ex As Exception
+            End Try
         End SyncLock
+        known = False
         Return New Byte() {85}
     End Function
 

@@ -35,7 +35,7 @@ Partial Public Class Server
     ''' <summary>Value number index of a "key = ..." line of the data file, 0 when missing.</summary>
     Private Function Setting(key As String, Optional index As Integer = 0) As Integer
         Dim v() As Integer = Nothing
-        If settings.TryGetValue(key, v) AndAlso index < v.Length Then Return v(index)
+        If settings.TryGetValue(key, v) AndAlso index >= 0 AndAlso index < v.Length Then Return v(index)
         Return 0
     End Function
 
@@ -45,7 +45,6 @@ Partial Public Class Server
         configUntil = If(Setting("config") = 1, DateTime.MaxValue, DateTime.MinValue)
         ResetRelays()
         ResetReactor()
-        ResetClock()
     End Sub
 
     Private Function Bytes(a As Integer, count As Integer) As Byte()
@@ -66,7 +65,7 @@ Partial Public Class Server
                 If n = 3 Then reply = One(ee(cmd(2))) : Return True
                 If n = 4 Then reply = Bytes(cmd(2), cmd(3) + 1) : Return True
             Case 54 ' 254,54,a,v -> ack
-                If n >= 4 Then ee(cmd(2)) = cmd(3) : reply = One(85) : Return True
+                If n = 4 OrElse n = 5 Then ee(cmd(2)) = cmd(3) : reply = One(85) : Return True
             Case 55 ' 254,55,msb,lsb,n -> n bytes (the 3-byte form is the dimmers' store)
                 If n = 5 Then reply = Bytes(cmd(2) * 256 + cmd(3), cmd(4)) : Return True
             Case 56 ' 254,56,msb,lsb,data... -> ack (the 4-byte form is the dimmers' store)
@@ -81,14 +80,14 @@ Partial Public Class Server
             Case 33
                 If n = 2 Then reply = One(If(DateTime.Now < configUntil, 86, 85)) : Return True
                 If n = 4 AndAlso cmd(2) = 140 AndAlso cmd(3) = 99 Then PowerUp() : Return True ' reboot, no reply
-                If n >= 5 AndAlso cmd(2) = 140 AndAlso cmd(3) = 86 Then
+                If (n = 5 OrElse (n = 6 AndAlso cmd(5) = 1)) AndAlso cmd(2) = 140 AndAlso cmd(3) = 86 Then
                     ' configuration mode for s seconds, 0 leaves it; the 6-byte remote form has no reply
                     configUntil = If(cmd(4) = 0, DateTime.MinValue, DateTime.Now.AddSeconds(cmd(4)))
                     If n = 5 Then reply = One(85)
                     Return True
                 End If
             Case 246 ' identification: 5 bytes
-                If n = 2 Then reply = Array.ConvertAll(settings("ident"), Function(v) CByte(v)) : Return True
+                If n = 2 Then reply = Enumerable.Range(0, 5).Select(Function(i) CByte(Setting("ident", i))).ToArray() : Return True
             Case 4 ' device type
                 If n = 2 Then reply = One(Setting("devicetype")) : Return True
             Case 247 ' E3C number; 254,247,1|2: discovery records, ended by a record of device 0

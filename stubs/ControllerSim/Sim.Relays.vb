@@ -91,11 +91,11 @@ Partial Public Class Server
                 SetRelay(bank, (op - 100) Mod 8, op >= 108, If(n = 4, cmd(3), 0))
                 reply = If(n = 2, One(85), New Byte() {85, relay(System.Math.Max(1, bank))}) : Return True
             Case 116 To 123 ' one relay: 0 off, 1 on
-                If n <= 4 Then reply = One((relay(bank) >> (op - 116)) And 1) : Return True
+                If n <= 3 OrElse cmd(3) = 1 Then reply = One((relay(bank) >> (op - 116)) And 1) : Return True
             Case 124
-                If bank > 0 AndAlso n <= 4 Then reply = One(relay(bank)) : Return True
+                If bank > 0 AndAlso (n <= 3 OrElse (n = 4 AndAlso cmd(3) = 1)) Then reply = One(relay(bank)) : Return True
                 If n = 3 Then reply = Block32(0, False) : Return True
-                If n = 4 Then reply = If(cmd(3) = 1, StatusBlock(), Block32(cmd(3), False)) : Return True
+                If n = 4 AndAlso bank = 0 Then reply = If(cmd(3) = 1, StatusBlock(), Block32(cmd(3), False)) : Return True
             Case 129 To 132 ' all off / all on / invert / reverse
                 If n > 3 Then Return False
                 EachBank(bank, Function(v) If(op = 129, CByte(0), If(op = 130, CByte(255), If(op = 131, CByte(255 - v), Reverse(v)))))
@@ -115,7 +115,7 @@ Partial Public Class Server
                 End If
             Case 143 ' power-up state of a bank; bank 0 [,k]: 32 banks
                 If bank > 0 AndAlso n <= 3 Then reply = One(If(bank <= 32, ee(15 + bank), 0)) : Return True
-                If n >= 3 Then reply = Block32(If(n = 4, cmd(3), 0), True) : Return True
+                If bank = 0 AndAlso (n = 3 OrElse n = 4) Then reply = Block32(If(n = 4, cmd(3), 0), True) : Return True
             Case 6 ' both relays of an R1x/R2x board (bank 1), no reply
                 If n = 3 Then relay(1) = CByte((relay(1) And 252) Or (cmd(2) And 3)) : Return True
             Case 0 To 15 ' relays of the selected bank (254,49): off 0-7 / on 8-15 [,group]
@@ -137,8 +137,9 @@ Partial Public Class Server
                     End Select
                     reply = One(85) : Return True
                 End If
-            Case 71, 151 ' memory cell: the 32 bank states stored in it (TLEE blocks 3000+4c and +1)
-                If n = 3 Then
+            Case 71, 151 ' memory cell: the 32 bank states stored in it (TLEE blocks 3000+4c and +1);
+                ' 254,151,2 is left to the AD8 reading of input 2 on port 2
+                If n = 3 AndAlso Not (op = 151 AndAlso cmd(2) = 2) Then
                     reply = New Byte(31) {}
                     Array.Copy(Block(3000 + 4 * cmd(2)), 0, reply, 0, 16)
                     Array.Copy(Block(3001 + 4 * cmd(2)), 0, reply, 16, 16)
@@ -210,8 +211,8 @@ Partial Public Class Server
 
     ''' <summary>Relay timers and their calibration: 254,50,133 reads it (msb, lsb), 254,50,132,lsb,msb
     ''' stores it; 254,50,90+t,h,m,s,t sets timer t; 254,50,131,mask lsb,msb starts the masked timers
-    ''' (0 cancels), 254,50,x,h,m,s,t (x &lt; 90) starts one: both answer 90 at the start and send 91
-    ''' when the time is up. 254,50,134 cancels.</summary>
+    ''' (0 cancels), 254,50,x,h,m,s,t (x &lt; 90) starts one: both answer 85, then send 90 (started)
+    ''' and 91 when the time is up. 254,50,134 cancels.</summary>
     Private Function TryRelayTimers(cmd() As Byte, ByRef reply() As Byte) As Boolean
         Dim n As Integer = cmd.Length
         If n < 3 Then Return False
@@ -235,11 +236,13 @@ Partial Public Class Server
         Dim run As Integer = timerRun
         Dim s As Socket = current, api As Boolean = currentApi
         Dim t1 As New Thread(Sub()
+                                 Thread.Sleep(5)
+                                 If s Is client Then Send(s, api, One(90))
                                  Thread.Sleep(secs * 1000)
                                  If run = timerRun AndAlso s Is client Then Send(s, api, One(91))
                              End Sub)
         t1.IsBackground = True
         t1.Start()
-        reply = One(90) : Return True
+        reply = One(85) : Return True
     End Function
 End Class
