@@ -1,9 +1,11 @@
-' Stand-in for the controller device (not rebuilt): Reactor counters, timers, lifetime counters, evaluator values (233,100), events (233,108), run states, and the analog and digital inputs read from the data file.
+' Stand-in for the controller device (not rebuilt): Reactor counters, timers, lifetime counters, evaluator values (233,100), events (233,108), run states, the analog and digital inputs read from the data file, and the I2C chips (188,50|51).
 Partial Public Class Server
     Private counter(15) As Integer
     Private timerEnd(15) As DateTime
     Private lifetime() As Long     ' lifetime counters 1-4 (index 0 unused); they survive a reboot
     Private reactorRun, ixbelioRun, remoteRun As Integer
+    Private ReadOnly i2cMemory As New Dictionary(Of Integer, Byte())
+    Private i2cPointer As Integer
 
     ' Counters start at their power-up values (EEPROM 808-823); timers stop; Reactor and Ixbelio run.
     Private Sub ResetReactor()
@@ -153,7 +155,7 @@ Partial Public Class Server
                     Dim v As Integer = Sensor("sonar", op - 101, False)
                     reply = New Byte() {CByte(v >> 8), CByte(v And 255)} : Return True
                 End If
-                If op = 50 OrElse op = 51 Then reply = New Byte() {188, 90, 165, 67} : Return True ' I2C: no chip answers
+                If (op = 50 OrElse op = 51) AndAlso n >= 5 AndAlso n = cmd(2) + 4 Then reply = I2C(cmd) : Return True
             Case 222 ' current: 222,0 raw value and polarity of 8 channels; 222,c one raw value; 222,255,255 reload
                 If n = 2 AndAlso op = 0 Then
                     reply = New Byte(15) {}
@@ -174,6 +176,29 @@ Partial Public Class Server
                 If n = 4 Then reply = One(Setting("wireless")) : Return True
         End Select
         Return False
+    End Function
+
+    ''' <summary>188,50|51 (port 0|1),n,address,n-1 data bytes,r: a chip named in the data file ("i2c",
+    ''' 7-bit addresses) is a plain memory; the first data byte (two at 80-87, the EEPROMs) sets its
+    ''' pointer, the rest are stored from there, then r bytes are read from there (r = 0: ack 85). An
+    ''' absent chip answers "did not acknowledge".</summary>
+    Private Function I2C(cmd() As Byte) As Byte()
+        Dim chip As Integer = cmd(3) >> 1
+        If Not settings.ContainsKey("i2c") OrElse Array.IndexOf(settings("i2c"), chip) < 0 Then Return New Byte() {188, 90, 165, 67}
+        If Not i2cMemory.ContainsKey(cmd(1) * 128 + chip) Then i2cMemory(cmd(1) * 128 + chip) = New Byte(65535) {}
+        Dim mem() As Byte = i2cMemory(cmd(1) * 128 + chip)
+        Dim wide As Integer = If(chip >= 80 AndAlso chip <= 87, 2, 1)
+        Dim data As Integer = cmd(2) - 1
+        If data >= wide Then i2cPointer = If(wide = 2, cmd(4) * 256 + cmd(5), cmd(4))
+        For i As Integer = 4 + wide To 3 + data
+            mem(i2cPointer) = cmd(i) : i2cPointer = (i2cPointer + 1) And 65535
+        Next
+        If cmd(cmd.Length - 1) = 0 Then Return One(85)
+        Dim r(cmd(cmd.Length - 1) - 1) As Byte
+        For i As Integer = 0 To r.Length - 1
+            r(i) = mem(i2cPointer) : i2cPointer = (i2cPointer + 1) And 65535
+        Next
+        Return r
     End Function
 
     ''' <summary>254,... inputs: AD8 (150-167), SCAN contact closures (175), AD1216 (192-209); a

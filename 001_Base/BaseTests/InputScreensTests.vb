@@ -1,0 +1,107 @@
+Imports System.Reflection
+
+''' <summary>The AD8 limiter panels, the I2C console, the contact-input board test and device identification.</summary>
+Public Class InputScreensTests
+
+    ''' <summary>Pumps the UI until Done holds (at most 10 s).</summary>
+    Private Shared Function WaitFor(ByVal Done As Func(Of Boolean)) As Boolean
+        Dim Until As Date = Now.AddSeconds(10)
+        Do Until Done() OrElse Now > Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return Done()
+    End Function
+
+    <Fact>
+    Public Sub LimiterPanelReadsTheEightAD8Inputs()
+        OnUI(Sub()
+                 Dim F = Open(Of frmInputRuleMaker)(Connect())
+                 Click(F.btnReadOneInput)
+                 ' The stand-in's inputs are 100 ... 800 at 10 bits, 25 ... 200 at 8 bits.
+                 Assert.Equal({25, 50, 75, 100, 125, 150, 175, 200}, {F.AD1.Value, F.AD2.Value, F.AD3.Value, F.AD4.Value, F.AD5.Value, F.AD6.Value, F.AD7.Value, F.AD8.Value})
+                 Assert.StartsWith(" 200 ", F.ADT8.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LimitsPROReadsInputOneFromTheEightInputRead()
+        OnUI(Sub()
+                 Dim F = Open(Of frmLimitsPRO)(Connect())
+                 Click(F.btnRead8)
+                 Assert.Equal(25, F.AD1.Value)
+                 Assert.StartsWith(" 25 ", F.ADT1.Text)
+             End Sub)
+    End Sub
+
+    ''' <summary>Picks a node of the Samples tree by its text, as a click does.</summary>
+    Private Shared Sub Sample(ByVal F As frmI2C, ByVal Text As String)
+        F.Samples.SelectedNode = F.Samples.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(N) N.Text = Text)
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub I2CConsoleWritesTheEEPROMSampleAndReadsItBack()
+        OnUI(Sub()
+                 Dim F = Open(Of frmI2C)(Connect())
+                 Sample(F, "24LC515 Address 0")
+                 Sample(F, "Write Demo 1")
+                 Sample(F, "Read Demo")
+                 Assert.Equal(Enumerable.Range(1, 16).Select(Function(I) I.ToString), Enumerable.Range(1, 16).Select(Function(I) F.Controls.Find("RX" & I, True)(0).Text))
+                 Assert.False(F._ERROR.Visible)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub I2CConsoleShowsTheReplyInRawMode()
+        OnUI(Sub()
+                 Dim F = Open(Of frmI2C)(Connect())
+                 F.UsingAPI = False
+                 Sample(F, "24LC515 Address 0")
+                 Sample(F, "Write Demo 2")
+                 Sample(F, "Read Demo")
+                 Assert.Equal("16", F.RX1.Text)
+                 Assert.Equal("1", F.RX16.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub I2CConsoleReportsAChipThatDoesNotAcknowledge()
+        OnUI(Sub()
+                 Dim F = Open(Of frmI2C)(Connect())
+                 F.Address.Value = 41
+                 Click(F.SendI2C)
+                 Assert.True(F._ERROR.Visible)
+                 Assert.StartsWith("ERROR: I2C Device Did Not Acknowledge", F._ERROR.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InputBoardTestPassesTheInputsTheControllerCloses()
+        OnUI(Sub()
+                 Dim F = Open(Of frmSCAN_Quality)(Connect())
+                 ' Two banks: the stand-in closes input 1 of bank 1 and input 2 of bank 2.
+                 F.Relay16.Checked = True
+                 Assert.True(WaitFor(Function() F.R1.Text = "PASS" AndAlso F.R10.Text = "PASS"))
+                 Assert.Equal("2", F.R2.Text)
+                 Assert.Equal("9", F.R9.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeviceIdentificationShowsTheIdentityBlockAndClosesItsProgressWindow()
+        OnUI(Sub()
+                 Dim F = Open(Of frmDeviceIdentification)(Connect())
+                 Dim P = CType(GetType(frmDeviceIdentification).GetField("progressForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F), frmProgress)
+                 Assert.True(WaitFor(Function() P.ProgressBar1.Value = P.ProgressBar1.Maximum AndAlso Not P.Visible))
+                 Assert.Equal("1000", F.Invoice.Text)
+                 Assert.Equal("June, 15, 2012", F.ActivationDate.Text)
+                 Assert.Equal("42103045", F.SerialNumber.Text)
+                 Assert.Equal("4.3.2", F.FirmwareVersion.Text)
+                 Assert.Equal("120V AC 60Hz ", F.Electrical.Text)
+                 Assert.Contains("AD8 8-Channel Analog to Digital Conversion Command Set", F.Commands.Items.Cast(Of String))
+                 Assert.Equal("1234", F.LC1.Text)
+             End Sub)
+    End Sub
+
+End Class
