@@ -14,6 +14,9 @@ Public Class frmDeviceIdentification
         progressForm = New frmProgress
         progressForm.Text = "Loading Information..."
         progressForm.Label1.Text = ""
+        ' Shown here, before the worker starts: shown from its first update, the later updates run
+        ' inside the Show on Mono and the last one cannot hide the window.
+        progressForm.Show()
         If UsingAPI = True Then
             Me.Text = Me.Text + " (API Mode)"
         End If
