@@ -56,6 +56,7 @@ Public Class frmBASE
         "frmR2X",
         "frmR8X",
         "frmR8xR4x_Quality",
+        "frmReactor_V2",
         "frmReactorAD8_Quality",
         "frmRotators",
         "frmRS232Special",

@@ -217,8 +217,9 @@ Partial Public Class frmDataCollector
             ' decoded here. For example, sensor 3 (index 2) reads ten bytes from 362.
             TextLocation = 298 + (DS_Counter * 32)
             CMD = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, TextLocation, 10)
-            ' This indexes CMD(0) to CMD(9), so the EEPROM read must return at least ten bytes.
-            ' The Dim CMD(5) size is replaced by the returned array.
+            ' A failed read counts as an empty record. The Dim CMD(5) size is replaced by the
+            ' returned array.
+            If CMD Is Nothing Then CMD = New Byte(9) {}
             Dim Temp As String = NCDLib.ReactorV2.CommandToText(CMD(0), CMD(1), CMD(2), CMD(3), CMD(4), CMD(5), CMD(6), CMD(7), CMD(8), CMD(9))
             'Place User Description of Component into Drop Menus
             Try

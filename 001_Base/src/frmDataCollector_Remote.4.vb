@@ -149,6 +149,7 @@ Partial Public Class frmDataCollector_Remote
             ProgressBar1.Value = x
             temp4 = 298 + (32 * x) 'address for sensor
             cmd1 = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, temp4, 10)
+            If cmd1 Is Nothing Then cmd1 = New Byte(9) {}
             ' A second byte of 15 marks the channel as fed by a remote device; any other value is
             ' treated as a local command and the channel selector is set to its first entry.
             If cmd1(1) <> 15 Then

@@ -137,7 +137,7 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
             InterpretationMethod.SelectedIndex = Data(0)
         End If
     End Sub
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Evaluator is zero-based in every EEPROM offset, but this request sends it one-based.
         NCDLib.WriteBytesAPI(NCDComponent1, True, {233, 100, Evaluator + 1})
 
@@ -317,7 +317,7 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
 
     End Sub
 
-    Private Sub InterpretationMethod_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub InterpretationMethod_SelectedIndexChanged(sender As Object, e As EventArgs) Handles InterpretationMethod.SelectedIndexChanged
         ' Without this guard, loading the saved index into the combo would immediately write it
         ' back to EEPROM.
         If FormLoading = False Then
@@ -331,7 +331,7 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
     ''' both this handler and EvalON_CheckedChanged. The final visibility depends on which runs
     ''' last.
     ''' </summary>
-    Private Sub EvalOFF_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub EvalOFF_CheckedChanged(sender As Object, e As EventArgs) Handles EvalOFF.CheckedChanged
         ' There is no FormLoading check here, so ReadEvalOnOff's Checked assignment also calls
         ' TurnEvalOff or TurnEvalOn.
         TurnEvalOff(Evaluator)
@@ -341,7 +341,7 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
         Sets3.Visible = False
     End Sub
 
-    Private Sub EvalON_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub EvalON_CheckedChanged(sender As Object, e As EventArgs) Handles EvalON.CheckedChanged
         TurnEvalOn(Evaluator)
         Sets.Visible = True
         Sets2.Visible = True
@@ -372,7 +372,7 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
 
     End Sub
 
-    Private Sub DropChange(sender As Object, e As EventArgs)
+    Private Sub DropChange(sender As Object, e As EventArgs) Handles GEA1.SelectedIndexChanged, GEA2.SelectedIndexChanged, GEA3.SelectedIndexChanged, GEA4.SelectedIndexChanged, GEB1.SelectedIndexChanged, GEB2.SelectedIndexChanged, GEB3.SelectedIndexChanged, GEB4.SelectedIndexChanged, EventBG1_ON_B0.SelectedIndexChanged, EventBG1_ON_B1.SelectedIndexChanged, EventBG1_ON_B2.SelectedIndexChanged, EventBG1_ON_B3.SelectedIndexChanged, EventBG1_ON_B4.SelectedIndexChanged, EventBG1_ON_B5.SelectedIndexChanged, EventBG1_ON_B6.SelectedIndexChanged, EventBG1_ON_B7.SelectedIndexChanged, EventBG1_OFF_B0.SelectedIndexChanged, EventBG1_OFF_B1.SelectedIndexChanged, EventBG1_OFF_B2.SelectedIndexChanged, EventBG1_OFF_B3.SelectedIndexChanged, EventBG1_OFF_B4.SelectedIndexChanged, EventBG1_OFF_B5.SelectedIndexChanged, EventBG1_OFF_B6.SelectedIndexChanged, EventBG1_OFF_B7.SelectedIndexChanged, EventBG2_ON_B0.SelectedIndexChanged, EventBG2_ON_B1.SelectedIndexChanged, EventBG2_ON_B2.SelectedIndexChanged, EventBG2_ON_B3.SelectedIndexChanged, EventBG2_ON_B4.SelectedIndexChanged, EventBG2_ON_B5.SelectedIndexChanged, EventBG2_ON_B6.SelectedIndexChanged, EventBG2_ON_B7.SelectedIndexChanged, EventBG2_OFF_B0.SelectedIndexChanged, EventBG2_OFF_B1.SelectedIndexChanged, EventBG2_OFF_B2.SelectedIndexChanged, EventBG2_OFF_B3.SelectedIndexChanged, EventBG2_OFF_B4.SelectedIndexChanged, EventBG2_OFF_B5.SelectedIndexChanged, EventBG2_OFF_B6.SelectedIndexChanged, EventBG2_OFF_B7.SelectedIndexChanged
         ' ReadDrops fills the combos one at a time. Without this guard each assignment would write
         ' back a set that is only partly loaded.
         If FormLoading = False Then
@@ -380,6 +380,47 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
             WriteDrops(Evaluator)
             ReloadLimits()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Stores the on/off byte that ReadEvalOnOff reads, 0 for off and 1 for on. Both radio buttons
+    ''' raise CheckedChanged on a switch, so only the one now checked writes; nothing is written while
+    ''' the form loads.
+    ''' </summary>
+    Sub TurnEvalOff(ByVal Index As Integer)
+        If FormLoading = True Or EvalOFF.Checked = False Then Exit Sub
+        NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, 296 + (Index * 32), {0})
+        ReloadLimits()
+    End Sub
+
+    Sub TurnEvalOn(ByVal Index As Integer)
+        If FormLoading = True Or EvalON.Checked = False Then Exit Sub
+        NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, 296 + (Index * 32), {1})
+        ReloadLimits()
+    End Sub
+
+    ''' <summary>
+    ''' The combos are filled before ReadDrops selects in them, and every read runs while FormLoading
+    ''' is True, so the change handlers do not write the values straight back.
+    ''' </summary>
+    Private Sub frmSetupEvaluationParametersDigitalTLEE_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        AddBitEventstoDropMenus()
+        Source.Text = DataSourceDescription
+        ReadEvalOnOff(Evaluator)
+        ReadDrops(Evaluator)
+        ReadInterpretationMethod(Evaluator)
+        FormLoading = False
+        Timer1.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Saves the events and match values once more. WriteDrops turns the timer back on, so it is
+    ''' stopped last.
+    ''' </summary>
+    Private Sub frmSetupEvaluationParametersDigitalTLEE_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        WriteDrops(Evaluator)
+        ReloadLimits()
+        Timer1.Enabled = False
     End Sub
 
 

@@ -146,7 +146,7 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
 
     End Sub
 
-    Private Sub MatchValue_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MatchValue_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatchValue4.ValueChanged
         ' MatchValue4 only, despite the general name. The label shows the value in binary before
         ' anything is sent.
         Bin4.Text = NCDLib.Math.DecToBinaryStringStandard(MatchValue4.Value)
@@ -155,22 +155,22 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
         If FormLoading = False Then WriteDrops(Evaluator) : ReloadLimits()
     End Sub
 
-    Private Sub MatchValue3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MatchValue3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatchValue3.ValueChanged
         Bin3.Text = NCDLib.Math.DecToBinaryStringStandard(MatchValue3.Value)
         If FormLoading = False Then WriteDrops(Evaluator) : ReloadLimits()
     End Sub
 
-    Private Sub MatchValue2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MatchValue2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatchValue2.ValueChanged
         Bin2.Text = NCDLib.Math.DecToBinaryStringStandard(MatchValue2.Value)
         If FormLoading = False Then WriteDrops(Evaluator) : ReloadLimits()
     End Sub
 
-    Private Sub MatchValue1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MatchValue1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatchValue1.ValueChanged
         Bin1.Text = NCDLib.Math.DecToBinaryStringStandard(MatchValue1.Value)
         If FormLoading = False Then WriteDrops(Evaluator) : ReloadLimits()
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         LinkTo("http://assets.vendor.example/QSG/Fusion_Reactor_Quick_Start_Guide.pdf")
 
     End Sub

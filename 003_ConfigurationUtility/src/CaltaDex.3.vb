@@ -115,13 +115,13 @@ Partial Public Class NCDLib
             ElseIf (B1 = 2 And B2 = 188 And B3 = 104 And B4 = 0 And B5 = 0 And B6 = 0 And B7 = 0 And B8 = 0 And B9 = 0 And B10 = 0) Then
                 Return "Sonar Port 1 Channel 4"
             ElseIf (B1 = 2 And B2 = 188 And B3 = 105 And B4 = 0 And B5 = 0 And B6 = 0 And B7 = 0 And B8 = 0 And B9 = 0 And B10 = 0) Then
-                Return "Sonar Port 1 Channel 5"
+                Return "Sonar Port 2 Channel 1"
             ElseIf (B1 = 2 And B2 = 188 And B3 = 106 And B4 = 0 And B5 = 0 And B6 = 0 And B7 = 0 And B8 = 0 And B9 = 0 And B10 = 0) Then
-                Return "Sonar Port 1 Channel 6"
+                Return "Sonar Port 2 Channel 2"
             ElseIf (B1 = 2 And B2 = 188 And B3 = 107 And B4 = 0 And B5 = 0 And B6 = 0 And B7 = 0 And B8 = 0 And B9 = 0 And B10 = 0) Then
-                Return "Sonar Port 1 Channel 7"
+                Return "Sonar Port 2 Channel 3"
             ElseIf (B1 = 2 And B2 = 188 And B3 = 108 And B4 = 0 And B5 = 0 And B6 = 0 And B7 = 0 And B8 = 0 And B9 = 0 And B10 = 0) Then
-                Return "Sonar Port 1 Channel 8"
+                Return "Sonar Port 2 Channel 4"
 
                 'SCAN-UXP CONTACT CLOSURE INPUT
             ElseIf (B1 = 3 And B2 = 254 And B3 = 175 And B4 = 0 And B5 = 0 And B6 = 0 And B7 = 0 And B8 = 0 And B9 = 0 And B10 = 0) Then
@@ -639,6 +639,44 @@ Partial Public Class NCDLib
 
             End If
 
+        End Function
+
+        ''' <summary>
+        ''' The inverse of CommandToText. Elements 1 to 10 are the ten command bytes that
+        ''' CommandToText turns back into Text; element 0 is the interpretation method the source is
+        ''' evaluated with (an index into the setup forms' method list: 0 8-bit analog, 1 16-bit
+        ''' analog, 6 8-bit digital, 9 sonar, 14 byte 1 of a wireless result). A text that no row
+        ''' gives returns all zeros, no data source. A current monitoring text ends in the sensor type
+        ''' the controller reports, which the command does not carry, so it is matched up to its
+        ''' channel number.
+        ''' </summary>
+        Public Shared Function TextToCommand(ByVal Text As String) As Byte()
+            Dim Rows As New List(Of Byte()) ' method, then the command bytes after the count
+            Dim Heads() As Byte = {175, 195, 199, 203, 207, 208, 209}, Methods() As Byte = {6, 0, 1, 0, 1, 0, 1}
+            Rows.Add(New Byte() {14, 77, 77, 77, 77})
+            Rows.Add(New Byte() {6, 236, 1})
+            For i As Integer = 0 To 15
+                For h As Integer = 0 To 6
+                    Rows.Add(New Byte() {Methods(h), 254, Heads(h), i})
+                Next
+                If i < 8 Then Rows.AddRange({New Byte() {0, 254, 150 + i}, New Byte() {1, 254, 158 + i}, New Byte() {9, 188, 101 + i}, New Byte() {1, 222, i + 1}})
+                If i < 4 Then Rows.Add(New Byte() {6, 254, 124, i + 1, 1})
+            Next
+            For Each Row As Byte() In Rows
+                For Port As Integer = 1 To 2
+                    ' Port 2 rows add a 2 after the command.
+                    Dim B(10) As Byte
+                    Array.Copy(Row, B, Row.Length)
+                    B(1) = Row.Length - 2 + Port
+                    If Port = 2 Then B(Row.Length + 1) = 2
+                    Dim T As String = CommandToText(B(1), B(2), B(3), B(4), B(5), B(6), B(7), B(8), B(9), B(10))
+                    If T <> "No Data Source Defined" AndAlso (T = Text OrElse (T.StartsWith("Current Monitoring") AndAlso Text.StartsWith(T.Substring(0, 39)))) Then
+                        B(0) = Row(0)
+                        Return B
+                    End If
+                Next
+            Next
+            Return New Byte(10) {}
         End Function
 
     End Class
