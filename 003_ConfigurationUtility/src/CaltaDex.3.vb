@@ -666,7 +666,7 @@ Partial Public Class NCDLib
                 For Port As Integer = 1 To 2
                     ' Port 2 rows add a 2 after the command.
                     Dim B(10) As Byte
-                    Array.Copy(Row, B, Row.Length)
+                    Array.Copy(Row, 1, B, 2, Row.Length - 1)
                     B(1) = Row.Length - 2 + Port
                     If Port = 2 Then B(Row.Length + 1) = 2
                     Dim T As String = CommandToText(B(1), B(2), B(3), B(4), B(5), B(6), B(7), B(8), B(9), B(10))
