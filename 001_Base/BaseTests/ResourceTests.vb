@@ -22,10 +22,11 @@ Public Class ResourceTests
                  Next
                  Application.DoEvents()
                  Dim Timers = Open(Of frmTimerSamples)(Main)
-                 Dim Texts = {Open(Of frmAD1216_Quality)(Main).Label51, Security.Label2, Security.Label3, Counter.Label1,
+                 Dim Texts = {Security.Label2, Security.Label3, Counter.Label1,
                               Flashers.Label4, Config.Label1, Config.Label3, Config.Label4, Config.Label7, Config.Label11,
                               Config.Label13, Config.Label15, Open(Of frmR8X)(Main).Label1, Open(Of frmRS232Special)(Main).Label1,
-                              Grouping.Label8, Remote.Label1, Timers.Label1, Timers.Label2, Open(Of frmZR1xZR2x_Quality)(Main).Label13}
+                              Grouping.Label8, Remote.Label1, Timers.Label1, Timers.Label2, Open(Of frmZR1xZR2x_Quality)(Main).Label13,
+                              Open(Of frmAD1216_Quality)(Main).Label51}
                  Assert.Empty(Failures)
                  Assert.DoesNotContain(Texts, Function(L) L.Text = "")
              End Sub)
