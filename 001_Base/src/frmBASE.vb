@@ -45,6 +45,7 @@ Public Class frmBASE
         "frmLINEAR_SPEED",
         "frmPOT",
         "frmPOT_Port2",
+        "frmProXRFusion",
         "frmProXRIndividualRelays",
         "frmProXRIndividualRelaysStandard",
         "frmProXRMacro",

@@ -7,7 +7,10 @@ Partial Public Class frmProXRFusion
 
     Public NCDComponent1 As NCD.NCDComponent
 
-    Public UsingAPI As Boolean
+    Public UsingAPI As Boolean = frmBASE.APISupport
+    Private config As NcdBaseConfig
+    Private RelayArray As New ArrayList
+    Private RelayStat() As Byte
     Private Sub Upload_Click(sender As Object, e As EventArgs) Handles Upload.Click
 
 
