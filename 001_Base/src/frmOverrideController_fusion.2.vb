@@ -353,7 +353,9 @@ Partial Public Class frmOverrideController_fusion
     End Sub
 
     Private Sub ProXRLiteUpdateAllRelaysControlStatus()
-
+        For i As Integer = 0 To 7
+            ProXRLiteUpdateControlStatus(i)
+        Next
     End Sub
 
     '//

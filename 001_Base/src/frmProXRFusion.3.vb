@@ -73,10 +73,10 @@ Partial Public Class frmProXRFusion
                 Next
 
 
-                ' Offset is 16*&H40*64 + 32*&H40 = 65536 + 2048 = 67584, and 33024 bytes are
+                ' Download stores the blocks at 66048 (section 2 of the file), and 33024 bytes are
                 ' copied from there. BinaryReader.ReadBytes returns a shorter array when the file
-                ' ends early. RAWDEVICEDATA must hold at least 100608 bytes or Array.Copy throws.
-                Array.Copy(RAWDEVICEDATA, (16 * &H40 * 64 + 32 * &H40), Tledata, 0, 33024)
+                ' ends early. RAWDEVICEDATA must hold at least 99072 bytes or Array.Copy throws.
+                Array.Copy(RAWDEVICEDATA, 66048, Tledata, 0, 33024)
 
 
                 q = 0

@@ -52,6 +52,8 @@ Public Class frmRelayGrouping
     End Sub
 
     Private Sub SetBank_ValueChanged(sender As Object, e As EventArgs) Handles SetBank.ValueChanged
+        ' Mono raises ValueChanged when the designer sets Minimum, before the component is handed in.
+        If NCDComponent1 Is Nothing Then Exit Sub
         BankChange()
     End Sub
     Public Sub RefreshButtons()
@@ -290,7 +292,7 @@ Public Class frmRelayGrouping
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim Input As Integer, Inpu2 As Integer
+        Dim Input As Integer, Inpu2 As Array
         If Button2.Text = "OFF" Then
             If chkSpecifiedBanks.Checked = False Then
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H9, Group2.SelectedIndex})

@@ -211,7 +211,7 @@ Partial Public Class Server
     ''' <summary>Relay timers and their calibration: 254,50,133 reads it (msb, lsb), 254,50,132,lsb,msb
     ''' stores it; 254,50,90+t,h,m,s,t sets timer t; 254,50,131,mask lsb,msb starts the masked timers
     ''' (0 cancels), 254,50,x,h,m,s,t (x &lt; 90) starts one: both answer 90 at the start and send 91
-    ''' when the time is up. 254,50,134 cancels.</summary>
+    ''' when the time is up; the Fusion form 254,150,... only acks 85. 254,50,134 cancels.</summary>
     Private Function TryRelayTimers(cmd() As Byte, ByRef reply() As Byte) As Boolean
         Dim n As Integer = cmd.Length
         If n < 3 Then Return False
@@ -236,10 +236,10 @@ Partial Public Class Server
         Dim s As Socket = current, api As Boolean = currentApi
         Dim t1 As New Thread(Sub()
                                  Thread.Sleep(secs * 1000)
-                                 If run = timerRun AndAlso s Is client Then Send(s, api, One(91))
+                                 If run = timerRun AndAlso s Is client AndAlso cmd(1) = 50 Then Send(s, api, One(91))
                              End Sub)
         t1.IsBackground = True
         t1.Start()
-        reply = One(90) : Return True
+        reply = One(If(cmd(1) = 150, 85, 90)) : Return True
     End Function
 End Class

@@ -1,0 +1,154 @@
+''' <summary>frmProXRFusion, the Fusion relay hub, and the screens its buttons open.</summary>
+Public Class ProXRFusionTests
+
+    ''' <summary>Opens the hub on a Fusion controller with the TLEE module, all relays given to ProXR.</summary>
+    Private Function Fusion() As frmProXRFusion
+        Dim Main = Connect()
+        frmBASE.FusionClassController = True
+        frmBASE.TLEEExpansionModuleInstalled = True
+        Dim F = Open(Of frmProXRFusion)(Main)
+        F.GiveAllRelaysToProXRToolStripMenuItem.PerformClick()
+        Return F
+    End Function
+
+    ''' <summary>Lets the 1 s status timers tick.</summary>
+    Private Sub Wait(ByVal Ms As Integer)
+        Dim Until As Date = Now.AddMilliseconds(Ms)
+        While Now < Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>Clicks a button that opens a modal T, runs Check on it once shown, then closes it.</summary>
+    Private Sub Dialog(Of T As Form)(ByVal Button As Control, ByVal Check As Action(Of T))
+        Dim Failure As Exception = Nothing, Seen As Boolean = False
+        Dim Tm As New Timer With {.Interval = 200}
+        AddHandler Tm.Tick, Sub()
+                                Dim D As T = Application.OpenForms.OfType(Of T).FirstOrDefault
+                                If D Is Nothing OrElse Seen Then Return
+                                Seen = True
+                                Tm.Stop()
+                                Try
+                                    Check(D)
+                                Catch ex As Exception
+                                    Failure = ex
+                                End Try
+                                D.Close()
+                            End Sub
+        Tm.Start()
+        Click(Button)
+        Tm.Dispose()
+        If Failure IsNot Nothing Then Throw New Exception(Failure.ToString, Failure)
+        Assert.True(Seen)
+    End Sub
+
+    <Fact> Public Sub RelaySwitchesAndTheMapFollows()
+        OnUI(Sub()
+                 Dim F = Fusion()
+                 Click(F.Button3)
+                 Wait(1300)
+                 Assert.Equal("ON", F.Button3.Text)
+                 Assert.Equal("1", F.Relay3.Text)
+                 Click(F.Button3)
+                 Wait(1300)
+                 Assert.Equal("0", F.Relay3.Text)
+             End Sub)
+    End Sub
+
+    <Fact> Public Sub AllOnAndAllOffSwitchTheBank()
+        OnUI(Sub()
+                 Dim F = Fusion()
+                 Click(F.btnAllOn)
+                 Assert.Equal("ON", F.Button8.Text)
+                 Wait(1300)
+                 Assert.Equal("1", F.Relay8.Text)
+                 Click(F.btnAllOff)
+                 Assert.Equal("OFF", F.Button8.Text)
+             End Sub)
+    End Sub
+
+    <Fact> Public Sub MemoryCellStoresRecallsAndShows()
+        OnUI(Sub()
+                 Dim F = Fusion()
+                 F.SelectCell.Value = 7
+                 Click(F.btnAllOn)
+                 Click(F.StoreCell)
+                 Click(F.btnAllOff)
+                 Click(F.RecallCell)
+                 Click(F.ReadAll8)
+                 Assert.Equal("255 = 11111111", F.TextBox10.Text)
+                 Dialog(Of frmProXRCellView)(F.ViewCell, Sub(D) Assert.Equal(255, CInt(D.DataTable.Item(1, 0).Value)))
+             End Sub)
+    End Sub
+
+    <Fact> Public Sub DetailMapAndOverrideControllerShowTheRelays()
+        OnUI(Sub()
+                 Dim F = Fusion()
+                 Click(F.Button1)
+                 Dialog(Of frmRelayStatusMap)(F.DetailMap,
+                     Sub(D)
+                         Wait(1300)
+                         Assert.Equal("1", D.Relay1.Text)
+                         Dialog(Of frmOverrideController_fusion)(D.OverrideController,
+                             Sub(O)
+                                 Assert.Equal("On", O.lbProXRLiteStatusR1.Text)
+                                 Assert.Equal("ProXR Computer Controlled", O.lbProXRLiteControlR1.Text)
+                             End Sub)
+                     End Sub)
+             End Sub)
+    End Sub
+
+    <Fact> Public Sub StatusMapAndIndividualRelaysReadTheBanks()
+        OnUI(Sub()
+                 Dim F = Fusion()
+                 Click(F.Button1)
+                 Dialog(Of frmProXRRelayStatusMapEnhanced)(F.btnDisplayRelayStatusMap,
+                     Sub(D)
+                         Click(D.btnReadFast)
+                         Assert.Equal(1, CInt(D.DataTable.Item(1, 0).Value))
+                     End Sub)
+                 Dialog(Of frmProXRIndividualRelaysFusion)(F.btnIndividualRelays,
+                     Sub(D)
+                         D.TurnOnSelected.Value = 2
+                         D.ReadSelected.Value = 2
+                         Assert.Equal("ON", D.TextBox5.Text)
+                     End Sub)
+                 Wait(1300)
+                 Assert.Equal("1", F.Relay3.Text)
+             End Sub)
+    End Sub
+
+    <Fact> Public Sub GroupingSwitchesTheGroupOnFusion()
+        OnUI(Sub()
+                 Dim F = Fusion()
+                 Dialog(Of frmRelayGrouping)(F.btnRelayGrouping,
+                     Sub(D)
+                         D.Group2.SelectedIndex = 1
+                         Click(D.Button2)
+                         Assert.Equal("ON", D.Button3.Text)
+                     End Sub)
+                 Wait(1300)
+                 Assert.Equal("1", F.Relay3.Text)
+             End Sub)
+    End Sub
+
+    <Fact> Public Sub FlashersAndRelayTimersAreAcknowledged()
+        OnUI(Sub()
+                 Dim F = Fusion()
+                 Dialog(Of frmProXRRelayFlashers)(F.btnRelayFlashers,
+                     Sub(D)
+                         Click(D.Timer1)
+                         Assert.Equal("170 1 85 0 ", D.CMD_Receive.Text)
+                     End Sub)
+                 Dialog(Of frmTimerSamples)(F.btnRelayTimers,
+                     Sub(D)
+                         Click(D.Test3A)
+                         Assert.EndsWith("RX: 0x55 ", D.TX.Text)
+                     End Sub)
+                 Wait(1300)
+                 Assert.Equal("1", F.Relay1.Text)
+             End Sub)
+    End Sub
+
+End Class
