@@ -5,7 +5,7 @@ Imports System.ComponentModel
 Public Class frm01Channel
     Public NCDComponent1 As NCD.NCDComponent
     Private PwmArray As ArrayList
-    Private Channels As Integer = 1
+    Private Channels As Integer = 0
     ''' <summary>
     ''' These field initializers copy the frmBASE flags when the form is constructed. Later changes
     ''' in frmBASE are not seen by this form.
@@ -90,7 +90,7 @@ Public Class frm01Channel
         Label2.Text = "PWM Output Level Low"
         Label4.Text = "PWM Output Level High"
         Try
-            ' Asks for Channels + 1 bytes of buffer 1, which is 2 bytes with Channels = 1, and
+            ' Asks for Channels + 1 bytes of buffer 1, which is 1 byte with Channels = 0, and
             ' reads back the same count. Any exception is swallowed, so a failure only skips the
             ' remaining slider updates and the status text.
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {253, 1, 0, 1, Channels + 1})

@@ -27,6 +27,16 @@ Public Class frmBASE
 
     ' The device screens that no other screen opens.
     Private ReadOnly DeviceScreens() As String = {
+        "frm01Channel",
+        "frm02Channel",
+        "frm03Channel",
+        "frm04Channel",
+        "frm06Channel",
+        "frm08Channel",
+        "frm12Channel",
+        "frm16Channel",
+        "frm24Channel",
+        "frm32Channel",
         "frmAD1216",
         "frmAD1216_Port2",
         "frmAD1216_Quality",

@@ -276,8 +276,9 @@ Public Class frmFastFX
         If UsingAPI = True Then Text = Text & " (API Mode)"
         ' The channel count is read from stored setting 237 before the highlight sliders are
         ' sized, so NCDComponent1 must already be assigned when the form loads. A failed read
-        ' gives 0 here.
+        ' or a count of 0 gives one channel.
         Channels = CInt(GetEE(237))
+        If Channels < 1 Then Channels = 1
         ' Highlights are channel indexes from 0 to Channels - 1. For example, 16 channels allow 0
         ' to 15. This replaces the designer maximum of 31.
         HScrollBar1.Maximum = Channels - 1
