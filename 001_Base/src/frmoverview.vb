@@ -184,13 +184,13 @@ Partial Public Class frmoverview
     ''' Items come back from an ArrayList boxed as Object, so the 0, 1 and 2 codes need converting
     ''' to a number before they are compared or used in arithmetic.
     ''' </summary>
-    Dim SensorSummary As ArrayList      'Recording 0's 1's and 2's
-    Dim CurrentTimeArray As ArrayList
+    Dim SensorSummary As New ArrayList      'Recording 0's 1's and 2's
+    Dim CurrentTimeArray As New ArrayList
 
     '---------------------- Trigger Timer --------------------------
-    Dim TriggerTimerArray As ArrayList
-    Dim CancelTimerArray As ArrayList
-    Dim RelayArray As ArrayList
+    Dim TriggerTimerArray As New ArrayList
+    Dim CancelTimerArray As New ArrayList
+    Dim RelayArray As New ArrayList
 
     ''' <summary>
     ''' The array has no bounds here, so it stays Nothing until ReDim or an assignment gives it a
