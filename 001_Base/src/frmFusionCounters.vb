@@ -29,10 +29,10 @@ Partial Public Class frmFusionCounters
     ''' </summary>
     Public UsingAPI As Boolean
     ''' <summary>
-    ''' No type is given, so this field is Object and starts as Nothing. Tests against it are late
-    ''' bound, and a check such as "If FormLoading" made before any assignment works on Nothing.
+    ''' No type is given, so this field is Object. It starts True, so the designer and Load fill
+    ''' the controls without writing them back; Load clears it.
     ''' </summary>
-    Public FormLoading
+    Public FormLoading = True
     Public EvaluationParametersButton As Integer
     Public ExtractionMethod As Integer
     Public DataSource As Integer
@@ -76,7 +76,7 @@ Partial Public Class frmFusionCounters
     ''' These two lists follow the same rule: Nothing until created, with items stored as Object.
     ''' </summary>
     Private BinaryArray As ArrayList
-    Private RelayArray As ArrayList
+    Private RelayArray As New ArrayList
     ''' <summary>
     ''' RelayStat is Nothing until it is given a size, and each element holds 0 to 255. Array
     ''' indexes start at 0 while the relay labels are numbered from 1, so any mapping between them
