@@ -24,7 +24,6 @@ Public Class FusionPanelsTests
                  Tick.Invoke(F, {Nothing, EventArgs.Empty})
                  Assert.NotEqual("00:00:00", F.CurrentTime2.Text)
                  Assert.Equal("0", F.Relay1.Text)
-                 Shot.Save(F, "ov")
              End Sub)
     End Sub
 
@@ -46,7 +45,6 @@ Public Class FusionPanelsTests
                  Assert.Equal(255D, F.Max1.Value)
                  Click(F.TestDown2)
                  Assert.Equal("9", F.CounterRaw2.Text)
-                 Shot.Save(F, "ctr")
              End Sub)
     End Sub
 
