@@ -48,4 +48,25 @@ Public Class FusionPanelsTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub PushSettingsAreStoredAndSampled()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmPush)(Main)
+                 F.PubMem1.Value = 7
+                 F.IncludeHeader.Checked = True
+                 F.IncludeRelayStatus.Checked = True
+                 F.PushPort2.Checked = True
+                 F.Timer1.Stop()
+                 GetType(frmPush).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, {Nothing, EventArgs.Empty})
+                 Assert.Contains("Byte 4        7       Custom Header Byte 1", F.PacketSample.Text)
+                 Assert.Equal(8, F.PacketSize)
+                 F.Close()
+                 F = Show(Of frmPush)(Main)
+                 Assert.Equal(7D, F.PubMem1.Value)
+                 Assert.True(F.IncludeHeader.Checked And F.IncludeRelayStatus.Checked And F.PushPort2.Checked)
+                 Assert.False(F.IncludeSensor1.Checked)
+             End Sub)
+    End Sub
+
 End Class
