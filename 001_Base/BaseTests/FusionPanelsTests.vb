@@ -69,4 +69,22 @@ Public Class FusionPanelsTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SensorNodeShowsLiveValuesAndStoresPushSettings()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Open(Of frmSensorNode)(Main)
+                 F.PubMem2.Value = 9
+                 F.IncludeSensor1.Checked = True
+                 F.Timer1.Stop()
+                 GetType(frmSensorNode).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, {Nothing, EventArgs.Empty})
+                 Assert.Equal("25", F.GroupBox1.Controls("Sensor1").Text)
+                 Assert.Equal("Data Set = 2", F.Label5.Text)
+                 F.Close()
+                 F = Open(Of frmSensorNode)(Main)
+                 Assert.Equal(9D, F.PubMem2.Value)
+                 Assert.True(F.IncludeSensor1.Checked)
+             End Sub)
+    End Sub
+
 End Class

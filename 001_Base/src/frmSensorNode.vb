@@ -111,6 +111,7 @@ Public Class frmSensorNode 'Push Notification Setup
         ProgressBar1.Visible = True
         Me.Enabled = False 'Just In case they try to Tinker
         If UsingAPI = True Then Text = Text + " (API Mode)"
+        AddRows()
         LoadMap()
         For i = 0 To 15
             ProgressBar1.Value = i
