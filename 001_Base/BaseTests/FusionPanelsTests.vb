@@ -19,9 +19,7 @@ Public Class FusionPanelsTests
                  Assert.Equal("1", F.CounterRaw3.Text)
                  Assert.Equal("1", F.B0_3.Text)
                  Click(F.TriggerTimer2)
-                 F.Timer1.Stop()
-                 Dim Tick = GetType(frmoverview).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                 Tick.Invoke(F, {Nothing, EventArgs.Empty})
+                 Tick(F, F.Timer1)
                  Assert.NotEqual("00:00:00", F.CurrentTime2.Text)
                  Assert.Equal("0", F.Relay1.Text)
              End Sub)
@@ -57,8 +55,7 @@ Public Class FusionPanelsTests
                  F.IncludeHeader.Checked = True
                  F.IncludeRelayStatus.Checked = True
                  F.PushPort2.Checked = True
-                 F.Timer1.Stop()
-                 GetType(frmPush).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, {Nothing, EventArgs.Empty})
+                 Tick(F, F.Timer1)
                  Assert.Contains("Byte 4        7       Custom Header Byte 1", F.PacketSample.Text)
                  Assert.Equal(8, F.PacketSize)
                  F.Close()
@@ -76,14 +73,63 @@ Public Class FusionPanelsTests
                  Dim F = Open(Of frmSensorNode)(Main)
                  F.PubMem2.Value = 9
                  F.IncludeSensor1.Checked = True
-                 F.Timer1.Stop()
-                 GetType(frmSensorNode).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, {Nothing, EventArgs.Empty})
+                 Tick(F, F.Timer1)
                  Assert.Equal("25", F.GroupBox1.Controls("Sensor1").Text)
                  Assert.Equal("Data Set = 2", F.Label5.Text)
                  F.Close()
                  F = Open(Of frmSensorNode)(Main)
                  Assert.Equal(9D, F.PubMem2.Value)
                  Assert.True(F.IncludeSensor1.Checked)
+             End Sub)
+    End Sub
+
+    ''' <summary>Runs one Timer1 tick of the form now.</summary>
+    Private Shared Sub Tick(ByVal F As Form, ByVal Timer1 As Timer)
+        Timer1.Stop()
+        F.GetType().GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, {Nothing, EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub TimersStartCountDownAndCancel()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmFusionTimers)(Main)
+                 F.Minutes1.Value = 2
+                 F.EndEvent1.SelectedIndex = 5
+                 Click(F.TriggerTimer1)
+                 Tick(F, F.Timer1)
+                 Assert.Matches("00:0[12]:[0-9][0-9]", F.CurrentTime1.Text)
+                 Click(F.CancelTimer1)
+                 Tick(F, F.Timer1)
+                 Assert.Equal("00:00:00", F.CurrentTime1.Text)
+                 F.Close()
+                 F = Show(Of frmFusionTimers)(Main)
+                 Assert.Equal(2D, F.Minutes1.Value)
+                 Assert.Equal(5, F.EndEvent1.SelectedIndex)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TleeTimersAndTheirEventsReadBack()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmFusionTimersTLEE)(Main)
+                 F.Hours2.Value = 1
+                 Click(F.TriggerTimer2)
+                 Tick(F, F.Timer1)
+                 Assert.Matches("0[01]:[0-9][0-9]:[0-9][0-9]", F.CurrentTime2.Text)
+                 Assert.NotEqual("00:00:00", F.CurrentTime2.Text)
+                 Dim C As New frmFusionTimersConfiguration With {.NCDComponent1 = Main.NcdComponent1, .DataSource = 2}
+                 C.Show()
+                 C.Event3.SelectedIndex = 7
+                 C.Close()
+                 C = New frmFusionTimersConfiguration With {.NCDComponent1 = Main.NcdComponent1, .DataSource = 2}
+                 C.Show()
+                 Assert.Equal(7, C.Event3.SelectedIndex)
+                 Assert.Equal("Timer 2 Events.", C.TimerSelection.Text)
+                 F.Close()
+                 F = Show(Of frmFusionTimersTLEE)(Main)
+                 Assert.Equal(1D, F.Hours2.Value)
              End Sub)
     End Sub
 
