@@ -133,4 +133,20 @@ Public Class FusionPanelsTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub RelayConnectorChoiceIsStored()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmConnector)(Main)
+                 F.Primary1.SelectedIndex = 34
+                 F.Secondary1.SelectedIndex = 3
+                 F.Close()
+                 F = Show(Of frmConnector)(Main)
+                 Assert.Equal(34, F.Primary1.SelectedIndex)
+                 Assert.Equal(3, F.Secondary1.SelectedIndex)
+                 Assert.True(F.Secondary1.Visible)
+                 Assert.False(F.Secondary2.Visible)
+             End Sub)
+    End Sub
+
 End Class
