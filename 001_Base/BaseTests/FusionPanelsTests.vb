@@ -149,4 +149,72 @@ Public Class FusionPanelsTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub LifetimeCounterIncrementsAndResets()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmFusionLifetimeCounter)(Main)
+                 Assert.Equal("200", F.LC2.Text)
+                 Click(F.IncreaseLC2)
+                 Assert.Equal("201", F.LC2.Text)
+                 Click(F.ResetLC2)
+                 Assert.Equal("0", F.LC2.Text)
+                 Assert.Equal(Drawing.Color.Lime, F.btnChangeMode.BackColor)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RemoteDevicesAreStoredAndTunnelSwitchesARemoteRelay()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmRemoteDevicesB)(Main)
+                 F.SN3.Text = "0013A2F0"
+                 F.Act3.Checked = True
+                 F.Close()
+                 F = Show(Of frmRemoteDevicesB)(Main)
+                 Assert.Equal("0013A2F0", F.SN3.Text)
+                 Assert.True(F.Act3.Checked And F.Act3.Enabled)
+                 Assert.False(F.Act1.Enabled)
+                 Click(F.TestDevice3)
+                 Assert.Equal("Tunnel Built!", F.Status3.Text)
+                 F.Close()
+                 Dim T = Open(Of frmTunnel)(Main)
+                 Assert.Equal({"Remote Device 2"}, T.LocalRemote1.Items.Cast(Of String).ToArray)
+                 T.LocalRemote1.SelectedIndex = 0
+                 Assert.Equal("Turn Relay 4 On", T.btnProXRLiteTurnRelay4.Text)
+                 Click(T.btnProXRLiteTurnRelay4)
+                 Assert.Equal("Turn Relay 4 Off", T.btnProXRLiteTurnRelay4.Text)
+                 Assert.Equal("Wireless Transmission was Successful.", T.Results.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MasterControlSwitchesProcessing()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Open(Of frmFusionMasterControl)(Main)
+                 Assert.True(F.IxbelioOn.Checked And F.ReactorOn.Checked And F.RDC_Off.Checked)
+                 F.ReactorOff.Checked = True
+                 F.RDC_On.Checked = True
+                 F.Close()
+                 F = Open(Of frmFusionMasterControl)(Main)
+                 Assert.True(F.ReactorOff.Checked And F.RDC_On.Checked And F.IxbelioOn.Checked)
+                 Assert.Equal(10D, F.TrapTime.Value)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TimerCalibrationIsReadAndStored()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Open(Of frmTimerCalibration)(Main)
+                 Assert.Equal(1000, F.TimeCalSlider.Value)
+                 F.TimeCalSlider.Value = 1500
+                 Click(F.StoreCal)
+                 F.TimeCalSlider.Value = 100
+                 Click(F.ReadCal)
+                 Assert.Equal(1500, F.TimeCalSlider.Value)
+             End Sub)
+    End Sub
+
 End Class

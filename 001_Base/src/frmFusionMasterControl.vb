@@ -125,9 +125,9 @@ Public Class frmFusionMasterControl
     Public Sub ReadCurrentSettings()
         ControlsFunction = False
         Dim Answer As Integer
-        Dim Ixbelio As Byte
-        Dim Reactor As Byte
-        Dim RDC As Byte
+        Dim Ixbelio As Integer
+        Dim Reactor As Integer
+        Dim RDC As Integer
 
         ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&H41, &HF6, 2})
 

@@ -69,7 +69,7 @@ Public Class frmTunnel
     End Sub
 
     Private Sub EnterTunnel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnterTunnel.Click
-        Dim RS As Byte, CheckData As Integer
+        Dim RS As Integer, CheckData As Integer
 
         ' This checks the radio button, not the device, so it reflects the last status read or the
         ' last choice made on this form.
