@@ -11,7 +11,7 @@ Public Class FusionPanelsTests
     End Function
 
     <Fact>
-    Public Sub OverviewShowsCountersTimersAndRelays()
+    Public Sub OverviewShowsSensorsCountersTimersAndRelays()
         OnUI(Sub()
                  Dim Main = Connect()
                  Dim F = Show(Of frmoverview)(Main)
@@ -22,6 +22,8 @@ Public Class FusionPanelsTests
                  Tick(F, F.Timer1)
                  Assert.NotEqual("00:00:00", F.CurrentTime2.Text)
                  Assert.Equal("0", F.Relay1.Text)
+                 Assert.Equal("25", F.Sensor1.Text)
+                 Click(F.TriggerAgain)
              End Sub)
     End Sub
 

@@ -16,6 +16,8 @@ Partial Public Class frmoverview
         For i = 0 To MasterEventList.EventListSize_Base
             TriggerEvent.Items.Add(Dat(i))
         Next
+        ' The box shows entry 0 ("Do Nothing") until the user picks another.
+        TriggerEvent.SelectedIndex = 0
     End Sub
 
     ''' <summary>
