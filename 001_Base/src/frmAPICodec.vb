@@ -115,6 +115,9 @@ Public Class frmAPICodec
     End Sub
 
     Sub RedrawInterface()
+        ' Under Mono, setting CommandBytes.Value in InitializeComponent raises ValueChanged before
+        ' Load builds TxBytes.
+        If TxBytes Is Nothing Then Return
         ' The loop starts at 1 to skip TextBox1. Hidden boxes keep their text, which comes back if
         ' the count is raised again.
         For i As Integer = 1 To 24 Step 1
