@@ -79,6 +79,7 @@ Public Class DimmerTests
                  Assert.Equal({254, 254}, {F.PWMM_1.Value, F.PWMM_2.Value})
                  Click(F.AllOff)
                  F.SliderData2.Checked = True
+                 F.SliderData1.Checked = True
                  Assert.Equal({0, 0}, {F.PWMM_1.Value, F.PWMM_2.Value})
              End Sub)
     End Sub
