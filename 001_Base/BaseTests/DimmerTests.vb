@@ -84,6 +84,20 @@ Public Class DimmerTests
              End Sub)
     End Sub
 
+    <Fact> Public Sub ModeDialogStartsRemoteConfiguration()
+        OnUI(Sub()
+                 Dim F = Open(Of frm06Channel)(Connect())
+                 InDialog(Of frmDeviceMode)(F.btnChangeMode, Sub(D)
+                                                                Dim Until = Now.AddSeconds(5)
+                                                                While Not D.RemoteConfig.Enabled AndAlso Now < Until
+                                                                    Application.DoEvents()
+                                                                End While
+                                                                Click(D.RemoteConfig)
+                                                            End Sub)
+                 Assert.Equal("Configuration Mode", F.btnChangeMode.Text)
+             End Sub)
+    End Sub
+
     <Fact> Public Sub DeviceParametersStoreTheChannelCountThatFastFXReads()
         OnUI(Sub()
                  Dim F = Open(Of frm03Channel)(Connect())
