@@ -68,6 +68,18 @@ Public Class ProXRFusionTests
              End Sub)
     End Sub
 
+    <Fact> Public Sub MenuGivesOneRelayToReactor()
+        OnUI(Sub()
+                 Dim F = Fusion()
+                 Dim M = Message.Create(F.Relay10.Handle, &H7B, F.Relay10.Handle, New IntPtr(-1)) ' WM_CONTEXTMENU, as a right-click sends
+                 GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.Relay10, {M})
+                 F.GiveControlOfThisRelayToReactorToolStripMenuItem.PerformClick()
+                 Wait(1300)
+                 Assert.Equal(F.ReactorControlled.BackColor, F.Relay10.BackColor)
+                 Assert.Equal(F.ProXRControlled.BackColor, F.Relay9.BackColor)
+             End Sub)
+    End Sub
+
     <Fact> Public Sub MemoryCellStoresRecallsAndShows()
         OnUI(Sub()
                  Dim F = Fusion()
