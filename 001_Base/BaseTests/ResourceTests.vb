@@ -22,6 +22,9 @@ Public Class ResourceTests
                  Next
                  Application.DoEvents()
                  Dim Timers = Open(Of frmTimerSamples)(Main)
+                 ' frmRS232Special's Load asks for the Program/Run jumper (a message box) in run mode.
+                 ConfigurationUtility.NCDLib.WriteBytesAPI(Main.NcdComponent1, frmBASE.APISupport, 254, 33, 140, 86, 60)
+                 ConfigurationUtility.NCDLib.ReadByteAPI(Main.NcdComponent1, frmBASE.APISupport)
                  Dim Texts = {Security.Label2, Security.Label3, Counter.Label1,
                               Flashers.Label4, Config.Label1, Config.Label3, Config.Label4, Config.Label7, Config.Label11,
                               Config.Label13, Config.Label15, Open(Of frmR8X)(Main).Label1, Open(Of frmRS232Special)(Main).Label1,
