@@ -22,8 +22,8 @@ Partial Class frmSetupEvaluationParametersDigital
         Me.components = New System.ComponentModel.Container()
         Me.Source = New System.Windows.Forms.TextBox() With {.Name = "Source", .Location = New System.Drawing.Point(12, 12), .Width = 570, .ReadOnly = True}
         Me.GroupBox2 = New System.Windows.Forms.GroupBox() With {.Name = "GroupBox2", .Location = New System.Drawing.Point(12, 40), .Size = New System.Drawing.Size(180, 45), .Text = "Evaluator"}
-        Me.EvalON = New System.Windows.Forms.RadioButton() With {.Name = "EvalON", .Location = New System.Drawing.Point(10, 18), .AutoSize = True, .Text = "On"}
-        Me.EvalOFF = New System.Windows.Forms.RadioButton() With {.Name = "EvalOFF", .Location = New System.Drawing.Point(90, 18), .AutoSize = True, .Text = "Off"}
+        Me.EvalON = New System.Windows.Forms.RadioButton() With {.Name = "EvalON", .Location = New System.Drawing.Point(10, 18), .Width = 70, .Text = "On"}
+        Me.EvalOFF = New System.Windows.Forms.RadioButton() With {.Name = "EvalOFF", .Location = New System.Drawing.Point(90, 18), .Width = 70, .Text = "Off"}
         Me.GroupBox1 = New System.Windows.Forms.GroupBox() With {.Name = "GroupBox1", .Location = New System.Drawing.Point(200, 40), .Size = New System.Drawing.Size(382, 45), .Text = "Interpretation Method"}
         Me.InterpretationMethod = New System.Windows.Forms.ComboBox() With {.Name = "InterpretationMethod", .Location = New System.Drawing.Point(8, 17), .Width = 366}
         Me.Label9 = New System.Windows.Forms.Label() With {.Name = "Label9", .Location = New System.Drawing.Point(12, 96), .AutoSize = True, .Text = "Value"}

@@ -6,8 +6,8 @@ Partial Class frmSetupEvaluationParametersDigitalTLEE
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel() With {.Location = New System.Drawing.Point(12, 8), .AutoSize = True, .Text = "Quick Start Guide"}
         Me.Source = New System.Windows.Forms.TextBox() With {.Location = New System.Drawing.Point(12, 28), .Width = 560, .ReadOnly = True}
         Me.GroupBox2 = New System.Windows.Forms.GroupBox() With {.Location = New System.Drawing.Point(12, 56), .Size = New System.Drawing.Size(180, 45), .Text = "Evaluator"}
-        Me.EvalON = New System.Windows.Forms.RadioButton() With {.Location = New System.Drawing.Point(10, 18), .AutoSize = True, .Text = "On"}
-        Me.EvalOFF = New System.Windows.Forms.RadioButton() With {.Location = New System.Drawing.Point(90, 18), .AutoSize = True, .Text = "Off"}
+        Me.EvalON = New System.Windows.Forms.RadioButton() With {.Location = New System.Drawing.Point(10, 18), .Width = 70, .Text = "On"}
+        Me.EvalOFF = New System.Windows.Forms.RadioButton() With {.Location = New System.Drawing.Point(90, 18), .Width = 70, .Text = "Off"}
         Me.GroupBox1 = New System.Windows.Forms.GroupBox() With {.Location = New System.Drawing.Point(200, 56), .Size = New System.Drawing.Size(380, 45), .Text = "Interpretation Method"}
         Me.InterpretationMethod = New System.Windows.Forms.ComboBox() With {.Location = New System.Drawing.Point(8, 17), .Width = 364}
         Me.GroupBox3 = New System.Windows.Forms.GroupBox() With {.Location = New System.Drawing.Point(590, 56), .Size = New System.Drawing.Size(200, 45), .Text = "Translator"}
