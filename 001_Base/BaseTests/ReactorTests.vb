@@ -81,10 +81,17 @@ Public Class ReactorTests
     <Fact>
     Public Sub ChosenDataSourceIsStoredShownAgainAndRead()
         OnUI(Sub()
-                 Dim R = Open(Of frmReactor_V2)(Connect())
-                 Collector(R, Sub(F) F.DS3.SelectedItem = "AD8 Port 1 Input 3 (10-Bit)")
+                 Dim Main = Connect()
+                 NCDLib.StoreExtendedEEPROMonCPU(Main.NcdComponent1, 238, {2}) ' current sensors of type 20 A
+                 Dim R = Open(Of frmReactor_V2)(Main)
+                 Const Current As String = "Current Monitoring RAW Value Channel 2 ACS712ELCTR-20A 100mv per Amp"
+                 Collector(R, Sub(F)
+                                  F.DS3.SelectedItem = "AD8 Port 1 Input 3 (10-Bit)"
+                                  F.DS4.SelectedItem = Current
+                              End Sub)
                  Collector(R, Sub(F)
                                   Assert.Equal("AD8 Port 1 Input 3 (10-Bit)", F.DS3.Text)
+                                  Assert.Equal(Current, F.DS4.Text)
                                   Dim Until = Now.AddSeconds(5)
                                   While F.Sensor3.Text = "" AndAlso Now < Until
                                       Application.DoEvents() : Threading.Thread.Sleep(20)

@@ -224,6 +224,8 @@ Partial Public Class frmDataCollector
             'Place User Description of Component into Drop Menus
             Try
                 DataSources(DS_Counter).SelectedItem = Temp
+                ' The list names the current sensor type (EEPROM 238) after the channel; the record does not.
+                If DataSources(DS_Counter).SelectedIndex < 0 And Temp.StartsWith("Current Monitoring") Then DataSources(DS_Counter).SelectedIndex = DataSources(DS_Counter).FindString(Temp.Substring(0, 39))
             Catch ex As Exception
                 ErrorText = ErrorText & (DS_Counter + 1).ToString & " "
                 ErrorThrown = True

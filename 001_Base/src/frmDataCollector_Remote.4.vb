@@ -228,6 +228,8 @@ Partial Public Class frmDataCollector_Remote
             ' every failed channel.
             Try
                 DataSources(x).SelectedItem = temp3
+                ' The list names the current sensor type (EEPROM 238) after the channel; the record does not.
+                If DataSources(x).SelectedIndex < 0 And temp3.StartsWith("Current Monitoring") Then DataSources(x).SelectedIndex = DataSources(x).FindString(temp3.Substring(0, 39))
             Catch ex As Exception
                 DataSourceMessage = DataSourceMessage + (x + 1).ToString + " "
                 DataSourceNotAvailablePreviousMessage = True
