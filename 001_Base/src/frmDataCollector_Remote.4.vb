@@ -149,6 +149,7 @@ Partial Public Class frmDataCollector_Remote
             ProgressBar1.Value = x
             temp4 = 298 + (32 * x) 'address for sensor
             cmd1 = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, temp4, 10)
+            If cmd1 Is Nothing Then cmd1 = New Byte(9) {}
             ' A second byte of 15 marks the channel as fed by a remote device; any other value is
             ' treated as a local command and the channel selector is set to its first entry.
             If cmd1(1) <> 15 Then
@@ -227,6 +228,8 @@ Partial Public Class frmDataCollector_Remote
             ' every failed channel.
             Try
                 DataSources(x).SelectedItem = temp3
+                ' The list names the current sensor type (EEPROM 238) after the channel; the record does not.
+                If DataSources(x).SelectedIndex < 0 And temp3.StartsWith("Current Monitoring") Then DataSources(x).SelectedIndex = DataSources(x).FindString(temp3.Substring(0, 39))
             Catch ex As Exception
                 DataSourceMessage = DataSourceMessage + (x + 1).ToString + " "
                 DataSourceNotAvailablePreviousMessage = True

@@ -17,10 +17,10 @@ Partial Public Class Server
                     Next
                     reply = One(85) : Return True
                 End If
-                If n = 5 AndAlso op = 1 AndAlso cmd(2) = 0 AndAlso cmd(3) >= 1 AndAlso cmd(3) <= 5 AndAlso cmd(4) <= 33 Then ' buffer levels of ids 0..N-1
+                If n = 5 AndAlso op = 1 AndAlso cmd(2) = 0 AndAlso cmd(3) >= 1 AndAlso cmd(3) <= 5 AndAlso cmd(4) <= 32 Then ' buffer levels of channels 1..N
                     reply = New Byte(cmd(4) - 1) {}
                     For id As Integer = 0 To cmd(4) - 1
-                        reply(id) = levels(cmd(3), id)
+                        reply(id) = levels(cmd(3), id + 1)
                     Next
                     Return True
                 End If
