@@ -163,7 +163,9 @@ Public Class NCDComponent
         ElseIf _tcp IsNot Nothing Then
             Dim s As Socket = _tcp.Client
             Dim buf(1023) As Byte
-            While s.Available > 0
+            ' A reply still on its way to an unanswered write (SaveTLEEBlock reads no ack) is dropped
+            ' too: input ends after 5 ms of silence.
+            While s.Poll(5000, SelectMode.SelectRead) AndAlso s.Available > 0
                 s.Receive(buf, System.Math.Min(s.Available, buf.Length), SocketFlags.None)
             End While
         End If
