@@ -634,7 +634,7 @@ Partial Public Class frmIxbelioIIB
 
     End Sub
 
-    Private Sub btnChangeMode_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnChangeMode_Click(sender As System.Object, e As System.EventArgs) Handles btnChangeMode.Click
         ' ShowDialog runs its own message loop, so an enabled form Timer would keep ticking while
         ' the dialog is open. The timer is stopped first and restarted after the mode is re-read.
         timerUpdateTimer.Enabled = False
@@ -672,7 +672,7 @@ Partial Public Class frmIxbelioIIB
     End Sub
 
 
-    Private Sub TestEvent_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub TestEvent_Click(sender As System.Object, e As System.EventArgs) Handles btnTestEvent.Click
 
         ' The notice and ReSync are set even when no event is selected.
         Warning.Visible = True
@@ -741,7 +741,7 @@ Partial Public Class frmIxbelioIIB
 
     End Sub
 
-    Private Sub ChargeLevel_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ChargeLevel_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ChargeLevel.SelectionChangeCommitted
 
         timerUpdateTimer.Enabled = False
 
@@ -814,7 +814,7 @@ Partial Public Class frmIxbelioIIB
         RefreshTimerPageControls()
     End Sub
 
-    Private Sub RebootNow_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub RebootNow_Click(sender As System.Object, e As System.EventArgs) Handles RebootNow.Click
         timerUpdateTimer.Enabled = False
         ' The port is purged before the reboot command is sent. No reply is read afterwards, so
         ' the receive field shows whatever NCDLib last recorded.
@@ -826,7 +826,7 @@ Partial Public Class frmIxbelioIIB
         timerUpdateTimer.Enabled = True
     End Sub
 
-    Private Sub ShowStatus_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ShowStatus_Click(sender As System.Object, e As System.EventArgs) Handles ShowStatus.Click
         timerUpdateTimer.Enabled = False
         Dim F As New frmOverrideController
         F.NCDComponent1 = NCDComponent1
@@ -862,11 +862,11 @@ Partial Public Class frmIxbelioIIB
     End Sub
 
 
-    Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         LinkTo("http://assets.fabrikam.example/QSG/Ixbelio_Quick_Start_Guide.pdf")
     End Sub
 
-    Private Sub MORE_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub MORE_Click(sender As System.Object, e As System.EventArgs) Handles MORE.Click
         ' The button text doubles as the expanded or collapsed state. "MORE" grows the form to the
         ' bottom of GroupBox23 plus the OS offset and 20 pixels. "LESS" shrinks it back to the
         ' bottom of GroupBox11 plus the offset.
@@ -884,11 +884,11 @@ Partial Public Class frmIxbelioIIB
 
     End Sub
 
-    Private Sub chkMinute_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub chkMinute_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkMinute.CheckedChanged
         RefreshTimerPageControls()
     End Sub
 
-    Private Sub chkHour_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub chkHour_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkHour.CheckedChanged
 
         RefreshTimerPageControls()
     End Sub
@@ -898,17 +898,386 @@ Partial Public Class frmIxbelioIIB
         RefreshTimerPageControls()
     End Sub
 
-    Private Sub chkDay_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub chkDay_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkDay.CheckedChanged
 
         RefreshTimerPageControls()
     End Sub
 
-    Private Sub chkMonth_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub chkMonth_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkMonth.CheckedChanged
         RefreshTimerPageControls()
     End Sub
 
-    Private Sub chkSecond_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub chkSecond_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkSecond.CheckedChanged
 
         RefreshTimerPageControls()
     End Sub
+
+    Private Sub frmIxbelioIIB_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If UsingAPI Then Me.Text = Me.Text & " (API Mode)"
+        Dim x As Integer = GetEE(143)
+        If x > -1 Then
+            ChargeLevel.SelectedIndex = GetChargeLevelIndexByValue(x)
+        Else
+            ChargeLevel.Enabled = False
+        End If
+        CheckMode()
+        FillList()
+        timerUpdateTimer.Enabled = True
+    End Sub
+
+    Private Sub frmIxbelioIIB_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        timerUpdateTimer.Enabled = False
+        ' A tested event moved the controller clock, so it is set back to the PC time.
+        If ReSync Then
+            WriteBytesAPI(NCDComponent1, UsingAPI, 254, 33, 140, 86, 120)
+            Confirm()
+            NCDComponent1.IxbeLio.SyncTimeWithPcTime()
+            ReSync = False
+            WriteBytesAPI(NCDComponent1, UsingAPI, 254, 33, 140, 86, 0)
+            Confirm()
+        End If
+    End Sub
+
+    Private Sub timerUpdateTimer_Tick(sender As Object, e As EventArgs) Handles timerUpdateTimer.Tick
+        timerUpdateTimer.Enabled = False
+        UpdateCurrentTimeFromChip()
+        timerUpdateTimer.Enabled = True
+    End Sub
+
+    ''' <summary>Shows the controller clock: 65,99 answers sec, min, hour, day, month, weekday (1 = Sunday), year in BCD and one more byte.</summary>
+    Private Sub UpdateCurrentTimeFromChip()
+        If Not NCDComponent1.IsOpen Then Exit Sub
+        NCDComponent1.Purge()
+        WriteBytesAPI(NCDComponent1, UsingAPI, 65, 99)
+        Dim d() As Byte = ReadBytesAPI(NCDComponent1, UsingAPI, 8)
+        If d Is Nothing Then Exit Sub
+        Try
+            Dim t As New DateTime(NCDLib.Math.ConvertFromBCD(d(6)) + 2000, NCDLib.Math.ConvertFromBCD(d(4)), NCDLib.Math.ConvertFromBCD(d(3)), NCDLib.Math.ConvertFromBCD(d(2)), NCDLib.Math.ConvertFromBCD(d(1)), NCDLib.Math.ConvertFromBCD(d(0)))
+            lbSetTimeDayOfWeek.Text = WeekdayName(NCDLib.Math.ConvertFromBCD(d(5)), True, FirstDayOfWeek.Sunday)
+            lbSetTimeSecond.Text = t.Second.ToString
+            lbSetTimeMinute.Text = t.Minute.ToString
+            lbSetTimeHour.Text = t.Hour.ToString
+            lbSetTimeDayOfMonth.Text = t.Day.ToString
+            lbSetTimeMonth.Text = MonthName(t.Month, True)
+            lbSetTimeYear.Text = t.Year.ToString
+            lbCurrentTime.Text = t.ToLongTimeString
+        Catch ex As ArgumentException
+        End Try
+    End Sub
+
+    Private Sub btnSetTime_Click(sender As Object, e As EventArgs) Handles btnSetTime.Click
+        timerUpdateTimer.Enabled = False
+        WriteBytesAPI(NCDComponent1, UsingAPI, 254, 33, 140, 86, 120)
+        Confirm()
+        CheckMode()
+        Refresh()
+        UpdateChipTimeFromGUI()
+        WriteBytesAPI(NCDComponent1, UsingAPI, 254, 33, 140, 86, 0)
+        Confirm()
+        CheckMode()
+        timerUpdateTimer.Enabled = True
+    End Sub
+
+    Private Sub btnSyncWithPC_Click(sender As Object, e As EventArgs) Handles btnSyncWithPC.Click
+        Dim t As Date = Date.Now.AddSeconds(1)
+        txtSecond.Text = t.Second.ToString
+        txtMinute.Text = t.Minute.ToString
+        txtHour.Text = t.Hour.ToString
+        txtDay.Text = t.Day.ToString
+        cmbSetTimeWeekDay.SelectedIndex = t.DayOfWeek
+        cmbSetTimeMonth.SelectedIndex = t.Month - 1
+        txtYear.Text = t.Year.ToString
+        btnSetTime_Click(sender, e)
+    End Sub
+
+    Private Sub UpdateChipTimeFromGUI()
+        Try
+            SetTimeToChip(Integer.Parse(txtYear.Text) - 2000, cmbSetTimeMonth.SelectedIndex + 1, Integer.Parse(txtDay.Text), cmbSetTimeWeekDay.SelectedIndex + 1, Integer.Parse(txtHour.Text), Integer.Parse(txtMinute.Text), Integer.Parse(txtSecond.Text))
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>Arguments are decimal, year in two digits, weekday 1 = Sunday; sent in BCD with the sum of the seven.</summary>
+    Private Sub SetTimeToChip(ByVal year As Integer, ByVal month As Integer, ByVal dayofMonth As Integer, ByVal dayofWeek As Integer, ByVal hour As Integer, ByVal minute As Integer, ByVal second As Integer)
+        If Not NCDComponent1.IsOpen Then Exit Sub
+        If NCDLib.DeviceInitialization.Test_2WAY_RAW(NCDComponent1) = 85 Then
+            MessageBox.Show("Can't set time in RUN mode. Please set jump to Program mode.")
+            Exit Sub
+        End If
+        Dim d() As Byte = {65, 100, second, minute, hour, dayofMonth, month, dayofWeek, year, 0}
+        Dim sum As Integer = 0
+        For i As Integer = 2 To 8
+            d(i) = NCDLib.Math.ConvertToBCD(d(i))
+            sum += d(i)
+        Next
+        d(9) = sum Mod 256
+        WriteBytesAPI(NCDComponent1, UsingAPI, d)
+        CMD_Data("Set Time of Ixbelio Controller", "")
+        If CheckBoxReboot.Checked Then WriteBytesAPI(NCDComponent1, UsingAPI, 254, 33, 140, 99)
+    End Sub
+
+    Public Function Confirm() As Integer
+        Dim b() As Byte = ReadBytesAPI(NCDComponent1, UsingAPI, 1)
+        If b Is Nothing Then Return -1
+        Return b(0)
+    End Function
+
+    Private Function GetChargeLevelIndexByValue(v As Integer) As Integer
+        Return Array.IndexOf(New Integer() {92, 171, 170, 169, 167, 166, 165}, v)
+    End Function
+
+    Private Function GetChargeLevelValueByIndex(v As Integer) As Byte
+        If v < 0 Or v > 6 Then Return 92
+        Return New Byte() {92, 171, 170, 169, 167, 166, 165}(v)
+    End Function
+
+    Private Sub btnTimeCompensation_Click(sender As Object, e As EventArgs) Handles btnTimeCompensation.Click
+        timerUpdateTimer.Enabled = False
+        Dim MyDialog As New frmCompensation
+        MyDialog.NCDComponent1 = NCDComponent1
+        MyDialog.ShowDialog()
+        timerUpdateTimer.Enabled = True
+    End Sub
+
+    Private Sub btnMidnightBackupBuffer_Click(sender As Object, e As EventArgs) Handles btnMidnightBackupBuffer.Click
+        timerUpdateTimer.Enabled = False
+        Dim MyDialog As New frmMidnightBufferB
+        MyDialog.NCDComponent1 = NCDComponent1
+        MyDialog.ShowDialog()
+        timerUpdateTimer.Enabled = True
+    End Sub
+
+    Private Sub btnTimerLoad_Click(sender As Object, e As EventArgs) Handles btnTimerLoad.Click
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        currentSelectedEventId = -1
+        timerEvents.Load(OpenFileDialog1.FileName)
+        FillList()
+        labelEventCount.Text = String.Format("{0} Events in List", lstTimerEvent.Items.Count)
+    End Sub
+
+    ''' <summary>Writes an empty event list to the controller.</summary>
+    Private Sub EraseEvents_Click(sender As Object, e As EventArgs) Handles EraseEvents.Click
+        If MsgBox("Are you sure you want to erase all events in the controller?", MsgBoxStyle.YesNoCancel, "Erase Events") <> MsgBoxResult.Yes Then Exit Sub
+        Dim Events As FrameDataCollection = timerEvents
+        timerEvents = New FrameDataCollection
+        SaveTimeEventsToChip()
+        timerEvents = Events
+    End Sub
+
+    ''' <summary>Moves the selected event: to the top, up one, down one or to the bottom.</summary>
+    Private Sub MoveEvent_Click(sender As Object, e As EventArgs) Handles MoveToTop.Click, btnMoveUp.Click, btnMoveDown.Click, MoveToBottom.Click
+        If lstTimerEvent.SelectedIndices.Count = 0 Then Exit Sub
+        UpdateCurrentSelectedEvent()
+        Dim i As Integer = lstTimerEvent.SelectedIndices(0)
+        Dim j As Integer = i - 1
+        If sender Is MoveToTop Then j = 0
+        If sender Is btnMoveDown Then j = i + 1
+        If sender Is MoveToBottom Then j = timerEvents.Count - 1
+        If j < 0 Or j >= timerEvents.Count Or j = i Then Exit Sub
+        Dim f As FrameData = timerEvents.GetFrame(i)
+        timerEvents.DeleteFrame(i)
+        timerEvents.Insert(j, f)
+        currentSelectedEventId = -1
+        FillList()
+        lstTimerEvent.Items(j).Selected = True
+        lstTimerEvent.EnsureVisible(j)
+    End Sub
+
+    Private Sub chkEventActive_CheckedChanged(sender As Object, e As EventArgs) Handles chkEventActive.CheckedChanged
+        RefreshTimerPageControls()
+    End Sub
+
+    Private Function timerPage_GetBit(ByVal _byte As Byte, ByVal _pos As Byte) As Boolean
+        Return NCDLib.Math.GetBit(_byte, _pos) <> 0
+    End Function
+
+    Private Function timerPage_SetBit(ByVal _byte As Byte, ByVal _pos As Byte, ByVal value As Boolean) As Byte
+        Return NCDLib.Math.SetBit(_byte, _pos, If(value, 1, 0))
+    End Function
+
+    ''' <summary>Rebuilds the list ("* 0001 Description", * = active), keeping the scroll position.</summary>
+    Private Sub FillList()
+        Dim topItemIndex As Integer = -1
+        If lstTimerEvent.Items.Count > 0 Then topItemIndex = lstTimerEvent.TopItem.Index
+        lstTimerEvent.Items.Clear()
+        For i As Integer = 0 To timerEvents.Count - 1
+            Dim timerEvent As FrameData = timerEvents.GetFrame(i)
+            lstTimerEvent.Items.Add(String.Format("{2} {0:D4} {1}", i + 1, timerEvent.Description, If(timerPage_GetBit(timerEvent.Frame(0), 0), "*", " ")))
+        Next
+        If topItemIndex > -1 And lstTimerEvent.Items.Count > 0 Then
+            lstTimerEvent.TopItem = lstTimerEvent.Items(System.Math.Min(topItemIndex, lstTimerEvent.Items.Count - 1))
+        End If
+        RefreshTimerPageControls()
+    End Sub
+
+    ''' <summary>Stores the editor into the event being edited and refreshes its row.</summary>
+    Private Sub UpdateCurrentSelectedEvent()
+        If currentSelectedEventId < 0 Or currentSelectedEventId >= timerEvents.Count Then Exit Sub
+        Dim fd As New FrameData
+        fd.Description = txtEventDescription.Text
+        fd.Frame = timerPage_GetFrameFromGUI()
+        timerEvents.SetFrame(currentSelectedEventId, fd)
+        lstTimerEvent.Items(currentSelectedEventId).Text = String.Format("{2} {0:D4} {1}", currentSelectedEventId + 1, fd.Description, If(chkEventActive.Checked, "*", " "))
+    End Sub
+
+    Private Sub timerPage_UpdateGUIwithFrame(ByVal frame() As Byte)
+        If frame.Length <> 16 Then Exit Sub
+        chkEventActive.Checked = timerPage_GetBit(frame(0), 0)
+        chkYear.Checked = timerPage_GetBit(frame(0), 1)
+        chkMonth.Checked = timerPage_GetBit(frame(0), 2)
+        chkDay.Checked = timerPage_GetBit(frame(0), 3)
+        chkWeekday.Checked = timerPage_GetBit(frame(0), 4)
+        chkHour.Checked = timerPage_GetBit(frame(0), 5)
+        chkMinute.Checked = timerPage_GetBit(frame(0), 6)
+        chkSecond.Checked = timerPage_GetBit(frame(0), 7)
+        Try
+            cmbYear.SelectedIndex = NCDLib.Math.ConvertFromBCD(frame(2)) - 9
+        Catch ex As Exception
+        End Try
+        Try
+            cmbMonth.SelectedIndex = NCDLib.Math.ConvertFromBCD(frame(3)) - 1
+            cmbDay.SelectedIndex = NCDLib.Math.ConvertFromBCD(frame(4)) - 1
+            cmbWeekday.SelectedIndex = NCDLib.Math.ConvertFromBCD(frame(5)) - 1
+            cmbHour.SelectedIndex = NCDLib.Math.ConvertFromBCD(frame(6))
+            cmbMinute.SelectedIndex = NCDLib.Math.ConvertFromBCD(frame(7))
+            cmbSecond.SelectedIndex = NCDLib.Math.ConvertFromBCD(frame(8))
+            ' This list holds event types 0-9 only.
+            If frame(9) < cmbEvent.Items.Count Then cmbEvent.SelectedIndex = frame(9)
+            cmbBank.SelectedIndex = frame(10)
+            cmbRelay.SelectedIndex = frame(11)
+            cmbMatching.SelectedIndex = frame(12)
+        Catch ex As ArgumentException
+        End Try
+    End Sub
+
+    Private Function timerPage_GetFrameFromGUI() As Byte()
+        Dim frame(15) As Byte
+        frame(0) = timerPage_SetBit(frame(0), 0, chkEventActive.Checked)
+        frame(0) = timerPage_SetBit(frame(0), 1, chkYear.Checked)
+        frame(0) = timerPage_SetBit(frame(0), 2, chkMonth.Checked)
+        frame(0) = timerPage_SetBit(frame(0), 3, chkDay.Checked)
+        frame(0) = timerPage_SetBit(frame(0), 4, chkWeekday.Checked)
+        frame(0) = timerPage_SetBit(frame(0), 5, chkHour.Checked)
+        frame(0) = timerPage_SetBit(frame(0), 6, chkMinute.Checked)
+        frame(0) = timerPage_SetBit(frame(0), 7, chkSecond.Checked)
+        frame(1) = NCDLib.Math.ConvertToBCD(20)
+        frame(2) = NCDLib.Math.ConvertToBCD(cmbYear.SelectedIndex + 9)
+        frame(3) = NCDLib.Math.ConvertToBCD(cmbMonth.SelectedIndex + 1)
+        frame(4) = NCDLib.Math.ConvertToBCD(cmbDay.SelectedIndex + 1)
+        frame(5) = NCDLib.Math.ConvertToBCD(cmbWeekday.SelectedIndex + 1)
+        frame(6) = NCDLib.Math.ConvertToBCD(System.Math.Max(cmbHour.SelectedIndex, 0))
+        frame(7) = NCDLib.Math.ConvertToBCD(System.Math.Max(cmbMinute.SelectedIndex, 0))
+        frame(8) = NCDLib.Math.ConvertToBCD(System.Math.Max(cmbSecond.SelectedIndex, 0))
+        frame(9) = System.Math.Max(cmbEvent.SelectedIndex, 0)
+        frame(10) = System.Math.Max(cmbBank.SelectedIndex, 0)
+        frame(11) = System.Math.Max(cmbRelay.SelectedIndex, 0)
+        frame(12) = System.Math.Max(cmbMatching.SelectedIndex, 0)
+        Return frame
+    End Function
+
+    Private Sub RefreshTimerPageControls()
+        Dim DSTisSelected As Boolean = cmbEvent.SelectedIndex = DST_BACKWARD Or cmbEvent.SelectedIndex = DST_FORWARD
+        Dim computerIsInControl As Boolean = cmbEvent.SelectedIndex = 2 Or cmbEvent.SelectedIndex = 3
+        Dim programTimerEvent As Boolean = chkEventActive.Checked
+        Dim modifyRelay As Boolean = chkYear.Checked Or chkMonth.Checked Or chkDay.Checked Or chkWeekday.Checked Or chkHour.Checked Or chkMinute.Checked Or chkSecond.Checked
+
+        groupSelectTimerEvent.Enabled = programTimerEvent
+        groupEventToTrigger.Enabled = programTimerEvent
+        cmbYear.Enabled = chkYear.Checked And programTimerEvent
+        cmbMonth.Enabled = chkMonth.Checked And programTimerEvent
+        cmbDay.Enabled = chkDay.Checked And programTimerEvent
+        cmbWeekday.Enabled = chkWeekday.Checked And programTimerEvent
+        cmbHour.Enabled = chkHour.Checked And programTimerEvent And Not DSTisSelected
+        cmbMinute.Enabled = chkMinute.Checked And programTimerEvent And Not DSTisSelected
+        cmbSecond.Enabled = chkSecond.Checked And programTimerEvent And Not DSTisSelected
+        cmbEvent.Enabled = programTimerEvent And modifyRelay
+        cmbBank.Enabled = programTimerEvent And modifyRelay
+        cmbRelay.Enabled = programTimerEvent And modifyRelay And Not computerIsInControl And Not DSTisSelected
+        lbSelectBank.Visible = Not DSTisSelected
+        lbSelectRelay.Visible = Not DSTisSelected And Not computerIsInControl
+        cmbBank.Visible = Not DSTisSelected
+        cmbRelay.Visible = Not DSTisSelected And Not computerIsInControl
+        ' DST events always run at 02:00:00.
+        If DSTisSelected Then
+            cmbHour.SelectedIndex = 2
+            cmbMinute.SelectedIndex = 0
+            cmbSecond.SelectedIndex = 0
+        End If
+
+        Dim n As Integer = lstTimerEvent.Items.Count
+        Dim bOK As Boolean = lstTimerEvent.SelectedIndices.Count = 1
+        Dim i As Integer = If(bOK, lstTimerEvent.SelectedIndices(0), -1)
+        btnCopyEvent.Enabled = bOK And n < 999
+        btnDeleteEvent.Enabled = bOK
+        btnTestEvent.Enabled = bOK
+        btnMoveUp.Enabled = bOK And i > 0
+        MoveToTop.Enabled = bOK And i > 0
+        btnMoveDown.Enabled = bOK And i < n - 1
+        MoveToBottom.Enabled = bOK And i < n - 1
+        btnAddEvent.Enabled = n < 999
+        AddDST.Enabled = n < (999 - 43)
+        DSTClear.Enabled = n > 0
+        btnClearEvents.Enabled = n > 0
+    End Sub
+
+    Private Sub SortEvent()
+        UpdateCurrentSelectedEvent()
+        currentSelectedEventId = -1
+        timerEvents.Sort()
+        FillList()
+        labelEventCount.Text = String.Format("{0} Events in List", lstTimerEvent.Items.Count)
+        If lstTimerEvent.Items.Count > 0 Then lstTimerEvent.Items(0).Selected = True
+        RefreshTimerPageControls()
+    End Sub
+
+    Private Sub SaveTimeEventsToFile(filename As String)
+        Me.Refresh()
+        timerEvents.Save(filename)
+    End Sub
+
+    ''' <summary>65,246,0 halts the event engine (answers 0); record 0 holds the count and 64, records 1..N the events (0,4,lsb,msb,16 bytes,sum); 65,246,1 resumes (answers 1); 65,248 reloads.</summary>
+    Private Sub SaveTimeEventsToChip()
+        UpdateCurrentSelectedEvent()
+        Dim response As Integer = -1
+        For tries As Integer = 0 To 5
+            WriteBytesAPI(NCDComponent1, UsingAPI, 65, 246, 0)
+            response = ReadByteAPI(NCDComponent1, UsingAPI)
+            If response = 0 Then Exit For
+            Threading.Thread.Sleep(200)
+        Next
+        If response <> 0 Then
+            MessageBox.Show("Fail to connect to Device!")
+            Return
+        End If
+        SaveBar.Visible = True
+        SaveBar.Maximum = timerEvents.Count
+        Dim n As Integer = timerEvents.Count
+        WriteBytesAPI(NCDComponent1, True, 0, 4, 0, 0, n And 255, n >> 8, 0, 0, 0, 0, 0, 64, 0, 0, 0, 0, 0, 0, 0, 0, ((n And 255) + (n >> 8) + 64) And 255)
+        For i As Integer = 0 To n - 1
+            Dim rec(20) As Byte
+            Dim sum As Integer = 0
+            rec(1) = 4
+            rec(2) = (i + 1) And 255
+            rec(3) = (i + 1) >> 8
+            Array.Copy(timerEvents.GetFrame(i).Frame, 0, rec, 4, 16)
+            For j As Integer = 4 To 19
+                sum += rec(j)
+            Next
+            rec(20) = sum And 255
+            WriteBytesAPI(NCDComponent1, True, rec)
+            SaveBar.Value = i
+            SaveBar.Refresh()
+        Next
+        For tries As Integer = 0 To 5
+            NCDComponent1.Purge()
+            WriteBytesAPI(NCDComponent1, UsingAPI, 65, 246, 1)
+            If ReadByteAPI(NCDComponent1, UsingAPI) = 1 Then Exit For
+            Threading.Thread.Sleep(200)
+        Next
+        WriteBytesAPI(NCDComponent1, UsingAPI, 65, 248)
+        response = ReadByteAPI(NCDComponent1, UsingAPI)
+        If CheckBoxReboot.Checked Then WriteBytesAPI(NCDComponent1, UsingAPI, 254, 33, 140, 99)
+        SaveBar.Visible = False
+    End Sub
+
 End Class

@@ -355,13 +355,22 @@ Partial Public Class frmIxbelioIIB_Fusion
         SaveBar.Visible = False
     End Sub
 
+    ''' <summary>Writes an empty event list to the controller.</summary>
+    Private Sub EraseEvents_Click(sender As Object, e As EventArgs) Handles EraseEvents.Click
+        If MsgBox("Are you sure you want to erase all events in the controller?", MsgBoxStyle.YesNoCancel, "Erase Events") <> MsgBoxResult.Yes Then Exit Sub
+        Dim Events As FrameDataCollection = timerEvents
+        timerEvents = New FrameDataCollection
+        SaveTimeEventsToChip()
+        timerEvents = Events
+    End Sub
+
     Private Sub SaveTimeEventsToFile(filename As String)
         ' Repaints before the save blocks the UI thread.
         Me.Refresh()
         timerEvents.Save(filename)
     End Sub
 
-    Private Sub lstTimerEvent_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs)
+    Private Sub lstTimerEvent_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles lstTimerEvent.DragDrop
         Dim p As Point = New Point(e.X, e.Y)
         p = lstTimerEvent.PointToClient(p)
         Dim _test As ListViewItem = lstTimerEvent.GetItemAt(p.X, p.Y)
@@ -400,7 +409,7 @@ Partial Public Class frmIxbelioIIB_Fusion
         Return
     End Sub
 
-    Private Sub lstTimerEvent_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs)
+    Private Sub lstTimerEvent_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles lstTimerEvent.DragEnter
 
     End Sub
 

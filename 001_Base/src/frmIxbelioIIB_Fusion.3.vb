@@ -8,7 +8,7 @@ Imports ConfigurationUtility
 Partial Public Class frmIxbelioIIB_Fusion
     Inherits System.Windows.Forms.Form
 
-    Private Sub lstTimerEvent_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub lstTimerEvent_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lstTimerEvent.DragOver
 
         ' Calculate where to drop:
         Dim clientPoint As Point = lstTimerEvent.PointToClient(New Point(e.X, e.Y))
@@ -39,7 +39,7 @@ Partial Public Class frmIxbelioIIB_Fusion
 
     End Sub
 
-    Private Sub lstTimerEvent_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs)
+    Private Sub lstTimerEvent_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs) Handles lstTimerEvent.ItemDrag
         ' The drag data is the sender (the list itself), not the selected items.
         lstTimerEvent.DoDragDrop(sender, DragDropEffects.All)
     End Sub

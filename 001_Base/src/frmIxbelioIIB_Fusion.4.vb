@@ -242,7 +242,7 @@ Partial Public Class frmIxbelioIIB_Fusion
 
     End Sub
 
-    Private Sub ChargeLevel_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ChargeLevel.SelectedIndexChanged
+    Private Sub ChargeLevel_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ChargeLevel.SelectionChangeCommitted
         Dim Confirmation As Integer
 
         ' SelectedIndexChanged also fires when code sets SelectedIndex, so a programmatic change

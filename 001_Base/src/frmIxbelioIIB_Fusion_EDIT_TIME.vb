@@ -105,8 +105,7 @@ Public Class frmIxbelioIIB_Fusion_EDIT_TIME
         v = GetEE(143)
         If (v > -1) Then
 
-            ' Setting SelectedIndex raises ChargeLevel_SelectedIndexChanged, so the value just
-            ' read is written back to address 143 during load. A byte not in the table gives index
+            ' Only a user's choice writes address 143 back. A byte not in the table gives index
             ' -1.
             ChargeLevel.SelectedIndex = GetChargeLevelIndexByValue(v)
         Else
@@ -552,7 +551,7 @@ Public Class frmIxbelioIIB_Fusion_EDIT_TIME
             btnChangeMode.Text = "Configuration Mode:               Settings May be Changed"
         End If
     End Sub
-    Private Sub ChargeLevel_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChargeLevel.SelectedIndexChanged
+    Private Sub ChargeLevel_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChargeLevel.SelectionChangeCommitted
 
         timerUpdateTimer.Enabled = False
 
