@@ -1,0 +1,222 @@
+''' <summary>The Reactor hub's steps and the Fusion-class panels, opened as the program opens them.</summary>
+Public Class FusionPanelsTests
+
+    ''' <summary>Opens a screen as frmReactor_V2's Commands list does: new form, component set, shown.</summary>
+    Private Shared Function Show(Of T As {Form, New})(ByVal Main As frmBASE) As T
+        Dim F As New T
+        CallByName(F, "NCDComponent1", CallType.Set, Main.NcdComponent1)
+        F.Show()
+        Application.DoEvents()
+        Return F
+    End Function
+
+    <Fact>
+    Public Sub OverviewShowsSensorsCountersTimersAndRelays()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmoverview)(Main)
+                 Click(F.TestUp3)
+                 Assert.Equal("1", F.CounterRaw3.Text)
+                 Assert.Equal("1", F.B0_3.Text)
+                 Click(F.TriggerTimer2)
+                 Tick(F, F.Timer1)
+                 Assert.NotEqual("00:00:00", F.CurrentTime2.Text)
+                 Assert.Equal("0", F.Relay1.Text)
+                 Assert.Equal("25", F.Sensor1.Text)
+                 Click(F.TriggerAgain)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CountersStepAndTheirSettingsReadBack()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmFusionCounters)(Main)
+                 Click(F.TestUp1)
+                 Assert.Equal("1", F.CounterRaw1.Text)
+                 Click(F.TestDown1)
+                 Assert.Equal("0", F.CounterRaw1.Text)
+                 F.Max2.Value = 9
+                 F.CounterType2.SelectedIndex = 5
+                 F.Close()
+                 F = Show(Of frmFusionCounters)(Main)
+                 Assert.Equal(9D, F.Max2.Value)
+                 Assert.Equal(5, F.CounterType2.SelectedIndex)
+                 Assert.Equal(255D, F.Max1.Value)
+                 Click(F.TestDown2)
+                 Assert.Equal("9", F.CounterRaw2.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PushSettingsAreStoredAndSampled()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmPush)(Main)
+                 F.PubMem1.Value = 7
+                 F.IncludeHeader.Checked = True
+                 F.IncludeRelayStatus.Checked = True
+                 F.PushPort2.Checked = True
+                 Tick(F, F.Timer1)
+                 Assert.Contains("Byte 4        7       Custom Header Byte 1", F.PacketSample.Text)
+                 Assert.Equal(8, F.PacketSize)
+                 F.Close()
+                 F = Show(Of frmPush)(Main)
+                 Assert.Equal(7D, F.PubMem1.Value)
+                 Assert.True(F.IncludeHeader.Checked And F.IncludeRelayStatus.Checked And F.PushPort2.Checked)
+                 Assert.False(F.IncludeSensor1.Checked)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SensorNodeShowsLiveValuesAndStoresPushSettings()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Open(Of frmSensorNode)(Main)
+                 F.PubMem2.Value = 9
+                 F.IncludeSensor1.Checked = True
+                 Tick(F, F.Timer1)
+                 Assert.Equal("25", F.GroupBox1.Controls("Sensor1").Text)
+                 Assert.Equal("Data Set = 2", F.Label5.Text)
+                 F.Close()
+                 F = Open(Of frmSensorNode)(Main)
+                 Assert.Equal(9D, F.PubMem2.Value)
+                 Assert.True(F.IncludeSensor1.Checked)
+             End Sub)
+    End Sub
+
+    ''' <summary>Runs one Timer1 tick of the form now.</summary>
+    Private Shared Sub Tick(ByVal F As Form, ByVal Timer1 As Timer)
+        Timer1.Stop()
+        F.GetType().GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, {Nothing, EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub TimersStartCountDownAndCancel()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmFusionTimers)(Main)
+                 F.Minutes1.Value = 2
+                 F.EndEvent1.SelectedIndex = 5
+                 Click(F.TriggerTimer1)
+                 Tick(F, F.Timer1)
+                 Assert.Matches("00:0[12]:[0-9][0-9]", F.CurrentTime1.Text)
+                 Click(F.CancelTimer1)
+                 Tick(F, F.Timer1)
+                 Assert.Equal("00:00:00", F.CurrentTime1.Text)
+                 F.Close()
+                 F = Show(Of frmFusionTimers)(Main)
+                 Assert.Equal(2D, F.Minutes1.Value)
+                 Assert.Equal(5, F.EndEvent1.SelectedIndex)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TleeTimersAndTheirEventsReadBack()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmFusionTimersTLEE)(Main)
+                 F.Hours2.Value = 1
+                 Click(F.TriggerTimer2)
+                 Tick(F, F.Timer1)
+                 Assert.Matches("0[01]:[0-9][0-9]:[0-9][0-9]", F.CurrentTime2.Text)
+                 Assert.NotEqual("00:00:00", F.CurrentTime2.Text)
+                 Dim C As New frmFusionTimersConfiguration With {.NCDComponent1 = Main.NcdComponent1, .DataSource = 2}
+                 C.Show()
+                 C.Event3.SelectedIndex = 7
+                 C.Close()
+                 C = New frmFusionTimersConfiguration With {.NCDComponent1 = Main.NcdComponent1, .DataSource = 2}
+                 C.Show()
+                 Assert.Equal(7, C.Event3.SelectedIndex)
+                 Assert.Equal("Timer 2 Events.", C.TimerSelection.Text)
+                 F.Close()
+                 F = Show(Of frmFusionTimersTLEE)(Main)
+                 Assert.Equal(1D, F.Hours2.Value)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RelayConnectorChoiceIsStored()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmConnector)(Main)
+                 F.Primary1.SelectedIndex = 34
+                 F.Secondary1.SelectedIndex = 3
+                 F.Close()
+                 F = Show(Of frmConnector)(Main)
+                 Assert.Equal(34, F.Primary1.SelectedIndex)
+                 Assert.Equal(3, F.Secondary1.SelectedIndex)
+                 Assert.True(F.Secondary1.Visible)
+                 Assert.False(F.Secondary2.Visible)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LifetimeCounterIncrementsAndResets()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmFusionLifetimeCounter)(Main)
+                 Assert.Equal("200", F.LC2.Text)
+                 Click(F.IncreaseLC2)
+                 Assert.Equal("201", F.LC2.Text)
+                 Click(F.ResetLC2)
+                 Assert.Equal("0", F.LC2.Text)
+                 Assert.Equal(Drawing.Color.Lime, F.btnChangeMode.BackColor)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RemoteDevicesAreStoredAndTunnelSwitchesARemoteRelay()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmRemoteDevicesB)(Main)
+                 F.SN3.Text = "0013A2F0"
+                 F.Act3.Checked = True
+                 F.Close()
+                 F = Show(Of frmRemoteDevicesB)(Main)
+                 Assert.Equal("0013A2F0", F.SN3.Text)
+                 Assert.True(F.Act3.Checked And F.Act3.Enabled)
+                 Assert.False(F.Act1.Enabled)
+                 Click(F.TestDevice3)
+                 Assert.Equal("Tunnel Built!", F.Status3.Text)
+                 F.Close()
+                 Dim T = Open(Of frmTunnel)(Main)
+                 Assert.Equal({"Remote Device 2"}, T.LocalRemote1.Items.Cast(Of String).ToArray)
+                 T.LocalRemote1.SelectedIndex = 0
+                 Assert.Equal("Turn Relay 4 On", T.btnProXRLiteTurnRelay4.Text)
+                 Click(T.btnProXRLiteTurnRelay4)
+                 Assert.Equal("Turn Relay 4 Off", T.btnProXRLiteTurnRelay4.Text)
+                 Assert.Equal("Wireless Transmission was Successful.", T.Results.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MasterControlSwitchesProcessing()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Open(Of frmFusionMasterControl)(Main)
+                 Assert.True(F.IxbelioOn.Checked And F.ReactorOn.Checked And F.RDC_Off.Checked)
+                 F.ReactorOff.Checked = True
+                 F.RDC_On.Checked = True
+                 F.Close()
+                 F = Open(Of frmFusionMasterControl)(Main)
+                 Assert.True(F.ReactorOff.Checked And F.RDC_On.Checked And F.IxbelioOn.Checked)
+                 Assert.Equal(10D, F.TrapTime.Value)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TimerCalibrationIsReadAndStored()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Open(Of frmTimerCalibration)(Main)
+                 Assert.Equal(1000, F.TimeCalSlider.Value)
+                 F.TimeCalSlider.Value = 1500
+                 Click(F.StoreCal)
+                 F.TimeCalSlider.Value = 100
+                 Click(F.ReadCal)
+                 Assert.Equal(1500, F.TimeCalSlider.Value)
+             End Sub)
+    End Sub
+
+End Class
