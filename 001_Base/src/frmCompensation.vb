@@ -38,14 +38,13 @@ Public Class frmCompensation
         HScrollBarTimeCompensation.Maximum = 30
         lbTimeCompensation.Text = "0"
 
-        Dim day As Byte = 0
-        Dim sec As Byte = 0
+        Dim day As Integer = 0
+        Dim sec As Integer = 0
 
         day = GetEE(112)
         sec = GetEE(113)
 
-        If day = -1 Then Me.DialogResult = Windows.Forms.DialogResult.Abort
-        If sec = -1 Then Me.DialogResult = Windows.Forms.DialogResult.Abort
+        If day = -1 Or sec = -1 Then Me.DialogResult = Windows.Forms.DialogResult.Abort : Exit Sub
 
         ' Bits 0 to 6 of the day byte map to Sunday through Saturday.
         CheckBoxSun.Checked = timerPage_GetBit(day, 0)

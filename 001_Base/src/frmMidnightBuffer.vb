@@ -122,6 +122,8 @@ Public Class frmMidnightBuffer
         Dim TimerControl1(16) As Byte
         Dim TimerControl2(16) As Byte
 
+        ' A read with no reply (-1) fits no Byte: its message has been shown and the load stops.
+        Try
         For i = 0 To 15
             Bar.Value = i
             Time1(i) = GetEE(i + 16)
@@ -148,6 +150,9 @@ Public Class frmMidnightBuffer
             Bar.Value = i + 80
             TimerControl2(i) = GetEE(i + 96)
         Next
+        Catch ex As OverflowException
+            Exit Sub
+        End Try
         Bar.Value = 100
 
         Array.Copy(Time1, TimeRelayState, 16)

@@ -39,9 +39,8 @@ Public Class frmMidnightBufferB
             Text = Text & " (API Mode)"
         End If
 
-        ' Address 142 holds the holiday flag, and any nonzero value counts as on. Setting
-        ' Holiday.Checked to True raises Holiday_CheckedChanged, which writes the flag back to the
-        ' controller.
+        ' Address 142 holds the holiday flag, and any nonzero value counts as on. Only a user's
+        ' click on the box writes the flag back to the controller.
         Dim hol As Integer = GetEE(142)
 
         If hol = 0 Then
@@ -141,6 +140,8 @@ Public Class frmMidnightBufferB
         Dim TimerProXRControl1(16) As Byte
 
         ' Bar.Value steps from 0 to 95 across the six loops, then jumps to 100.
+        ' A read with no reply (-1) fits no Byte: its message has been shown and the load stops.
+        Try
         For x As Integer = 0 To 15
             Bar.Value = x + 0
             TimeRelayState0(x) = GetEE(16 + x)
@@ -170,6 +171,9 @@ Public Class frmMidnightBufferB
             Bar.Value = x + 80
             TimerProXRControl1(x) = GetEE(96 + x)
         Next
+        Catch ex As OverflowException
+            Exit Sub
+        End Try
         Bar.Value = 100
 
         Array.Copy(TimeRelayState0, TimeRelayState, 16)
@@ -533,10 +537,7 @@ Public Class frmMidnightBufferB
         Return (Reply)
     End Function
 
-    ''' <summary>
-    ''' Also raised when Load sets the box from address 142.
-    ''' </summary>
-    Private Sub Holiday_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Holiday.CheckedChanged
+    Private Sub Holiday_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Holiday.Click
         Dim Reply As Integer
 
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, 254, 33, 140, 86, 120)

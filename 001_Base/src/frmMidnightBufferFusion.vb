@@ -58,8 +58,6 @@ Public Class frmMidnightBufferFusion
         If h = 0 Then
             Holiday.Checked = False
         Else
-            ' Changing Checked raises Holiday_CheckedChanged, so a nonzero byte at 142 sends the
-            ' same device commands as a user click and writes 1 back while the form loads.
             Holiday.Checked = True
         End If
         Me.Refresh()
@@ -152,6 +150,8 @@ Public Class frmMidnightBufferFusion
         Dim TimerProXRControl1(0 To 16) As Byte
         Dim TimerProXRControl2(0 To 16) As Byte
 
+        ' A read with no reply (-1) fits no Byte: its message has been shown and the load stops.
+        Try
         For i = 0 To 15
             ' The six loops move the bar from 0 to 95, one step per byte read, and it is set to
             ' 100 at the end.
@@ -184,6 +184,9 @@ Public Class frmMidnightBufferFusion
             TimerProXRControl2(i) = GetEE(i + 96)
         Next
 
+        Catch ex As OverflowException
+            Exit Sub
+        End Try
         Bar.Value = 100
 
         ' Bank n (1 to 32) is held at index n-1. Its relay-state byte is at address 15+n, its
@@ -546,7 +549,7 @@ Public Class frmMidnightBufferFusion
     ''' The holiday flag goes to address 142 as soon as the box changes, not on OK, and Cancel does
     ''' not undo it.
     ''' </summary>
-    Private Sub Holiday_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Holiday.CheckedChanged
+    Private Sub Holiday_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Holiday.Click
         Dim b As Integer
 
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, &HFE, &H21, &H8C, &H56, &H78)
