@@ -1137,6 +1137,7 @@ Partial Public Class frmIxbelioII
             Return
         End If
         SaveBar.Visible = True
+        SaveBar.Minimum = 0
         SaveBar.Maximum = timerEvents.Count
         Dim n As Integer = timerEvents.Count
         WriteBytesAPI(NCDComponent1, True, 0, 4, 0, 0, n And 255, n >> 8, 0, 0, 0, 0, 0, 64, 0, 0, 0, 0, 0, 0, 0, 0, ((n And 255) + (n >> 8) + 64) And 255)
