@@ -58,6 +58,7 @@ Public Class frmBASE
         "frmLINEAR_SPEED",
         "frmPOT",
         "frmPOT_Port2",
+        "frmProXRFusion",
         "frmProXRIndividualRelays",
         "frmProXRIndividualRelaysStandard",
         "frmProXRMacro",
