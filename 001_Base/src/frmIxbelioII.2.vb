@@ -293,7 +293,7 @@ Partial Public Class frmIxbelioII
         TEvent.Description = "DST Event 2011 Fall"
         TEvent.Frame(2) = 17
         TEvent.Frame(3) = 17
-        TEvent.Frame(4) = 22
+        TEvent.Frame(4) = 6
         TEvent.Frame(9) = 9
         timerEvents.Insert(0, TEvent)
 

@@ -381,7 +381,7 @@ Partial Public Class frmIxbelioIIB
 
         newEvent.Frame(2) = 17
         newEvent.Frame(3) = 17
-        newEvent.Frame(4) = 22
+        newEvent.Frame(4) = 6
         newEvent.Frame(9) = 9
 
         timerEvents.Insert(0, newEvent)

@@ -891,7 +891,7 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Description = "DST Event 2011 Fall"
         Frame.Frame(2) = 17
         Frame.Frame(3) = 17
-        Frame.Frame(4) = 22
+        Frame.Frame(4) = 6
         Frame.Frame(9) = 9
         timerEvents.Insert(0, Frame)
 

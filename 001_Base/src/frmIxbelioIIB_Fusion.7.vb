@@ -328,7 +328,7 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Description = "DST Event 2011 Fall"
         tempData.Frame(2) = 17
         tempData.Frame(3) = 17
-        tempData.Frame(4) = 22
+        tempData.Frame(4) = 6
 
         tempData.Frame(9) = 9
         timerEvents.Insert(0, tempData)
