@@ -3,10 +3,7 @@ Public Class ProXRFusionTests
 
     ''' <summary>Opens the hub on a Fusion controller with the TLEE module, all relays given to ProXR.</summary>
     Private Function Fusion() As frmProXRFusion
-        Dim Main = Connect()
-        frmBASE.FusionClassController = True
-        frmBASE.TLEEExpansionModuleInstalled = True
-        Dim F = Open(Of frmProXRFusion)(Main)
+        Dim F = Open(Of frmProXRFusion)(Connect())
         F.GiveAllRelaysToProXRToolStripMenuItem.PerformClick()
         Return F
     End Function
