@@ -119,4 +119,27 @@ Public Class DimmerTests
              End Sub)
     End Sub
 
+    <Fact> Public Sub LinearLimitsAreStoredWhileTheScreenPollsAndReadBackOnReopening()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Open(Of frmLINEAR)(Main)
+                 Dim Message As Boolean
+                 Dim Watch As New Timer With {.Interval = 100}
+                 AddHandler Watch.Tick, Sub()
+                                            For Each M In Application.OpenForms.Cast(Of Form).Where(Function(W) W.GetType().Name = "MessageBoxForm").ToArray
+                                                Message = True
+                                                M.Close()
+                                            Next
+                                        End Sub
+                 Watch.Start()
+                 F.Begin1.Value = 700
+                 F.End2.Value = 650
+                 Watch.Dispose()
+                 Assert.False(Message, "a message box came up")
+                 F.Close()
+                 F = Open(Of frmLINEAR)(Main)
+                 Assert.Equal({700D, 650D}, {F.Begin1.Value, F.End2.Value})
+             End Sub)
+    End Sub
+
 End Class

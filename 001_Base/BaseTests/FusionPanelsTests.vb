@@ -219,4 +219,20 @@ Public Class FusionPanelsTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub OneTimerTestEndsWithItsDuration()
+        OnUI(Sub()
+                 Dim F = Open(Of frmTimerCalibration)(Connect())
+                 Dim GiveUp As New Timer With {.Interval = 15000}
+                 AddHandler GiveUp.Tick, Sub()
+                                             GiveUp.Stop()
+                                             F.CancelTestClick = True
+                                         End Sub
+                 GiveUp.Start()
+                 Click(F.TestCal1)
+                 GiveUp.Dispose()
+                 Assert.Equal("Duration: 5", F.TextBox1.Text)
+             End Sub)
+    End Sub
+
 End Class

@@ -5,16 +5,14 @@ Imports ConfigurationUtility
 Public Class ReactorTests
 
     ''' <summary>
-    ''' Runs Act, which shows a modal T, then Body on that window once it is up, and closes it. The
-    ''' component lets windows work while it waits for the device; Body waits for the loop of the
-    ''' window itself, so that it does not cut into the window's Load or into one of its reads.
+    ''' Runs Act, which shows a modal T, then Body on that window once it is up, and closes it.
     ''' </summary>
     Private Shared Sub Modal(Of T As Form)(ByVal Act As Action, ByVal Body As Action(Of T))
         Dim Failure As Exception = Nothing
         Dim Tm As New Timer With {.Interval = 200}
         AddHandler Tm.Tick, Sub()
                                 Dim F As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(W) W.Visible)
-                                If F Is Nothing OrElse New Diagnostics.StackTrace().GetFrames().Any(Function(S) S.GetMethod().DeclaringType Is GetType(NCD.NCDComponent)) Then Return
+                                If F Is Nothing Then Return
                                 Tm.Stop()
                                 Try
                                     Body(F)

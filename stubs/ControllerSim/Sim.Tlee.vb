@@ -50,11 +50,12 @@ Partial Public Class Server
                     If Setting("tlee") = 1 Then reply = WithSum(Block(cmd(2) + 256 * cmd(3)))
                     Return True
                 End If
-            Case 4 ' write a TLEE block: ack 85
+            Case 4 ' write a TLEE block: ack 85 when sent raw; in an API frame no answer (its senders read none)
                 If cmd.Length = 21 Then
                     If Setting("tlee") <> 1 Then Return True
                     If SumOk(cmd, 4) Then SetBlock(cmd(2) + 256 * cmd(3), cmd, 4)
-                    reply = One(If(SumOk(cmd, 4), 85, 0)) : Return True
+                    If Not currentApi Then reply = One(If(SumOk(cmd, 4), 85, 0))
+                    Return True
                 End If
         End Select
         Return False

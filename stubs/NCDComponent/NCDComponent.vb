@@ -163,9 +163,7 @@ Public Class NCDComponent
         ElseIf _tcp IsNot Nothing Then
             Dim s As Socket = _tcp.Client
             Dim buf(1023) As Byte
-            ' A reply still on its way to an unanswered write (SaveTLEEBlock reads no ack) is dropped
-            ' too: input ends after 5 ms of silence.
-            While s.Poll(5000, SelectMode.SelectRead) AndAlso s.Available > 0
+            While s.Available > 0
                 s.Receive(buf, System.Math.Min(s.Available, buf.Length), SocketFlags.None)
             End While
         End If
@@ -177,7 +175,6 @@ Public Class NCDComponent
 
     Public Sub Sleep(ByVal ms As Integer)
         Thread.Sleep(ms)
-        If Application.OpenForms.Count > 0 Then Application.DoEvents()
     End Sub
 
     Private Sub Send(ByVal data() As Byte)
