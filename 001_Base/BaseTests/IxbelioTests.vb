@@ -83,14 +83,38 @@ Public Class IxbelioTests
                              Dim E = CType(D, frmIxbelioIIB_fusion_EDIT_EVENT)
                              E.txtEventDescription.Text = "Pump"
                              E.chkEventActive.Checked = True
-                             E.chkHour.Checked = True
-                             E.cmbHour.SelectedIndex = 7
                              E.cmbEvent.SelectedIndex = 1
+                             Assert.True(E.cmbHour.Enabled And E.cmbMinute.Enabled And E.cmbSecond.Enabled)
+                             E.cmbHour.SelectedIndex = 7 : E.cmbMinute.SelectedIndex = 30 : E.cmbSecond.SelectedIndex = 15
                              Click(E.OK)
                          End Sub)
                  Click(F.btnEditEvent)
                  Assert.Equal("* 0001 Pump", F.lstTimerEvent.Items(0).Text)
                  Assert.Equal("This Event is Active", F.Active.Text)
+
+                 ' Saved to a file named in the save dialog and to the controller (record 1), then
+                 ' read back from the file into an emptied list.
+                 Dim File As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".rte")
+                 Dialogs(Yes, Sub(D)
+                                  Controls(D).OfType(Of ComboBox).First(Function(C) C.GetType Is GetType(ComboBox) AndAlso C.DropDownStyle = ComboBoxStyle.DropDown).Text = File
+                                  Accept(D)
+                              End Sub, Yes)
+                 Click(F.btnTimerSave)
+                 Dim Sent = ReadRecord(Main, 1)
+                 Assert.Equal({&HE1, &H7, &H30, &H15}, {Sent(0), Sent(6), Sent(7), Sent(8)})
+                 Dialogs(Yes)
+                 Click(F.btnClearEvents)
+                 Dialogs(Accept)
+                 Click(F.btnTimerImport)
+                 IO.File.Delete(File)
+                 Dim Shown As String = ""
+                 Dialogs(Sub(D)
+                             Dim E = CType(D, frmIxbelioIIB_fusion_EDIT_EVENT)
+                             Shown = String.Join(",", E.txtEventDescription.Text, E.chkHour.Checked, E.chkMinute.Checked, E.chkSecond.Checked, E.cmbHour.SelectedIndex, E.cmbMinute.SelectedIndex, E.cmbSecond.SelectedIndex)
+                             D.Close()
+                         End Sub)
+                 Click(F.btnEditEvent)
+                 Assert.Equal("Pump,True,True,True,7,30,15", Shown)
              End Sub)
     End Sub
 

@@ -79,6 +79,7 @@ Partial Public Class frmIxbelioIIB_Fusion
             Dim frameData As New ConfigurationUtility.FrameData
             frameData.Description = "------------------> New Event: Double-Click to Edit"
             frameData.Init()
+            frameData.Frame(0) = &HE0 ' hour, minute and second must match: the editor keeps these flags
 
             Me.timerEvents.AddFrame(frameData)
 

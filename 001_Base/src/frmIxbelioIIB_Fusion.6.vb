@@ -274,6 +274,7 @@ Partial Public Class frmIxbelioIIB_Fusion
             ' already has.
             newItem.Description = "Event " + (timerEvents.Count + 1).ToString
             newItem.Init()
+            newItem.Frame(0) = &HE0 ' hour, minute and second must match: the editor keeps these flags
             timerEvents.AddFrame(newItem)
             FillList()
             ' This index is the last row, where the new frame is expected after FillList rebuilds
