@@ -117,6 +117,51 @@ namespace MirrorModulePairUtilityTests
 		}
 
 		[Fact]
+		public void EditWithATimeoutThatIsNoNumberSaysSoAndStaysOpen()
+		{
+			Select(mA);
+			string message = null;
+			bool stayed = false;
+			System.Windows.Forms.Timer timer = new System.Windows.Forms.Timer();
+			System.Windows.Forms.Timer closer = new System.Windows.Forms.Timer();
+			timer.Interval = closer.Interval = 100;
+			closer.Tick += (s, e) =>
+			{
+				foreach (Form form in Application.OpenForms)
+				{
+					if (form != mForm && !(form is frmSetting))
+					{
+						closer.Stop();
+						// Mono's message box keeps its text in this field.
+						message = (string)Member(form, "msgbox_text");
+						form.Close();
+						return;
+					}
+				}
+			};
+			timer.Tick += (s, e) =>
+			{
+				foreach (Form form in Application.OpenForms)
+				{
+					if (form is frmSetting)
+					{
+						timer.Stop();
+						closer.Start();
+						((TextBox)Member(form, "txtTimeout")).Text = "abc";
+						((Button)Member(form, "btnOK")).PerformClick();
+						stayed = form.Visible;
+						((Button)Member(form, "btnCancel")).PerformClick();
+						return;
+					}
+				}
+			};
+			timer.Start();
+			Click("btnEdit_Click");
+			Assert.Equal("Timeout must be a whole number.", message);
+			Assert.True(stayed);
+		}
+
+		[Fact]
 		public void PairMakesThemAPairWithTheFirstRowMaster()
 		{
 			Select(mA);

@@ -102,6 +102,16 @@ namespace MirrorModulePairUtility
 
 		private void btnOK_Click(object sender, EventArgs e)
 		{
+			foreach (TextBox box in new TextBox[] { txtPort1, txtPort2, txtPort3, txtPort4, txtTimeout })
+			{
+				int value;
+				if (!Int32.TryParse(box.Text, out value))
+				{
+					// Each box is added just after its label.
+					MessageBox.Show(this, Controls[Controls.IndexOf(box) - 1].Text + " must be a whole number.", Text);
+					return;
+				}
+			}
 			mInfo.Name = txtName.Text;
 			mInfo.RemoteMac = txtRemoteMac.Text;
 			mInfo.Server1 = txtServer1.Text;
