@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>The AD8 limiter panels, the I2C console, the contact-input board test and device identification.</summary>
+''' <summary>The AD8 limiter panels, the I2C console, the contact-input board test and stream, and device identification.</summary>
 Public Class InputScreensTests
 
     ''' <summary>Pumps the UI until Done holds (at most 10 s).</summary>
@@ -85,6 +85,22 @@ Public Class InputScreensTests
                  Assert.True(WaitFor(Function() F.R1.Text = "PASS" AndAlso F.R10.Text = "PASS"))
                  Assert.Equal("2", F.R2.Text)
                  Assert.Equal("9", F.R9.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InputStreamSendsTheSavedPacket()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 ' Each tick that gets no byte waits the read timeout; a short one keeps the UI turning
+                 ' should the stream stay silent.
+                 Main.NcdComponent1.ReadTimeOut = 200
+                 Dim F = Open(Of frmSCANSpon)(Main)
+                 F.CheckBox2.Checked = True
+                 Click(F.SaveSCANSet)
+                 Click(F.SponOn)
+                 ' Header, length, bank 1 (input 1 closed) and the sum, read one byte a second.
+                 Assert.True(WaitFor(Function() F.rxPacket.Text.Contains("170 4 1 175 ")))
              End Sub)
     End Sub
 

@@ -28,4 +28,24 @@ Public Class MainWindowTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub E3CDiscoveryListsTheControllerByNumberAndName()
+        OnUI(Sub()
+                 Dim F = Open(Of frmE3C)(Connect())
+                 Dim Found As String() = Nothing
+                 Dim Act As EventHandler = Nothing
+                 Act = Sub()
+                           Dim D = Application.OpenForms.OfType(Of frmE3CDiscovery).FirstOrDefault
+                           If D Is Nothing Then Return
+                           RemoveHandler Application.Idle, Act
+                           Click(D.Discover2)
+                           Found = D.Devices.Items.Cast(Of String).ToArray
+                           D.Close()
+                       End Sub
+                 AddHandler Application.Idle, Act
+                 Click(F.DiscoverE3C)
+                 Assert.Equal("010   RELAY CONTROLLER", Found(0))
+             End Sub)
+    End Sub
+
 End Class

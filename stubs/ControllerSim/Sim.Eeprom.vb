@@ -3,6 +3,8 @@ Partial Public Class Server
     ''' <summary>Configuration EEPROM: 0-255 the classic table (identity block 224-247), 256 up the
     ''' extended part that 254,55/254,56 reach (msb 0 is the same table).</summary>
     Private ee(65535 + 256) As Byte
+    Private factory() As Byte       ' the EEPROM as the data file gives it
+    Private deviceName As String = ""
     Private ReadOnly settings As New Dictionary(Of String, Integer())
     Private scratch(8) As Byte
     Private configUntil As DateTime
@@ -10,14 +12,15 @@ Partial Public Class Server
     Private current As Socket
     Private currentApi As Boolean
 
-    ''' <summary>Reads the data file: "key = v v v" lines, and "eeprom ADDR = b b b" rows that fill the
-    ''' EEPROM from ADDR on. # starts a comment.</summary>
+    ''' <summary>Reads the data file: "key = v v v" lines, "name = text", and "eeprom ADDR = b b b" rows
+    ''' that fill the EEPROM from ADDR on. # starts a comment.</summary>
     Private Sub LoadData(file As String)
         For Each line As String In System.IO.File.ReadAllLines(file)
             Dim s As String = line.Split("#"c)(0)
             Dim i As Integer = s.IndexOf("="c)
             If i < 0 Then Continue For
             Dim key As String = s.Substring(0, i).Trim().ToLowerInvariant()
+            If key = "name" Then deviceName = s.Substring(i + 1).Trim() : Continue For
             Dim values() As Integer = Array.ConvertAll(s.Substring(i + 1).Split(New Char() {" "c, ","c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries), Function(v) CInt(v))
             If key.StartsWith("eeprom ") Then
                 Dim a As Integer = CInt(key.Substring(7))
@@ -30,6 +33,7 @@ Partial Public Class Server
         Next
         e3c = Setting("e3c")
         baud = Setting("baud")
+        factory = CType(ee.Clone(), Byte())
     End Sub
 
     ''' <summary>Value number index of a "key = ..." line of the data file, 0 when missing.</summary>
@@ -90,7 +94,7 @@ Partial Public Class Server
                 If n = 2 Then reply = Enumerable.Range(0, 5).Select(Function(i) CByte(Setting("ident", i))).ToArray() : Return True
             Case 4 ' device type
                 If n = 2 Then reply = One(Setting("devicetype")) : Return True
-            Case 247 ' E3C number; 254,247,1|2: discovery records, ended by a record of device 0
+            Case 247 ' E3C number; 254,247,1|2: discovery records (2: with the name), ended by a record of device 0
                 If n = 2 Then reply = One(e3c) : Return True
                 If n = 3 AndAlso cmd(2) = 1 Then reply = New Byte() {85, CByte(e3c), CByte((85 + e3c) And 255), 85, 0, 85} : Return True
                 If n = 3 AndAlso cmd(2) = 2 Then
@@ -98,7 +102,7 @@ Partial Public Class Server
                     For Each d As Integer In {e3c, 0}
                         Dim sum As Integer = 86 + d
                         r.Add(86) : r.Add(CByte(d))
-                        For Each ch As Char In "SIMULATED DEVICE"
+                        For Each ch As Char In deviceName.PadRight(16).Substring(0, 16)
                             r.Add(CByte(AscW(ch))) : sum += AscW(ch)
                         Next
                         r.Add(CByte(sum And 255))
@@ -114,6 +118,13 @@ Partial Public Class Server
                 If n = 3 Then e3c = cmd(2) : Return True
             Case 249 ' disable all, no reply
                 If n = 2 Then Return True
+            Case 22 ' factory settings: attached banks (10), repetitions, character delay, test cycle (13-15) as the data file gives them
+                If n = 2 Then
+                    For Each a As Integer In {10, 13, 14, 15}
+                        ee(a) = factory(a)
+                    Next
+                    reply = One(85) : Return True
+                End If
             Case 168 ' baud code 1-7
                 If n = 2 Then reply = One(baud) : Return True
             Case 169

@@ -6,8 +6,38 @@ Partial Public Class Server
     Private reactorRun, ixbelioRun, remoteRun As Integer
     Private ReadOnly i2cMemory As New Dictionary(Of Integer, Byte())
     Private i2cPointer As Integer
+    Private streamRun As Integer
+    Private streamApi As Boolean
 
-    ' Counters start at their power-up values (EEPROM 808-823); timers stop; Reactor and Ixbelio run.
+    ''' <summary>Turns the spontaneous input stream on or off. While it is on (until the stand-in stops),
+    ''' every (speed + 1) x 100 ms (speed: EEPROM 128 bits 0-3) the connected client gets a packet as
+    ''' EEPROM 128 and 129 ask: header 170 and the packet's length (128 bit 32), the SCAN banks 1-8 whose
+    ''' bits are set in 129, the 8-bit sum of the bytes before it (128 bit 64).</summary>
+    Private Sub Stream(turnOn As Boolean)
+        streamRun += 1
+        If Not turnOn Then Return
+        Dim run As Integer = streamRun
+        Dim t As New Thread(Sub()
+                                While run = streamRun AndAlso (running OrElse listener Is Nothing)
+                                    Thread.Sleep(100 * ((ee(128) And 15) + 1))
+                                    Dim p As New List(Of Byte)
+                                    SyncLock state
+                                        If run <> streamRun Then Exit While
+                                        For b As Integer = 0 To 7
+                                            If (ee(129) And (1 << b)) <> 0 Then p.Add(CByte(Sensor("scan", b, False)))
+                                        Next
+                                        If (ee(128) And 32) <> 0 Then p.InsertRange(0, New Byte() {170, CByte(p.Count + If((ee(128) And 64) <> 0, 3, 2))})
+                                        If (ee(128) And 64) <> 0 Then p.Add(CByte(p.Sum(Function(v) CInt(v)) And 255))
+                                    End SyncLock
+                                    If p.Count > 0 Then Send(client, streamApi, p.ToArray())
+                                End While
+                            End Sub)
+        t.IsBackground = True
+        t.Start()
+    End Sub
+
+    ' Counters start at their power-up values (EEPROM 808-823); timers stop; Reactor and Ixbelio run;
+    ' the input stream runs if EEPROM 128 says so (bit 16).
     Private Sub ResetReactor()
         For i As Integer = 0 To 15
             counter(i) = ee(808 + i)
@@ -15,6 +45,7 @@ Partial Public Class Server
         Next
         If lifetime Is Nothing Then lifetime = Enumerable.Range(-1, 5).Select(Function(i) CLng(Setting("lifetime", i))).ToArray()
         reactorRun = 1 : ixbelioRun = 1 : remoteRun = Setting("remote")
+        streamApi = False : Stream((ee(128) And 16) <> 0)
     End Sub
 
     ''' <summary>Reading of input i of a sensor named in the data file ("ad8", "ad1216", "sonar",
@@ -215,7 +246,7 @@ Partial Public Class Server
                     If op < 158 OrElse op = 166 Then r.Add(CByte(v >> 2)) Else r.Add(CByte(v >> 8)) : r.Add(CByte(v And 255))
                 Next
             Case 175 ' SCAN bank b [,2]; 254,175,s,15|31[,2]: 16|32 banks; 254,175,0,1,1|2 report stream off/on
-                If n = 5 AndAlso cmd(3) = 1 Then reply = One(85) : Return True
+                If n = 5 AndAlso cmd(3) = 1 Then streamApi = currentApi : Stream(cmd(4) = 2) : reply = One(85) : Return True
                 Dim span As Integer = If(n >= 4 AndAlso (cmd(3) = 15 OrElse cmd(3) = 31), cmd(3) + 1, 1)
                 If n < 3 OrElse n > If(span > 1, 5, 4) OrElse (n = If(span > 1, 5, 4) AndAlso Not p2) Then Return False
                 For b As Integer = cmd(2) To cmd(2) + span - 1

@@ -7,6 +7,7 @@ Partial Public Class Server
     Private selectedBank As Integer = 1
     Private refresh As Integer = 1
     Private calibration As Integer
+    Private holiday As Boolean      ' holiday mode, taken from EEPROM 142 at power-up
 
     ' Power-up states of banks 1-32 are EEPROM 16-47 (ProXR), 48-79 (Ixbelio) and 80-111 (bit set = ProXR controls).
     Private Sub ResetRelays()
@@ -19,6 +20,8 @@ Partial Public Class Server
             Next
         Next
         If calibration = 0 Then calibration = System.Math.Max(100, Setting("calibration"))
+        holiday = ee(142) <> 0
+        held.Clear()
     End Sub
 
     Private Function Banks() As Integer
@@ -51,7 +54,7 @@ Partial Public Class Server
 
     ''' <summary>The Fusion status block (254,124,0,1) for banks 1-4: 0-3 ProXR state, 4-7 Reactor,
     ''' 8-11 Ixbelio, 12-15 ProXR controls, 16-19 Reactor controls, 20-23 and 24-27 the AND/OR masks
-    ''' (both set = AND, one = OR), 28 flags, 31 signal strength.</summary>
+    ''' (both set = AND, one = OR), 28 flags (4 = holiday mode), 31 signal strength.</summary>
     Private Function StatusBlock() As Byte()
         Dim s(31) As Byte
         For b As Integer = 1 To 4
@@ -66,8 +69,22 @@ Partial Public Class Server
                 End Select
             Next
         Next
+        If holiday Then s(28) = 4
         s(31) = CByte(Setting("rssi"))
         Return s
+    End Function
+
+    ''' <summary>What the relays of bank b actually do: each follows its owner's request (banks 1-4;
+    ''' the others follow ProXR).</summary>
+    Private Function Actual(b As Integer) As Byte
+        If b < 1 OrElse b > 4 Then Return relay(b)
+        Dim v As Integer = 0
+        For r As Integer = 0 To 7
+            Dim px As Integer = (relay(b) >> r) And 1, re As Integer = (reactorOn(b) >> r) And 1, ix As Integer = (ixbelioOn(b) >> r) And 1
+            Dim o() As Integer = {ix, px, re, ix And re, ix Or re}
+            v = v Or (o(owner(b, r)) << r)
+        Next
+        Return CByte(v)
     End Function
 
     Private Shared Function Reverse(v As Byte) As Byte
@@ -90,10 +107,10 @@ Partial Public Class Server
                 If n > 4 Then Return False
                 SetRelay(bank, (op - 100) Mod 8, op >= 108, If(n = 4, cmd(3), 0))
                 reply = If(n = 2, One(85), New Byte() {85, relay(System.Math.Max(1, bank))}) : Return True
-            Case 116 To 123 ' one relay: 0 off, 1 on
-                If n <= 3 OrElse cmd(3) = 1 Then reply = One((relay(bank) >> (op - 116)) And 1) : Return True
+            Case 116 To 123 ' one relay: 0 off, 1 on (ProXR's request; with a trailing 1 the actual state)
+                If n <= 3 OrElse cmd(3) = 1 Then reply = One((If(n = 4, Actual(bank), relay(bank)) >> (op - 116)) And 1) : Return True
             Case 124
-                If bank > 0 AndAlso (n <= 3 OrElse (n = 4 AndAlso cmd(3) = 1)) Then reply = One(relay(bank)) : Return True
+                If bank > 0 AndAlso (n <= 3 OrElse (n = 4 AndAlso cmd(3) = 1)) Then reply = One(If(n = 4, Actual(bank), relay(bank))) : Return True
                 If n = 3 Then reply = Block32(0, False) : Return True
                 If n = 4 AndAlso bank = 0 Then reply = If(cmd(3) = 1, StatusBlock(), Block32(cmd(3), False)) : Return True
             Case 129 To 132 ' all off / all on / invert / reverse
@@ -206,30 +223,66 @@ Partial Public Class Server
         Return False
     End Function
 
-    Private timerSet(15) As Integer
+    Private timerSet(15), timerRelay(15) As Integer
     Private timerRun As Integer
+    Private ReadOnly held As New Dictionary(Of Integer, DateTime)   ' relays held on by a timer, and until when
+
+    ''' <summary>Runs a timer of secs seconds on relay r (0 = relay 1 of bank 1): a duration timer holds
+    ''' the relay on until the time is up, a pulse timer pulses it (1 s) when the time is up. A later
+    ''' timer on the relay, or a cancel, takes over.</summary>
+    Private Sub Hold(r As Integer, secs As Integer, Optional pulse As Boolean = False)
+        Dim till As DateTime = DateTime.Now.AddSeconds(secs)
+        held(r) = till
+        If Not pulse Then SetRelay(r \ 8 + 1, r Mod 8, True)
+        Dim t As New Thread(Sub()
+                                Thread.Sleep(secs * 1000)
+                                For Each turnOn As Boolean In If(pulse, {True, False}, {False})
+                                    SyncLock state
+                                        If Not held.ContainsKey(r) OrElse held(r) <> till Then Return
+                                        SetRelay(r \ 8 + 1, r Mod 8, turnOn)
+                                        If Not turnOn Then held.Remove(r)
+                                    End SyncLock
+                                    Thread.Sleep(1000)
+                                Next
+                            End Sub)
+        t.IsBackground = True
+        t.Start()
+    End Sub
+
+    ''' <summary>Cancels the timers: the relays they hold go off.</summary>
+    Private Sub CancelTimers()
+        timerRun += 1
+        For Each r As Integer In held.Keys
+            SetRelay(r \ 8 + 1, r Mod 8, False)
+        Next
+        held.Clear()
+    End Sub
 
     ''' <summary>Relay timers and their calibration: 254,50,133 reads it (msb, lsb), 254,50,132,lsb,msb
-    ''' stores it; 254,50,90+t,h,m,s,t sets timer t; 254,50,131,mask lsb,msb starts the masked timers
-    ''' (0 cancels), 254,50,x,h,m,s,t (x &lt; 90) starts one: both answer 85, then send 90 (started)
-    ''' and 91 when the time is up. 254,50,134 cancels.</summary>
+    ''' stores it; 254,50,90+t,h,m,s,r sets timer t to hold relay r (0 = relay 1); 254,50,131,mask
+    ''' lsb,msb starts the masked timers (0 cancels), 254,50,x,h,m,s,r (x &lt; 90; 70 up: a pulse timer)
+    ''' starts one: both answer 85, then send 90 (started) and 91 when the time is up; each relay is on
+    ''' while its timer runs (a pulse timer's when it is up). 254,50,134 cancels.</summary>
     Private Function TryRelayTimers(cmd() As Byte, ByRef reply() As Byte) As Boolean
         Dim n As Integer = cmd.Length
         If n < 3 Then Return False
         Dim x As Integer = cmd(2)
         If n = 3 AndAlso x = 133 Then reply = New Byte() {CByte(calibration >> 8), CByte(calibration And 255)} : Return True
         If n = 5 AndAlso x = 132 Then calibration = cmd(3) + 256 * cmd(4) : Return True
-        If n = 3 AndAlso x = 134 Then timerRun += 1 : Return True
+        If n = 3 AndAlso x = 134 Then CancelTimers() : Return True
         If n = 3 AndAlso x = 135 Then reply = One(85) : Return True
         Dim secs As Integer = -1
-        If n = 7 AndAlso x >= 90 AndAlso x <= 105 Then timerSet(x - 90) = cmd(3) * 3600 + cmd(4) * 60 + cmd(5) : reply = One(85) : Return True
-        If n = 7 Then secs = cmd(3) * 3600 + cmd(4) * 60 + cmd(5)
+        If n = 7 AndAlso x >= 90 AndAlso x <= 105 Then
+            timerSet(x - 90) = cmd(3) * 3600 + cmd(4) * 60 + cmd(5) : timerRelay(x - 90) = cmd(6)
+            reply = One(85) : Return True
+        End If
+        If n = 7 Then secs = cmd(3) * 3600 + cmd(4) * 60 + cmd(5) : Hold(cmd(6), secs, x >= 70)
         If n = 5 AndAlso x = 131 Then
             Dim mask As Integer = cmd(3) + 256 * cmd(4)
             For t As Integer = 0 To 15
-                If (mask And (1 << t)) <> 0 Then secs = System.Math.Max(secs, timerSet(t))
+                If (mask And (1 << t)) <> 0 Then secs = System.Math.Max(secs, timerSet(t)) : Hold(timerRelay(t), timerSet(t))
             Next
-            If mask = 0 Then timerRun += 1 : reply = One(85) : Return True
+            If mask = 0 Then CancelTimers() : reply = One(85) : Return True
         End If
         If secs < 0 Then Return False
         timerRun += 1
