@@ -166,27 +166,40 @@ Public Class FusionPanelsTests
     End Sub
 
     <Fact>
-    Public Sub RemoteDevicesAreStoredAndTunnelSwitchesARemoteRelay()
+    Public Sub RemoteDeviceInRangeIsAddedAndTunnelReachesItsOwnState()
         OnUI(Sub()
                  Dim Main = Connect()
                  Dim F = Show(Of frmRemoteDevicesB)(Main)
                  F.SN3.Text = "0013A2F0"
-                 F.Act3.Checked = True
-                 F.Close()
-                 F = Show(Of frmRemoteDevicesB)(Main)
-                 Assert.Equal("0013A2F0", F.SN3.Text)
-                 Assert.True(F.Act3.Checked And F.Act3.Enabled)
-                 Assert.False(F.Act1.Enabled)
+                 Click(F.TestDevice3)
+                 Assert.Equal("Remote Device Not Accessible.", F.Status3.Text)
+                 F.SN3.Text = "40A1B2C3"
                  Click(F.TestDevice3)
                  Assert.Equal("Tunnel Built!", F.Status3.Text)
                  F.Close()
                  Dim T = Open(Of frmTunnel)(Main)
                  Assert.Equal({"Remote Device 2"}, T.LocalRemote1.Items.Cast(Of String).ToArray)
                  T.LocalRemote1.SelectedIndex = 0
-                 Assert.Equal("Turn Relay 4 On", T.btnProXRLiteTurnRelay4.Text)
+                 Assert.Equal("Turn Relay 1 Off", T.btnProXRLiteTurnRelay1.Text)
                  Click(T.btnProXRLiteTurnRelay4)
                  Assert.Equal("Turn Relay 4 Off", T.btnProXRLiteTurnRelay4.Text)
-                 Assert.Equal("Wireless Transmission was Successful.", T.Results.Text)
+                 ConfigurationUtility.NCDLib.WriteBytesAPI(Main.NcdComponent1, True, New Byte() {254, 124, 1})
+                 Assert.Equal(0, ConfigurationUtility.NCDLib.ReadByteAPI(Main.NcdComponent1, True))
+                 ' The main window over the tunnel reads the remote device's identity (serial 77).
+                 Dim Serial = -1
+                 Dim Tm As New Timer With {.Interval = 200}
+                 AddHandler Tm.Tick, Sub()
+                                         Dim W = Application.OpenForms.OfType(Of frmBASE).FirstOrDefault(Function(B) B IsNot Main AndAlso B.Visible)
+                                         If W Is Nothing Then Return
+                                         Tm.Stop()
+                                         Dim EE = ConfigurationUtility.NCDLib.ReadExtendedEEPROMonCPU(W.NcdComponent1, 233, 1)
+                                         If EE IsNot Nothing Then Serial = EE(0)
+                                         W.Close()
+                                     End Sub
+                 Tm.Start()
+                 Click(T.EnterTunnel)
+                 Assert.Equal(77, Serial)
+                 Assert.Equal(42, ConfigurationUtility.NCDLib.ReadExtendedEEPROMonCPU(Main.NcdComponent1, 233, 1)(0))
              End Sub)
     End Sub
 

@@ -53,6 +53,7 @@ Public Class ReactorTests
     End Sub
 
     Private Shared Sub Collector(ByVal R As frmReactor_V2, ByVal Body As Action(Of frmDataCollector))
+        NCDLib.StoreExtendedEEPROMonCPU(R.NCDComponent1, 131, {0}) ' UART not set for remote access: the local collector
         Modal(Of frmDataCollector)(Sub() Pick(R, "Step 2"), Body)
     End Sub
 

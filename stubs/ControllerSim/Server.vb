@@ -181,9 +181,10 @@ Partial Public Class Server
         If cmd.Length = 0 Then Return Nothing
         SyncLock state
             Try
+                If tunnel IsNot Nothing AndAlso Not Match(cmd, 0, 16, 255, 255, 255) Then Return tunnel.Dispatch(cmd, known)
                 If TryEeprom(cmd, reply) OrElse TryRelays(cmd, reply) OrElse TryTlee(cmd, reply) OrElse
                    TryReactor(cmd, reply) OrElse TryClock(cmd, reply) OrElse TryDimmers(cmd, reply) OrElse
-                   TrySecurity(cmd, reply) Then Return reply
+                   TrySecurity(cmd, reply) OrElse TryRemote(cmd, reply) Then Return reply
             Catch ex As Exception
             End Try
         End SyncLock

@@ -10,14 +10,16 @@ Partial Public Class Server
     Private current As Socket
     Private currentApi As Boolean
 
-    ''' <summary>Reads the data file: "key = v v v" lines, and "eeprom ADDR = b b b" rows that fill the
-    ''' EEPROM from ADDR on. # starts a comment.</summary>
+    ''' <summary>Reads the data file: "key = v v v" lines, "eeprom ADDR = b b b" rows that fill the
+    ''' EEPROM from ADDR on, and "device SERIAL = file" lines naming a remote device and the data file
+    ''' (beside this one) of its own state. # starts a comment.</summary>
     Private Sub LoadData(file As String)
         For Each line As String In System.IO.File.ReadAllLines(file)
             Dim s As String = line.Split("#"c)(0)
             Dim i As Integer = s.IndexOf("="c)
             If i < 0 Then Continue For
             Dim key As String = s.Substring(0, i).Trim().ToLowerInvariant()
+            If key.StartsWith("device ") Then remotes(key.Substring(7).Trim().ToUpperInvariant()) = New Server(Path.Combine(Path.GetDirectoryName(Path.GetFullPath(file)), s.Substring(i + 1).Trim())) : Continue For
             Dim values() As Integer = Array.ConvertAll(s.Substring(i + 1).Split(New Char() {" "c, ","c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries), Function(v) CInt(v))
             If key.StartsWith("eeprom ") Then
                 Dim a As Integer = CInt(key.Substring(7))

@@ -33,7 +33,8 @@ Partial Public Class Server
         Dim r() As Byte = Dispatch(src)
         If r Is Nothing OrElse r.Length > 2 Then Return 0
         If r.Length = 1 Then Return r(0)
-        If src(0) = 254 AndAlso (src(1) = 199 OrElse src(1) = 207 OrElse src(1) = 209) Then Return r(0) + 256 * r(1)
+        Dim k As Integer = If(src(0) = 15, 2, 0) ' a remote source: 15,device, then the device's command
+        If src(k) = 254 AndAlso (src(k + 1) = 199 OrElse src(k + 1) = 207 OrElse src(k + 1) = 209) Then Return r(0) + 256 * r(1)
         Return r(0) * 256 + r(1)
     End Function
 
@@ -168,10 +169,6 @@ Partial Public Class Server
                 If n = 3 AndAlso op = 255 Then Return True
             Case 236 ' key fob input: 236,1[,2]
                 If op = 1 AndAlso n <= 3 Then reply = One(Sensor("keyfob", 0, n = 3)) : Return True
-            Case 15 ' 15,device,command: a remote device marked present in the TLEE map (block 2032 + device\16)
-                ' answers the command as this controller would; an absent one does not answer
-                If n > 3 AndAlso Block(2032 + op \ 16)(op Mod 16) = 1 Then reply = Dispatch(cmd.Skip(2).ToArray())
-                Return n > 3
             Case 77 ' spontaneous wireless sensor
                 If n = 4 Then reply = One(Setting("wireless")) : Return True
         End Select
