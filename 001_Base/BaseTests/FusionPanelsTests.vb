@@ -85,6 +85,17 @@ Public Class FusionPanelsTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub SensorNodeRowListsItsSourcesAndShowsTheStoredOne()
+        OnUI(Sub()
+                 Dim F = Open(Of frmSensorNode)(Connect())
+                 ' Evaluator 2 of the stand-in's data reads AD8 input 2 at 10 bits.
+                 Dim DS2 = CType(F.GroupBox1.Controls("DS2"), ComboBox)
+                 Assert.Contains("AD8 Port 1 Input 8 (8-Bit)", DS2.Items.Cast(Of String))
+                 Assert.Equal("AD8 Port 1 Input 2 (10-Bit)", DS2.Text)
+             End Sub)
+    End Sub
+
     ''' <summary>Runs one Timer1 tick of the form now.</summary>
     Private Shared Sub Tick(ByVal F As Form, ByVal Timer1 As Timer)
         Timer1.Stop()

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>The AD8 limiter panels, the I2C console, the contact-input board test and device identification.</summary>
+''' <summary>The AD8 limiter panels, the I2C console, the sonar screen, the contact-input board test and device identification.</summary>
 Public Class InputScreensTests
 
     ''' <summary>Pumps the UI until Done holds (at most 10 s).</summary>
@@ -73,6 +73,30 @@ Public Class InputScreensTests
                  Click(F.SendI2C)
                  Assert.True(F._ERROR.Visible)
                  Assert.StartsWith("ERROR: I2C Device Did Not Acknowledge", F._ERROR.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub I2CConsoleReadsFromTheRegisterTyped()
+        OnUI(Sub()
+                 Dim F = Open(Of frmI2C)(Connect())
+                 F.TXBytes.Value = 4
+                 F.TX1.Text = "10" : F.TX2.Text = "11" : F.TX3.Text = "22"
+                 Click(F.SendI2C)
+                 F.TXBytes.Value = 2
+                 F.RXBytes.Value = 2
+                 Click(F.SendI2C)
+                 Assert.Equal({"11", "22"}, {F.RX1.Text, F.RX2.Text})
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SonarSingleReadShowsAValueAbove255()
+        OnUI(Sub()
+                 Dim F = Open(Of frmSONAR)(Connect())
+                 Click(F.Button7)
+                 Assert.Equal(336, F.Distance7.Value)
+                 Assert.Equal(" 336", F.RAW7.Text)
              End Sub)
     End Sub
 

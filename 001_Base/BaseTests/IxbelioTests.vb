@@ -153,6 +153,32 @@ Public Class IxbelioTests
     End Sub
 
     <Fact>
+    Public Sub LostKeysFillsTheKeyFields()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 ' Configuration mode for a minute, then a private and a public key stored.
+                 For Each Command As Byte() In {New Byte() {254, 33, 140, 86, 60}, New Byte() {70, 85, 240, 12, 111, 3, 1, 2, 3, 4, 5, 6, 7, 8, 36}, New Byte() {70, 85, 240, 12, 111, 2, 11, 12, 13, 14, 15, 16, 17, 18, 116}}
+                     NCDLib.WriteBytesAPI(Main.NcdComponent1, True, Command)
+                     NCDLib.ReadByteAPI(Main.NcdComponent1, True)
+                 Next
+                 Dim Keys As String() = Nothing, Failure As Exception = Nothing
+                 Dialogs(Sub(D)
+                             Dim C = CType(D, frmDeviceSecurityConfiguration)
+                             Try
+                                 Click(C.btnLostKeys)
+                                 Keys = {C.PriKey1.Text, C.PriKey8.Text, C.PubKey1.Text, C.PubKey8.Text, C.AuKey8.Text}
+                             Catch ex As Exception
+                                 Failure = ex
+                             End Try
+                             D.Close()
+                         End Sub)
+                 Click(Open(Of frmDeviceSecurity)(Main).BtnSetupSecurity)
+                 If Failure IsNot Nothing Then Throw Failure
+                 Assert.Equal({"1", "8", "11", "18", "0"}, Keys)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EventCollectionStoresCopiesSortsAndRoundTripsAFile()
         Dim Events As New FrameDataCollection
         Dim E As New FrameData

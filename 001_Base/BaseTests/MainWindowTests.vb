@@ -28,4 +28,35 @@ Public Class MainWindowTests
              End Sub)
     End Sub
 
+    ''' <summary>Each relay-board test screen, paused until a tick has passed, steps bank 1 again once resumed.</summary>
+    <Fact>
+    Public Sub RelayBoardTestsGoOnSteppingAfterResume()
+        OnUI(Sub()
+                 Dim Main As frmBASE = Connect()
+                 Dim Bank1 = Function() As Integer
+                                 Threading.Thread.Sleep(30) ' a raw command of the screens ends with 20 ms of quiet
+                                 Return Main.NcdComponent1.R8xPro.GetStatusOfAllRelays()
+                             End Function
+                 Dim Until As Date
+                 For Each Name In {"frmR1xR2x_Quality", "frmR8xR4x_Quality", "frmZR1xZR2x_Quality"}
+                     Dim F = Main.OpenScreen(Name)
+                     F.Show()
+                     Dim Pause = F.Controls.Find("Pause", True)(0)
+                     Click(Pause)
+                     Until = Now.AddMilliseconds(500)
+                     While Now < Until
+                         Application.DoEvents()
+                     End While
+                     Dim Paused As Integer = Bank1()
+                     Click(Pause)
+                     Until = Now.AddSeconds(5)
+                     While Bank1() = Paused AndAlso Now < Until
+                         Application.DoEvents()
+                     End While
+                     Assert.NotEqual(Paused, Bank1())
+                     F.Close()
+                 Next
+             End Sub)
+    End Sub
+
 End Class

@@ -330,7 +330,7 @@ Public Class frmDeviceSecurityConfiguration
         ' Same one-second timeout as key generation, restored after the read.
         NCDComponent1.ReadTimeOut = 1000
         ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte(5) {70, 85, &HF0, 12, 111, 5})
-        DataReturned = ConfigurationUtility.NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 23)
+        DataReturned = ConfigurationUtility.NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 24)
         ' When nothing is read, the fields keep their current values and no message is shown.
         If Not DataReturned Is Nothing Then
             Check = CInt(DataReturned(0))

@@ -28,7 +28,7 @@ Partial Public Class frmI2C
             comm1(3) = myAdr
             comm1(TempTransmitBytes + 4 - 1) = TempReceiveBytes  'Number of data bytes to receive
 
-            For i = 1 To TempTransmitBytes - 2
+            For i = 1 To TempTransmitBytes - 1
                 comm1(i + 3) = CByte(Int(txArray(i).Text))
             Next
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, comm1)

@@ -257,7 +257,7 @@ Public Class frmR1xR2x_Quality
             Pause.Text = "Resume Relay Test"
         Else
             Pause.Text = "Pause Relay Test"
-
+            Timer1.Enabled = True
         End If
 
     End Sub

@@ -273,6 +273,7 @@ Public Class frmR8xR4x_Quality
             Pause.Text = "Resume Relay Test"
         Else
             Pause.Text = "Pause Relay Test"
+            Timer1.Enabled = True
         End If
     End Sub
 

@@ -228,6 +228,7 @@ Public Class frmSONAR
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         DisableInterface()
+        Distance1.Maximum = 512
         Do
             'ASK FOR RAW VALUE
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HBC, &H65})
@@ -247,6 +248,7 @@ Public Class frmSONAR
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         DisableInterface()
+        Distance2.Maximum = 512
         'ASK FOR RAW VALUE FROM SENSOR
         Do
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HBC, &H66})
@@ -266,6 +268,7 @@ Public Class frmSONAR
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         DisableInterface()
+        Distance3.Maximum = 512
         'ASK FOR RAW VALUE FROM SENSOR
         Do
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HBC, &H67})
@@ -286,6 +289,7 @@ Public Class frmSONAR
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         DisableInterface()
+        Distance4.Maximum = 512
         'ASK FOR RAW VALUE FROM SENSOR
         Do
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HBC, &H68})
@@ -306,6 +310,7 @@ Public Class frmSONAR
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         DisableInterface()
+        Distance5.Maximum = 512
         'ASK FOR RAW VALUE FROM SENSOR
         Do
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HBC, &H69})
@@ -326,6 +331,7 @@ Public Class frmSONAR
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         DisableInterface()
+        Distance6.Maximum = 512
         'ASK FOR RAW VALUE FROM SENSOR
         Do
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HBC, &H6A})
@@ -346,6 +352,7 @@ Public Class frmSONAR
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         DisableInterface()
+        Distance7.Maximum = 512
         'ASK FOR RAW VALUE FROM SENSOR
         Do
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HBC, &H6B})
@@ -366,6 +373,7 @@ Public Class frmSONAR
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         DisableInterface()
+        Distance8.Maximum = 512
         'ASK FOR RAW VALUE FROM SENSOR
         Do
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HBC, &H6C})

@@ -1009,6 +1009,7 @@ Public Class frmSensorNode 'Push Notification Setup
         Dim i As Integer
 
         For i = 0 To Select1D
+            DataSources(Menu).Items.Add(Item(i))
         Next
 
     End Sub

@@ -101,7 +101,7 @@ Public Class frmZR1xZR2x_Quality
     ''' <summary>
     ''' The timer is stopped on entry and restarted only after the three bytes are written, so ticks
     ''' never overlap. While the button reads "Resume Relay Test" the tick returns early and leaves
-    ''' the timer stopped.
+    ''' the timer stopped until Pause_Click resumes the test.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
         Timer1.Enabled = False
@@ -220,6 +220,7 @@ Public Class frmZR1xZR2x_Quality
             Pause.Text = "Resume Relay Test"
         Else
             Pause.Text = "Pause Relay Test"
+            Timer1.Enabled = True
         End If
     End Sub
 End Class

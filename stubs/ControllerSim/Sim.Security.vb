@@ -35,10 +35,10 @@ Partial Public Class Server
                     Array.Copy(authKey, reply, 8)
                     Return True
                 End If
-            Case 5 ' lost keys: private, public and authentication key (23 bytes); 0 once secured
+            Case 5 ' lost keys: private, public and authentication key (24 bytes); 0 once secured
                 If n = 6 Then
                     If ee(234) <> 0 Then reply = One(0) : Return True
-                    reply = privateKey.Concat(publicKey).Concat(authKey.Take(7)).ToArray() : Return True
+                    reply = privateKey.Concat(publicKey).Concat(authKey).ToArray() : Return True
                 End If
             Case 8 ' secure the device for good
                 If n = 6 Then ee(234) = 1 : reply = One(85) : Return True
