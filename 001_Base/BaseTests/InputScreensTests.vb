@@ -1,10 +1,6 @@
 Imports System.Reflection
 
-<<<<<<< HEAD
-''' <summary>The AD8 limiter panels, the I2C console, the contact-input board test and stream, and device identification.</summary>
-=======
-''' <summary>The AD8 limiter panels, the I2C console, the sonar screen, the contact-input board test and device identification.</summary>
->>>>>>> issue18
+''' <summary>The AD8 limiter panels, the I2C console, the sonar screen, the contact-input board test and stream, and device identification.</summary>
 Public Class InputScreensTests
 
     ''' <summary>Pumps the UI until Done holds (at most 10 s).</summary>
