@@ -29,9 +29,10 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub E3CDiscoveryListsTheControllerByNumberAndName()
+    Public Sub E3CDiscoveryListsTheControllerAndPickingItSetsItsNumber()
         OnUI(Sub()
                  Dim F = Open(Of frmE3C)(Connect())
+                 ConfigurationUtility.NCDLib.WriteBytesAPI(F.NCDComponent1, F.UsingAPI, 254, 255, 23) ' store E3C number 23
                  Dim Found As String() = Nothing
                  Dim Act As EventHandler = Nothing
                  Act = Sub()
@@ -40,11 +41,14 @@ Public Class MainWindowTests
                            RemoveHandler Application.Idle, Act
                            Click(D.Discover2)
                            Found = D.Devices.Items.Cast(Of String).ToArray
+                           D.Devices.SelectedIndex = 0
                            D.Close()
                        End Sub
                  AddHandler Application.Idle, Act
                  Click(F.DiscoverE3C)
-                 Assert.Equal("010   RELAY CONTROLLER", Found(0))
+                 Assert.Equal("023   RELAY CONTROLLER", Found(0))
+                 Assert.Equal(23, F.E3C.Value)
+                 Assert.Equal("23", F.TextBox3.Text)
              End Sub)
     End Sub
 

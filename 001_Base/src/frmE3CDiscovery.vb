@@ -140,8 +140,8 @@ Public Class frmE3CDiscovery
 
     Private Sub Devices_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Devices.SelectedIndexChanged
 
-        frmE3C.E3C.Value = 10
-        frmE3C.TextBox3.Text = "10"
+        frmE3C.E3C.Value = CInt(Devices.Text.Substring(0, 3))
+        frmE3C.TextBox3.Text = frmE3C.E3C.Value.ToString
 
     End Sub
 
