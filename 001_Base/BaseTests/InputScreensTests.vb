@@ -113,7 +113,7 @@ Public Class InputScreensTests
     End Sub
 
     <Fact>
-    Public Sub InputStreamSendsTheSavedPacket()
+    Public Sub InputStreamSendsTheSavedPacketUntilTheWindowCloses()
         OnUI(Sub()
                  Dim Main = Connect()
                  ' Each tick that gets no byte waits the read timeout; a short one keeps the UI turning
@@ -125,6 +125,12 @@ Public Class InputScreensTests
                  Click(F.SponOn)
                  ' Header, length, bank 1 (input 1 closed) and the sum, read one byte a second.
                  Assert.True(WaitFor(Function() F.rxPacket.Text.Contains("170 4 1 175 ")))
+                 ' Closing turns the stream off: once what came before the Off (a packet, its 85) is dropped,
+                 ' nothing more comes.
+                 F.Close()
+                 Threading.Thread.Sleep(300)
+                 Main.NcdComponent1.Purge()
+                 Assert.Equal(-1, Main.NcdComponent1.ReadByte)
              End Sub)
     End Sub
 

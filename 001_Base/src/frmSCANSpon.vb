@@ -6,9 +6,10 @@ Public Class frmSCANSpon
     Dim ByteCount As Integer = 0
 
     Private Sub frmSCANSpon_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Stops Tick from reading the port or writing to rxPacket after the window closes. Nothing
-        ' is sent to the controller here.
+        ' Stops Tick from reading the port or writing to rxPacket after the window closes, and turns
+        ' the spontaneous output off, as the window's note says.
         Timer1.Enabled = False
+        SponOff_Click(Nothing, Nothing)
     End Sub
 
     Private Sub frmDeviceMemory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
