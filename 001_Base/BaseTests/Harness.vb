@@ -55,6 +55,16 @@ Public Module Harness
         Return F
     End Function
 
+    ''' <summary>Pumps the UI until Done holds (at most 10 s).</summary>
+    Public Function WaitFor(ByVal Done As Func(Of Boolean)) As Boolean
+        Dim Until As Date = Now.AddSeconds(10)
+        Do Until Done() OrElse Now > Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return Done()
+    End Function
+
     ''' <summary>Raises the control's Click as a user's click does, then lets the form catch up.</summary>
     Public Sub Click(ByVal C As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(C, {EventArgs.Empty})

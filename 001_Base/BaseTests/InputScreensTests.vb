@@ -3,16 +3,6 @@ Imports System.Reflection
 ''' <summary>The AD8 limiter panels, the I2C console, the sonar screen, the contact-input board test and stream, and device identification.</summary>
 Public Class InputScreensTests
 
-    ''' <summary>Pumps the UI until Done holds (at most 10 s).</summary>
-    Private Shared Function WaitFor(ByVal Done As Func(Of Boolean)) As Boolean
-        Dim Until As Date = Now.AddSeconds(10)
-        Do Until Done() OrElse Now > Until
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-        Return Done()
-    End Function
-
     <Fact>
     Public Sub LimiterPanelReadsTheEightAD8Inputs()
         OnUI(Sub()

@@ -73,10 +73,7 @@ Public Class MainWindowTests
                      End While
                      Dim Paused As Integer = Bank1()
                      Click(Pause)
-                     Until = Now.AddSeconds(5)
-                     While Bank1() = Paused AndAlso Now < Until
-                         Application.DoEvents()
-                     End While
+                     WaitFor(Function() Bank1() <> Paused)
                      Assert.NotEqual(Paused, Bank1())
                      F.Close()
                  Next
