@@ -32,11 +32,13 @@ Public Class frmDeviceIdentification
 
 
 
+    End Sub
+
+    Private Sub frmDeviceIdentification_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Reading runs on a worker thread so the dialog stays responsive; all control updates go
-        ' through UpdateGUIFromThread.
+        ' through UpdateGUIFromThread. Started once the window is shown, so no update runs inside its Show on Mono.
         Dim ReadEEPROM As New System.Threading.Thread(AddressOf LoadEEPROM)
         ReadEEPROM.Start()
-
     End Sub
 
     Public Sub LoadEEPROM()
