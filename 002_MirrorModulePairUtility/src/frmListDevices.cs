@@ -100,9 +100,13 @@ namespace MirrorModulePairUtility
 
 		private void UpdateListView()
 		{
-			// Selection is restored by row position, not by device, so it can land on another
-			// device after the rebuild reorders rows.
-			ArrayList list = new ArrayList(listViewDevices.SelectedIndices);
+			// Selection is restored by device MAC, so it follows the device when the rebuild
+			// reorders rows.
+			ArrayList list = new ArrayList();
+			foreach (ListViewItem sel in listViewDevices.SelectedItems)
+			{
+				list.Add(sel.SubItems[2].Text);
+			}
 			this.PairedDevices();
 			listViewDevices.Items.Clear();
 			for (int i = 0; i < mPairedList.Count; i++)
@@ -127,12 +131,11 @@ namespace MirrorModulePairUtility
 				ListViewItem item2 = new ListViewItem(val);
 				listViewDevices.Items.Add(item2);
 			}
-			for (int k = 0; k < list.Count; k++)
+			for (int k = 0; k < listViewDevices.Items.Count; k++)
 			{
-				int index = (int)list[k];
-				if (index < listViewDevices.Items.Count)
+				if (list.Contains(listViewDevices.Items[k].SubItems[2].Text))
 				{
-					listViewDevices.Items[index].Selected = true;
+					listViewDevices.Items[k].Selected = true;
 				}
 			}
 		}
