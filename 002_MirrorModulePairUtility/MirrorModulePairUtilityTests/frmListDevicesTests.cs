@@ -175,6 +175,30 @@ namespace MirrorModulePairUtilityTests
 		}
 
 		[Fact]
+		public void SelectionStaysOnItsDeviceWhenAPairMovesAhead()
+		{
+			Device third = new Device("127.0.0.2", "00:08:DC:00:00:03", 13000, 13001);
+			third.Start();
+			try
+			{
+				WaitFor(() => List.Items.Count == 3);
+				Device first = List.Items[0].Text == "::1" ? mB : mA;
+				Device second = first == mA ? mB : mA;
+				Select(second);
+				// The first and third rows' modules report each other as partner, so the pair
+				// is listed first and the second row's module moves to the last row.
+				first.Fields[3] = third.Fields[1];
+				third.Fields[3] = first.Fields[1];
+				WaitFor(() => ((ArrayList)Member(mForm, "mPairedList")).Count == 2);
+				Assert.Equal(second.Fields[1], List.SelectedItems[0].SubItems[2].Text);
+			}
+			finally
+			{
+				third.Stop();
+			}
+		}
+
+		[Fact]
 		public void PairWithFactorySettingGivesBothTheFactoryServers()
 		{
 			Select(mA);
