@@ -231,8 +231,8 @@ namespace MirrorModulePairUtility
 			// The UTF-8 settings text goes out behind a leading byte of 2.
 			buf[0] = 2;
 			Array.Copy(data, 0, buf, 1, data.Length);
-			byte[] recBuf = this.EncodeData(buf);
-			tcp.StartCommunication(recBuf);
+			byte[] frame = this.EncodeData(buf);
+			tcp.StartCommunication(frame);
 			tcp.Stop();
 		}
 
