@@ -187,5 +187,5 @@ namespace MirrorModulePairUtility
 
 namespace ALDEREL
 {
-    public delegate void UpdateMessageHandler(MirrorModulePairUtility.MirrorDeviceInfo mac);
+    public delegate void UpdateMessageHandler(MirrorModulePairUtility.MirrorDeviceInfo info);
 }
