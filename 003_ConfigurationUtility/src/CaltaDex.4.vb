@@ -342,7 +342,7 @@ Partial Public Class NCDLib
             End If
             Dim rtn As Byte = v
             Dim mask As Byte = CByte(1 << pos)
-            rtn = CByte(v And mask)
+            rtn = v And mask
             If rtn > 0 Then rtn = 1
             Return rtn
         End Function
