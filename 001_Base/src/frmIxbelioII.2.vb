@@ -28,301 +28,301 @@ Partial Public Class frmIxbelioII
         TEvent.Frame(2) = 48
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 3
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2030 Spring"
         TEvent.Frame(2) = 48
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 16
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2029 Fall"
         TEvent.Frame(2) = 41
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 4
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2029 Spring"
         TEvent.Frame(2) = 41
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 17
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2028 Fall"
         TEvent.Frame(2) = 40
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 5
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2028 Spring"
         TEvent.Frame(2) = 40
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 18
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2027 Fall"
         TEvent.Frame(2) = 39
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 7
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2027 Spring"
         TEvent.Frame(2) = 39
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 20
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2026 Fall"
         TEvent.Frame(2) = 38
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 1
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2026 Spring"
         TEvent.Frame(2) = 38
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 8
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2025 Fall"
         TEvent.Frame(2) = 37
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 2
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2025 Spring"
         TEvent.Frame(2) = 37
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 9
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2024 Fall"
         TEvent.Frame(2) = 36
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 3
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2024 Spring"
         TEvent.Frame(2) = 36
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 16
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2023 Fall"
         TEvent.Frame(2) = 35
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 5
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2023 Spring"
         TEvent.Frame(2) = 35
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 18
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2022 Fall"
         TEvent.Frame(2) = 34
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 6
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2022 Spring"
         TEvent.Frame(2) = 34
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 19
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2021 Fall"
         TEvent.Frame(2) = 33
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 7
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2021 Spring"
         TEvent.Frame(2) = 33
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 20
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2020 Fall"
         TEvent.Frame(2) = 32
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 1
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2020 Spring"
         TEvent.Frame(2) = 32
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 8
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2019 Fall"
         TEvent.Frame(2) = 25
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 3
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2019 Spring"
         TEvent.Frame(2) = 25
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 16
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2018 Fall"
         TEvent.Frame(2) = 24
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 4
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2018 Spring"
         TEvent.Frame(2) = 24
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 17
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2017 Fall"
         TEvent.Frame(2) = 23
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 5
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2017 Spring"
         TEvent.Frame(2) = 23
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 18
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2016 Fall"
         TEvent.Frame(2) = 22
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 6
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2016 Spring"
         TEvent.Frame(2) = 22
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 19
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2015 Fall"
         TEvent.Frame(2) = 21
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 1
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2015 Spring"
         TEvent.Frame(2) = 21
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 8
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2014 Fall"
         TEvent.Frame(2) = 20
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 2
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2014 Spring"
         TEvent.Frame(2) = 20
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 9
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2013 Fall"
         TEvent.Frame(2) = 19
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 3
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2013 Spring"
         TEvent.Frame(2) = 19
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 16
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2012 Fall"
         TEvent.Frame(2) = 18
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 4
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2012 Spring"
         TEvent.Frame(2) = 18
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 17
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2011 Fall"
         TEvent.Frame(2) = 17
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 6
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2011 Spring"
         TEvent.Frame(2) = 17
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 19
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2010 Fall"
         TEvent.Frame(2) = 16
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 7
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2010 Spring"
         TEvent.Frame(2) = 16
         TEvent.Frame(3) = 3
         TEvent.Frame(4) = 20
-        TEvent.Frame(9) = 8
+        TEvent.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, TEvent)
 
         TEvent.Description = "DST Event 2009 Fall"
         TEvent.Frame(2) = 9
         TEvent.Frame(3) = 17
         TEvent.Frame(4) = 1
-        TEvent.Frame(9) = 9
+        TEvent.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, TEvent)
 
         FillList()
@@ -350,7 +350,7 @@ Partial Public Class frmIxbelioII
             Value = timerEvents.GetFrame(IIdx).Frame(9)
             ' Any frame whose byte 9 is 9 or 8 is removed, not only the ones AddDST inserted.
             ' AddDST marks Fall entries with 9 and Spring entries with 8.
-            If Value = 9 Or Value = 8 Then timerEvents.DeleteFrame(IIdx)
+            If Value = DST_BACKWARD Or Value = DST_FORWARD Then timerEvents.DeleteFrame(IIdx)
         Next
         FillList()
         labelEventCount.Text = String.Format("{0} Events in List", lstTimerEvent.Items.Count)

@@ -37,7 +37,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(4) = 3
         ' Fall entries carry 9 in Frame(9) and Spring entries carry 8. DSTClear_Click removes
         ' events by exactly these two values, so they must stay in step.
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         ' Every entry goes in at index 0, so each one pushes the earlier ones down. The last one
         ' inserted, 2009 Fall, ends up first, and the preset block reads oldest to newest ahead of
@@ -48,7 +48,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 48
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 16
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -58,7 +58,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 41
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 4
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -66,7 +66,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 41
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 17
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -76,7 +76,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 40
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 5
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -84,7 +84,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 40
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 18
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -94,7 +94,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 39
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 7
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -102,7 +102,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 39
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 20
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -112,7 +112,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 38
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 1
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -120,7 +120,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 38
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 8
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -130,7 +130,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 37
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 2
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -138,7 +138,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 37
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 9
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -148,7 +148,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 36
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 3
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -156,7 +156,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 36
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 16
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -166,7 +166,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 35
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 5
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -174,7 +174,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 35
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 18
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -184,7 +184,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 34
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 6
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -192,7 +192,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 34
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 19
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -202,7 +202,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 33
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 7
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -210,7 +210,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 33
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 20
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -220,7 +220,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 32
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 1
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -228,7 +228,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 32
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 8
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -238,7 +238,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 25
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 3
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -246,7 +246,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 25
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 16
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -256,7 +256,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 24
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 4
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -264,7 +264,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 24
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 17
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -274,7 +274,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 23
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 5
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -282,7 +282,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 23
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 18
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -292,7 +292,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 22
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 6
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -300,7 +300,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 22
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 19
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -310,7 +310,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 21
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 1
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -318,7 +318,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 21
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 8
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -328,7 +328,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 20
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 2
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -336,7 +336,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 20
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 9
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -346,7 +346,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 19
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 3
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -354,7 +354,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 19
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 16
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -364,7 +364,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 18
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 4
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -372,7 +372,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 18
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 17
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -382,7 +382,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 17
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 6
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -390,7 +390,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 17
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 19
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -400,7 +400,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 16
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 7
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -408,7 +408,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 16
         newEvent.Frame(3) = 3
         newEvent.Frame(4) = 20
-        newEvent.Frame(9) = 8
+        newEvent.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -418,7 +418,7 @@ Partial Public Class frmIxbelioIIB
         newEvent.Frame(2) = 9
         newEvent.Frame(3) = 17
         newEvent.Frame(4) = 1
-        newEvent.Frame(9) = 9
+        newEvent.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, newEvent)
 
@@ -447,7 +447,7 @@ Partial Public Class frmIxbelioIIB
         For count As Integer = timerEvents.Count - 1 To 0 Step -1
             Dim evnt As Integer
             evnt = timerEvents.GetFrame(count).Frame(9)
-            If evnt = 9 Or evnt = 8 Then
+            If evnt = DST_BACKWARD Or evnt = DST_FORWARD Then
                 timerEvents.DeleteFrame(count)
             End If
         Next

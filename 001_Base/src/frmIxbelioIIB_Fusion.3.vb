@@ -613,7 +613,7 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(4) = 3
         ' Byte 9 marks the entry type: 9 on every Fall entry and 8 on every Spring entry. DSTClear
         ' finds DST events by these two values.
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         ' Every entry is inserted at index 0, latest first, so after the last insert the list
         ' starts with 2009 Fall and the years run upward.
         timerEvents.Insert(0, Frame)
@@ -622,28 +622,28 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(2) = 48
         Frame.Frame(3) = 3
         Frame.Frame(4) = 16
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2029 Fall"
         Frame.Frame(2) = 41
         Frame.Frame(3) = 17
         Frame.Frame(4) = 4
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2029 Spring"
         Frame.Frame(2) = 41
         Frame.Frame(3) = 3
         Frame.Frame(4) = 17
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2028 Fall"
         Frame.Frame(2) = 40
         Frame.Frame(3) = 17
         Frame.Frame(4) = 5
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, Frame)
 
@@ -651,14 +651,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(2) = 40
         Frame.Frame(3) = 3
         Frame.Frame(4) = 18
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2027 Fall"
         Frame.Frame(2) = 39
         Frame.Frame(3) = 17
         Frame.Frame(4) = 7
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, Frame)
 
@@ -666,14 +666,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(2) = 39
         Frame.Frame(3) = 3
         Frame.Frame(4) = 20
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2026 Fall"
         Frame.Frame(2) = 38
         Frame.Frame(3) = 17
         Frame.Frame(4) = 1
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, Frame)
 
@@ -681,14 +681,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(2) = 38
         Frame.Frame(3) = 3
         Frame.Frame(4) = 8
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2025 Fall"
         Frame.Frame(2) = 37
         Frame.Frame(3) = 17
         Frame.Frame(4) = 2
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, Frame)
 
@@ -696,7 +696,7 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(2) = 37
         Frame.Frame(3) = 3
         Frame.Frame(4) = 9
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
 
@@ -704,98 +704,98 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(2) = 36
         Frame.Frame(3) = 17
         Frame.Frame(4) = 3
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2024 Spring"
         Frame.Frame(2) = 36
         Frame.Frame(3) = 3
         Frame.Frame(4) = 16
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2023 Fall"
         Frame.Frame(2) = 35
         Frame.Frame(3) = 17
         Frame.Frame(4) = 5
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2023 Spring"
         Frame.Frame(2) = 35
         Frame.Frame(3) = 3
         Frame.Frame(4) = 18
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2022 Fall"
         Frame.Frame(2) = 34
         Frame.Frame(3) = 17
         Frame.Frame(4) = 6
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2022 Spring"
         Frame.Frame(2) = 34
         Frame.Frame(3) = 3
         Frame.Frame(4) = 19
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2021 Fall"
         Frame.Frame(2) = 33
         Frame.Frame(3) = 17
         Frame.Frame(4) = 7
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2021 Spring"
         Frame.Frame(2) = 33
         Frame.Frame(3) = 3
         Frame.Frame(4) = 20
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2020 Fall"
         Frame.Frame(2) = 32
         Frame.Frame(3) = 17
         Frame.Frame(4) = 1
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2020 Spring"
         Frame.Frame(2) = 32
         Frame.Frame(3) = 3
         Frame.Frame(4) = 8
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2019 Fall"
         Frame.Frame(2) = 25
         Frame.Frame(3) = 17
         Frame.Frame(4) = 3
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2019 Spring"
         Frame.Frame(2) = 25
         Frame.Frame(3) = 3
         Frame.Frame(4) = 16
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2018 Fall"
         Frame.Frame(2) = 24
         Frame.Frame(3) = 17
         Frame.Frame(4) = 4
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2018 Spring"
         Frame.Frame(2) = 24
         Frame.Frame(3) = 3
         Frame.Frame(4) = 17
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
 
@@ -804,7 +804,7 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(2) = 23
         Frame.Frame(3) = 17
         Frame.Frame(4) = 5
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, Frame)
 
@@ -812,14 +812,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(2) = 23
         Frame.Frame(3) = 3
         Frame.Frame(4) = 18
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2016 Fall"
         Frame.Frame(2) = 22
         Frame.Frame(3) = 17
         Frame.Frame(4) = 6
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, Frame)
 
@@ -827,14 +827,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(2) = 22
         Frame.Frame(3) = 3
         Frame.Frame(4) = 19
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2015 Fall"
         Frame.Frame(2) = 21
         Frame.Frame(3) = 17
         Frame.Frame(4) = 1
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, Frame)
 
@@ -842,14 +842,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(2) = 21
         Frame.Frame(3) = 3
         Frame.Frame(4) = 8
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2014 Fall"
         Frame.Frame(2) = 20
         Frame.Frame(3) = 17
         Frame.Frame(4) = 2
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
 
         timerEvents.Insert(0, Frame)
 
@@ -857,63 +857,63 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(2) = 20
         Frame.Frame(3) = 3
         Frame.Frame(4) = 9
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2013 Fall"
         Frame.Frame(2) = 19
         Frame.Frame(3) = 17
         Frame.Frame(4) = 3
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2013 Spring"
         Frame.Frame(2) = 19
         Frame.Frame(3) = 3
         Frame.Frame(4) = 16
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2012 Fall"
         Frame.Frame(2) = 18
         Frame.Frame(3) = 17
         Frame.Frame(4) = 4
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2012 Spring"
         Frame.Frame(2) = 18
         Frame.Frame(3) = 3
         Frame.Frame(4) = 17
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2011 Fall"
         Frame.Frame(2) = 17
         Frame.Frame(3) = 17
         Frame.Frame(4) = 6
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2011 Spring"
         Frame.Frame(2) = 17
         Frame.Frame(3) = 3
         Frame.Frame(4) = 19
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2010 Fall"
         Frame.Frame(2) = 16
         Frame.Frame(3) = 17
         Frame.Frame(4) = 7
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
         Frame.Description = "DST Event 2010 Spring"
         Frame.Frame(2) = 16
         Frame.Frame(3) = 3
         Frame.Frame(4) = 20
-        Frame.Frame(9) = 8
+        Frame.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, Frame)
 
 
@@ -921,7 +921,7 @@ Partial Public Class frmIxbelioIIB_Fusion
         Frame.Frame(2) = 9
         Frame.Frame(3) = 17
         Frame.Frame(4) = 1
-        Frame.Frame(9) = 9
+        Frame.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, Frame)
 
 
@@ -948,7 +948,7 @@ Partial Public Class frmIxbelioIIB_Fusion
             nType = timerEvents.GetFrame(i).Frame(9)
 
             ' Removes every frame whose byte 9 is 8 or 9, whether or not AddDST created it.
-            If nType = 9 Or nType = 8 Then
+            If nType = DST_BACKWARD Or nType = DST_FORWARD Then
                 timerEvents.DeleteFrame(i)
             End If
         Next

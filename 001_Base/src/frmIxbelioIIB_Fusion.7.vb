@@ -29,7 +29,7 @@ Partial Public Class frmIxbelioIIB_Fusion
 
         ' Byte 9 tags the event as Fall (9) or Spring (8); the clear handler finds DST events by
         ' these two values alone.
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         ' Every insert goes to index 0 and the years are added newest first, so the block ends in
         ' ascending order with the oldest DST event at the top, ahead of all existing events.
         timerEvents.Insert(0, tempData)
@@ -38,7 +38,7 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 3
         tempData.Frame(4) = 16
 
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2029 Fall"
@@ -46,14 +46,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 4
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
         tempData.Description = "DST Event 2029 Spring"
         tempData.Frame(2) = 41
         tempData.Frame(3) = 3
         tempData.Frame(4) = 17
 
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, tempData)
 
 
@@ -62,13 +62,13 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 5
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
         tempData.Description = "DST Event 2028 Spring"
         tempData.Frame(2) = 40
         tempData.Frame(3) = 3
         tempData.Frame(4) = 18
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -77,13 +77,13 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 7
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
         tempData.Description = "DST Event 2027 Spring"
         tempData.Frame(2) = 39
         tempData.Frame(3) = 3
         tempData.Frame(4) = 20
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -92,13 +92,13 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 1
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
         tempData.Description = "DST Event 2026 Spring"
         tempData.Frame(2) = 38
         tempData.Frame(3) = 3
         tempData.Frame(4) = 8
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2025 Fall"
@@ -106,14 +106,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 2
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2025 Spring"
         tempData.Frame(2) = 37
         tempData.Frame(3) = 3
         tempData.Frame(4) = 9
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -122,14 +122,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 3
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2024 Spring"
         tempData.Frame(2) = 36
         tempData.Frame(3) = 3
         tempData.Frame(4) = 16
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -138,14 +138,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 5
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2023 Spring"
         tempData.Frame(2) = 35
         tempData.Frame(3) = 3
         tempData.Frame(4) = 18
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -154,14 +154,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 6
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2022 Spring"
         tempData.Frame(2) = 34
         tempData.Frame(3) = 3
         tempData.Frame(4) = 19
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -170,14 +170,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 7
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2021 Spring"
         tempData.Frame(2) = 33
         tempData.Frame(3) = 3
         tempData.Frame(4) = 20
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -186,14 +186,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 1
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2020 Spring"
         tempData.Frame(2) = 32
         tempData.Frame(3) = 3
         tempData.Frame(4) = 8
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -202,14 +202,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 3
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2019 Spring"
         tempData.Frame(2) = 25
         tempData.Frame(3) = 3
         tempData.Frame(4) = 16
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -218,14 +218,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 4
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2018 Spring"
         tempData.Frame(2) = 24
         tempData.Frame(3) = 3
         tempData.Frame(4) = 17
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -234,14 +234,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 5
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2017 Spring"
         tempData.Frame(2) = 23
         tempData.Frame(3) = 3
         tempData.Frame(4) = 18
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -250,14 +250,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 6
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2016 Spring"
         tempData.Frame(2) = 22
         tempData.Frame(3) = 3
         tempData.Frame(4) = 19
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -266,14 +266,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 1
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2015 Spring"
         tempData.Frame(2) = 21
         tempData.Frame(3) = 3
         tempData.Frame(4) = 8
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -282,14 +282,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 2
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2014 Spring"
         tempData.Frame(2) = 20
         tempData.Frame(3) = 3
         tempData.Frame(4) = 9
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -298,14 +298,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 3
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2013 Spring"
         tempData.Frame(2) = 19
         tempData.Frame(3) = 3
         tempData.Frame(4) = 16
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -314,14 +314,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 4
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2012 Spring"
         tempData.Frame(2) = 18
         tempData.Frame(3) = 3
         tempData.Frame(4) = 17
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -330,14 +330,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 6
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2011 Spring"
         tempData.Frame(2) = 17
         tempData.Frame(3) = 3
         tempData.Frame(4) = 19
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -346,14 +346,14 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 7
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         tempData.Description = "DST Event 2010 Spring"
         tempData.Frame(2) = 16
         tempData.Frame(3) = 3
         tempData.Frame(4) = 20
-        tempData.Frame(9) = 8
+        tempData.Frame(9) = DST_FORWARD
 
         timerEvents.Insert(0, tempData)
 
@@ -363,7 +363,7 @@ Partial Public Class frmIxbelioIIB_Fusion
         tempData.Frame(3) = 17
         tempData.Frame(4) = 1
 
-        tempData.Frame(9) = 9
+        tempData.Frame(9) = DST_BACKWARD
         timerEvents.Insert(0, tempData)
 
         ' FillList must add one row per frame, because the row index below is taken from
@@ -391,7 +391,7 @@ Partial Public Class frmIxbelioIIB_Fusion
         For loc As Integer = timerEvents.Count - 1 To 0 Step -1
             evt = timerEvents.GetFrame(loc).Frame(9)
             ' Any event whose byte 9 is 8 or 9 is removed, whether the add handler made it or not.
-            If (evt = 9 Or evt = 8) Then
+            If (evt = DST_BACKWARD Or evt = DST_FORWARD) Then
                 timerEvents.DeleteFrame(loc)
             End If
         Next loc
