@@ -75,8 +75,7 @@ Partial Public Class frmI2C
 
 
     Function Confirm()
-        Dim temp As Object = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
-        Return temp
+        Return ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
 
 #End Region

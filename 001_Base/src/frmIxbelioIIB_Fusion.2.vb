@@ -203,8 +203,7 @@ Partial Public Class frmIxbelioIIB_Fusion
             End If
             ' Entries are numbered from 1. For example, i = 6 with bit 0 of byte 0 set gives "*
             ' 0007 " followed by the description.
-            Dim tmp As String = String.Format("{2} {0:D4} {1}", i + 1, timerEvent.Description, starText)
-            lstTimerEvent.Items.Add(tmp)
+            lstTimerEvent.Items.Add(String.Format("{2} {0:D4} {1}", i + 1, timerEvent.Description, starText))
         Next
         ' An empty list still refreshes the controls before returning.
         If lstTimerEvent.Items.Count = 0 Then

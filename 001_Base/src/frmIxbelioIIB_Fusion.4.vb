@@ -486,8 +486,7 @@ Partial Public Class frmIxbelioIIB_Fusion
 #End Region
 
     Public Function GetLastUsedFilename() As String
-        Dim fn As String = config.IxbelioFilePath
-        Return fn
+        Return config.IxbelioFilePath
     End Function
 
     Public Sub SetLastUsedFilename(ByVal lastFile As String)

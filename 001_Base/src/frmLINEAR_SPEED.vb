@@ -219,9 +219,7 @@ Public Class frmLINEAR_SPEED
     End Function
 
     Public Function Confirm()
-        Dim Value
-        Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
-        Confirm = Value
+        Confirm = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
 
     ''' <summary>

@@ -496,9 +496,7 @@ Public Class frmMidnightBufferFusion
     End Sub
 
     Function Confirm()
-        Dim a As Object
-        a = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
-        Return a
+        Return NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
 
     ''' <summary>

@@ -488,8 +488,7 @@ Partial Public Class frmProXRFusion
         CMD_Data("Store Relay Status in Memory Cell", "", False)
     End Sub
     Public Function GetLastUsedFilename() As String
-        Dim sT As String = config.ProXRFilePath
-        Return sT
+        Return config.ProXRFilePath
     End Function
 
     Public Sub SetLastUsedFilename(ByVal lastFile As String)

@@ -48,9 +48,7 @@ Public Class frmProXRIndividualRelays
         Return EEReturn
     End Function
     Public Function Confirm()
-        Dim ReturnVal As Object
-        ReturnVal = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
-        Return ReturnVal
+        Return ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
     ''' <summary>
     ''' Scroll only updates the number box; the command is sent from ValueChanged.

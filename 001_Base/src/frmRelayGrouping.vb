@@ -591,17 +591,13 @@ Public Class frmRelayGrouping
     ''' instead.
     ''' </summary>
     Function Confirm() As Object
-        Dim Input As Object
-        Input = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
-        Return Input
+        Return NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
     ''' <summary>
     ''' Returns both reply bytes together as one array.
     ''' </summary>
     Function Confirm2Bytes() As Object
-        Dim Input As Object
-        Input = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 2)
-        Return Input
+        Return NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 2)
     End Function
     ''' <summary>
     ''' Fills the communication panel from the last bytes the library sent and received, so call it

@@ -408,8 +408,7 @@ Public Class frmRemoteDevicesB
     End Sub
 
     Function GetLastUsedFilename() As String
-        Dim returnString As String = config.RemoteAccessFilePath
-        Return returnString
+        Return config.RemoteAccessFilePath
     End Function
 
     Sub SetLastUsedFilename(ByVal lastFile As String)

@@ -118,9 +118,7 @@ Public Class frmSCANSpon
     ''' keep the value but do not use it.
     ''' </summary>
     Function Confirm()
-        Dim Dat As Object
-        Dat = NCDComponent1.ReadByte
-        Return (Dat)
+        Return NCDComponent1.ReadByte
     End Function
 
     Private Sub btnChangeMode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
