@@ -454,8 +454,7 @@ Public Class frmSetupEvaluationParametersAnalog
 
 
     Public Function ConvertWord(ByVal MSB, ByVal LSB)
-        Dim Total = (MSB * 256) + LSB
-        ConvertWord = Total
+        ConvertWord = (MSB * 256) + LSB
     End Function
 
 
