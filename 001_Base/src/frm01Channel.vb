@@ -34,8 +34,7 @@ Public Class frm01Channel
     ''' </summary>
     Function Confirm()
 
-        Dim c As Integer = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
-        Return c
+        Return ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
 
     Private Sub PWMM_ALL_OnScrollChange(ByVal sender As Object, ByVal id As Integer, ByVal value As Integer) Handles PWMM_1.OnScrollChange
@@ -213,8 +212,7 @@ Public Class frm01Channel
         Else
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 56, Addr, Dat})
         End If
-        Dim data As Object = Confirm()
-        Return data
+        Return Confirm()
     End Function
 
 

@@ -29,8 +29,7 @@ Public Class frm02Channel
     ''' Returns the single reply byte, or -1 when nothing comes back (see CheckMode).
     ''' </summary>
     Public Function Confirm()
-        Dim retVal = ReadByteAPI(Me.NCDComponent1, UsingAPI)
-        Return retVal
+        Return ReadByteAPI(Me.NCDComponent1, UsingAPI)
     End Function
     ''' <summary>
     ''' Handles all three sliders. id 0 is the ALL slider and 1 or 2 is a channel. The message is
@@ -233,8 +232,7 @@ Public Class frm02Channel
         Else
             WriteBytesAPI(Me.NCDComponent1, UsingAPI, New Byte() {254, 56, Addr, Dat})
         End If
-        Dim retVal = Confirm()
-        Return retVal
+        Return Confirm()
     End Function
     ''' <summary>
     ''' Memory blocks per buffer are 16, 64, 112 and 160, each 48 apart, one byte per channel. For

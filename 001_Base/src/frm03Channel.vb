@@ -47,10 +47,7 @@ Partial Public Class frm03Channel
 	''' </summary>
 	Function Confirm()
 
-		Dim rv
-		rv = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
-
-		Return rv
+		Return NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
 
 
 	End Function
@@ -360,7 +357,6 @@ Partial Public Class frm03Channel
 	''' </summary>
 	Function PutEE_Extended(ByVal Addr As Integer, ByVal Dat As Integer)
 
-		Dim rv
 		If APICapable = False Then
 			NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, 54, Addr, Dat, 1})
 
@@ -370,8 +366,7 @@ Partial Public Class frm03Channel
 		End If
 
 
-		rv = Confirm()
-		Return rv
+		Return Confirm()
 
 
 	End Function

@@ -41,8 +41,7 @@ Public Class frm04Channel
     ''' Reads one reply byte. Callers treat -1 as no reply.
     ''' </summary>
     Public Function Confirm()
-        Dim Reply As Object = ReadByteAPI(NCDComponent1, UsingAPI)
-        Return Reply
+        Return ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
 
     ''' <summary>
@@ -271,14 +270,12 @@ Public Class frm04Channel
     ''' returned unchanged.
     ''' </summary>
     Public Function PutEE_Extended(ByVal Addr As Integer, ByVal Dat As Integer)
-        Dim Reply As Object
         If APICapable = False Then
             WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H36, Addr, Dat, 1})
         Else
             WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H38, Addr, Dat})
         End If
-        Reply = Confirm()
-        Return Reply
+        Return Confirm()
     End Function
 
     ''' <summary>

@@ -43,10 +43,7 @@ Public Class frm06Channel
     ''' turns -1 into 0.
     ''' </summary>
     Public Function Confirm()
-        Dim RetVal As Integer
-        RetVal = ReadByteAPI(NCDComponent1, UsingAPI)
-
-        Return (RetVal)
+        Return ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
 
     ''' <summary>

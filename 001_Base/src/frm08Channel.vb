@@ -235,14 +235,12 @@ Public Class frm08Channel
     ''' Callers ignore it.
     ''' </summary>
     Function PutEE_Extended(ByVal Addr As Integer, ByVal Dat As Integer)
-        Dim responce
         If Not APICapable Then
             WriteBytesAPI(NCDComponent1, UsingAPI, {254, 54, Addr, Dat, 1})
         Else
             WriteBytesAPI(NCDComponent1, UsingAPI, {254, 56, Addr, Dat})
         End If
-        responce = Confirm()
-        PutEE_Extended = responce
+        PutEE_Extended = Confirm()
     End Function
     ''' <summary>
     ''' Each preset uses 8 consecutive bytes of board memory. Buffer 1 uses 16 to 23, buffer 2 uses

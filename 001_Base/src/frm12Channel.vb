@@ -47,9 +47,7 @@ Public Class frm12Channel
     End Sub
     Function Confirm()
 
-        Dim ack As Integer
-        ack = ReadByteAPI(NCDComponent1, UsingAPI)
-        Return ack
+        Return ReadByteAPI(NCDComponent1, UsingAPI)
 
     End Function
 

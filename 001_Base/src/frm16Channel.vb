@@ -44,11 +44,9 @@ Public Class frm16Channel
         Call CheckMode()
     End Sub
     Function Confirm()
-        Dim Result
         ' Reads one reply byte. It returns -1 when nothing arrives, as CheckMode and
         ' GetEE_Extended expect.
-        Result = ReadByteAPI(NCDComponent1, UsingAPI)
-        Return Result
+        Return ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
     ''' <summary>
     ''' The SliderData radio buttons share one group box, so at most one branch runs. Its last byte
@@ -266,9 +264,8 @@ Public Class frm16Channel
         Else
             WriteBytesAPI(NCDComponent1, UsingAPI, 254, 56, Addr, Dat)
         End If
-        Dim Result = Confirm()
         ' Returns the raw reply. Store handlers ignore it, so failed writes are not reported.
-        Return Result
+        Return Confirm()
     End Function
 
     Private Sub Store1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Store1.Click

@@ -57,8 +57,7 @@ Public Partial Class frm24Channel
 
     Function Confirm()
         ' Returns whatever ReadByteAPI gives back. CheckMode treats -1 from that call as no reply.
-        Dim Dat As Integer = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
-        Return Dat
+        Return ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
 
     ''' <summary>
@@ -288,8 +287,7 @@ Public Partial Class frm24Channel
         Else
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 56, CByte(Addr), CByte(Dat)})
         End If
-        Dim retval = Confirm()
-        Return retval
+        Return Confirm()
     End Function
 
     Private Sub Store1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Store1.Click

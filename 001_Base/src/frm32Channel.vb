@@ -60,9 +60,7 @@ Public Class frm32Channel
         CheckMode()
     End Sub
     Public Function Confirm()
-        Dim U As Object
-        U = ReadByteAPI(NCDComponent1, UsingAPI)
-        Return U
+        Return ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
     ' CONTROL Change PWM VALUE'
     Private Sub PWMM_ALL_OnScrollChange(ByVal sender As Object, ByVal id As Integer, ByVal value As Integer) Handles PWMM_1.OnScrollChange, PWMM_10.OnScrollChange, PWMM_11.OnScrollChange, PWMM_12.OnScrollChange, PWMM_13.OnScrollChange, PWMM_14.OnScrollChange, PWMM_15.OnScrollChange, PWMM_16.OnScrollChange, PWMM_17.OnScrollChange, PWMM_18.OnScrollChange, PWMM_19.OnScrollChange, PWMM_2.OnScrollChange, PWMM_20.OnScrollChange, PWMM_21.OnScrollChange, PWMM_22.OnScrollChange, PWMM_23.OnScrollChange, PWMM_24.OnScrollChange, PWMM_25.OnScrollChange, PWMM_26.OnScrollChange, PWMM_27.OnScrollChange, PWMM_28.OnScrollChange, PWMM_29.OnScrollChange, PWMM_3.OnScrollChange, PWMM_30.OnScrollChange, PWMM_31.OnScrollChange, PWMM_32.OnScrollChange, PWMM_4.OnScrollChange, PWMM_5.OnScrollChange, PWMM_6.OnScrollChange, PWMM_7.OnScrollChange, PWMM_8.OnScrollChange, PWMM_9.OnScrollChange, PWMM_ALL.OnScrollChange
@@ -284,10 +282,8 @@ Public Class frm32Channel
         Else
             WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, 56, Addr, Dat})
         End If
-        Dim Confirm As Object
-        Confirm = Me.Confirm()
         ' Returns the controller's reply byte. The Store loops ignore it.
-        Return Confirm
+        Return Confirm()
     End Function
     Private Sub Store1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Store1.Click
         DisableButtons()

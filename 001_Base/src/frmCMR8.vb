@@ -297,8 +297,7 @@ Public Class frmCMR8
     End Function
 
     Public Function Confirm()
-        Dim value = ReadByteAPI(NCDComponent1, UsingAPI)
-        Return value
+        Return ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
 
     Public Function GetEE(ByVal Addr As Integer)

@@ -123,9 +123,7 @@ Public Class frmCompensation
     End Sub
 
     Public Function Confirm()
-        Dim tmpByte As Object
-        tmpByte = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
-        Return tmpByte
+        Return NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
 
 

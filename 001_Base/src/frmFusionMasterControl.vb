@@ -307,10 +307,7 @@ Public Class frmFusionMasterControl
     Public Function Confirm()
 
 
-        Dim Answer
-
-        Answer = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
-        Return Answer
+        Return ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
 
     End Function
 
