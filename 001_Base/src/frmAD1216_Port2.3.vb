@@ -252,11 +252,9 @@ Partial Public Class frmAD1216_Port2
     End Function
 
     Public Function ConvertWord(ByVal LSB, ByVal MSB)
-        Dim x As Object
         ' Unlike GetWord, this is not clamped to 4095. Two bytes can give up to 255 * 256 + 255 =
         ' 65535. Bytes here do not add to Checksum.
-        x = MSB * 256 + LSB
-        ConvertWord = x
+        ConvertWord = MSB * 256 + LSB
     End Function
     Private Sub BIT8A_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BIT8A.Click
         Dim Card As Byte

@@ -487,9 +487,7 @@ Partial Public Class frmAD8
     ''' cannot overflow for two bytes; 255 and 255 give 65535.
     ''' </summary>
     Function ConvertWord(ByVal MSB, ByVal LSB)
-        Dim MStr As Object
-        MStr = (MSB * 256) + LSB
-        Return MStr
+        Return (MSB * 256) + LSB
     End Function
 
     Private Sub frmAD8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

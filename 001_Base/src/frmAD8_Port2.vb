@@ -456,8 +456,7 @@ Public Class frmAD8_Port2
     ''' Same high-byte-first rule as GetWord, without the clamp. Example: MSB 2, LSB 0 gives 512.
     ''' </summary>
     Public Function ConvertWord(ByVal MSB, ByVal LSB)
-        Dim tmp As Object = MSB * 256 + LSB
-        Return tmp
+        Return MSB * 256 + LSB
     End Function
 
     Private Sub frmAD8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -136,11 +136,9 @@ Public Class frmCMR8
     End Sub
 
     Public Function Truncate(ByVal Text As String, ByVal Width As Integer)
-        Dim TmpText As Object
         ' Keeps the first 7 characters. For example, 2.5 / 0.185 = 13.5135135... shows as
         ' "13.5135".
-        TmpText = Mid(Text, 1, Width)
-        Return TmpText
+        Return Mid(Text, 1, Width)
     End Function
 
     ''' <summary>

@@ -35,9 +35,7 @@ Partial Public Class frmDataCollector_Remote
     ''' Combines a high and low byte into a 16-bit value, e.g. 3 and 232 give 1000.
     ''' </summary>
     Function ConvertWord(ByVal MSB, ByVal LSB)
-        Dim result As Object
-        result = MSB * 256 + LSB
-        ConvertWord = result
+        ConvertWord = MSB * 256 + LSB
     End Function
     ''' <summary>
     ''' Stopping the timer keeps ticks from polling the device after the form closes.

@@ -31,9 +31,7 @@ Public Class frmFusionMasterControl
     ''' Late bound under Option Strict Off. Example: MSB 1 and LSB 44 give 1 * 256 + 44 = 300.
     ''' </summary>
     Public Function ConvertWord(ByVal MSB, ByVal LSB)
-        Dim Answer
-        Answer = (MSB * 256) + LSB
-        Return Answer
+        Return (MSB * 256) + LSB
     End Function
 
     ''' <summary>
@@ -566,10 +564,7 @@ Public Class frmFusionMasterControl
     ''' </summary>
     Function GetLastUsedFilename_Ixbelio() As String
 
-        Dim lastFile As String
-        lastFile = config.IxbelioFilePath
-
-        Return lastFile
+        Return config.IxbelioFilePath
     End Function
 
     Sub SetLastUsedFilename_Ixbelio(ByVal lastFile As String)
@@ -579,10 +574,7 @@ Public Class frmFusionMasterControl
 
     Function GetLastUsedFilename_Reactor() As String
 
-        Dim lastFile As String
-        lastFile = config.ReactorFilePath
-
-        Return lastFile
+        Return config.ReactorFilePath
     End Function
 
     Sub SetLastUsedFilename_Reactor(ByVal lastFile As String)
@@ -592,10 +584,7 @@ Public Class frmFusionMasterControl
 
     Function GetLastUsedFilename_ProXR() As String
 
-        Dim lastFile As String
-        lastFile = config.ProXRFilePath
-
-        Return lastFile
+        Return config.ProXRFilePath
     End Function
 
     Sub SetLastUsedFilename_ProXR(ByVal lastFile As String)
@@ -605,10 +594,7 @@ Public Class frmFusionMasterControl
 
     Function GetLastUsedFilename_RemoteAccess() As String
 
-        Dim lastFile As String
-        lastFile = config.RemoteAccessFilePath
-
-        Return lastFile
+        Return config.RemoteAccessFilePath
     End Function
 
     Sub SetLastUsedFilename_RemoteAccess(ByVal lastFile As String)
@@ -618,10 +604,7 @@ Public Class frmFusionMasterControl
 
     Function GetLastUsedFilename_Device() As String
 
-        Dim lastFile As String
-        lastFile = config.DeviceFilePath
-
-        Return lastFile
+        Return config.DeviceFilePath
     End Function
 
     Sub SetLastUsedFilename_Device(ByVal lastFile As String)
