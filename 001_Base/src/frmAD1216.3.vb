@@ -349,9 +349,9 @@ Partial Public Class frmAD1216
         If I IsNot Nothing Then
             LevelLSB = I(0)
             ' Both bytes go into Checksum before the value is combined or clamped.
-            Checksum = CInt(Checksum + LevelLSB)
+            Checksum = Checksum + LevelLSB
             LevelMSB = I(1)
-            Checksum = CInt(Checksum + LevelMSB)
+            Checksum = Checksum + LevelMSB
 
             ' High byte times 256 plus low byte. For example, LSB 52 and MSB 15 give 15 * 256 + 52
             ' = 3892.

@@ -59,13 +59,13 @@ Public Class frmCompensation
         ' Stored seconds use bit 7 as the sign: 133 means +5 and moves the bar to 20, while 5
         ' means -5 and moves it to 10.
         If sec > 128 Then
-            lbTimeCompensation.Text = String.Format(" +{0} Sec", CInt(sec - 128))
-            HScrollBarTimeCompensation.Value = CInt(sec - 128 + range)
+            lbTimeCompensation.Text = String.Format(" +{0} Sec", sec - 128)
+            HScrollBarTimeCompensation.Value = sec - 128 + range
         ElseIf sec = 128 Or sec = 0 Then
             lbTimeCompensation.Text = String.Format(" 0 Sec")
         Else
-            HScrollBarTimeCompensation.Value = CInt(range - sec)
-            lbTimeCompensation.Text = String.Format(" {0} Sec", CInt(-sec))
+            HScrollBarTimeCompensation.Value = range - sec
+            lbTimeCompensation.Text = String.Format(" {0} Sec", -sec)
         End If
 
     End Sub
@@ -88,9 +88,9 @@ Public Class frmCompensation
         ' stored as 133 (5 + 128), and 10 gives -5, stored as 5. Load decodes the same way, so
         ' both must change together.
         If HScrollBarTimeCompensation.Value >= 15 Then
-            sec = CInt(HScrollBarTimeCompensation.Value - 15 + 128)
+            sec = HScrollBarTimeCompensation.Value - 15 + 128
         Else
-            sec = CInt(15 - HScrollBarTimeCompensation.Value)
+            sec = 15 - HScrollBarTimeCompensation.Value
         End If
 
         ' Bit 0 is Sunday through bit 6 Saturday, the same order Load reads. Bit 7 stays 0 because

@@ -448,22 +448,22 @@ Public Class frmDeviceSecurityTest
     End Function
     Private Sub WrongKey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WrongKey.Click
         Dim CheckSum As Integer = 0
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
         ' Sixteen bytes of 44 sum to 704, and 704 And &HFF is 192. The device is expected to echo
         ' 192.
         CheckSum = CheckSum And &HFF
@@ -509,22 +509,22 @@ Public Class frmDeviceSecurityTest
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         NCDComponent1.Purge()
         Dim CheckSum As Integer = 0
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
         CheckSum = CheckSum And &HFF
         ' The byte after the checksum is 26, the same value the status check reports as "will NOT
         ' Lockdown". Besides the missing Purge, this trailing byte is the only thing that sets
@@ -545,22 +545,22 @@ Public Class frmDeviceSecurityTest
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         NCDComponent1.Purge()
         Dim CheckSum As Integer = 0
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
-        CheckSum = CheckSum + CInt(44)
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
+        CheckSum = CheckSum + 44
         CheckSum = CheckSum And &HFF
         ' The trailing byte here is 1, where Button1 sends 26 and WrongKey sends none. The key
         ' bytes and checksum are the same as in those two handlers.

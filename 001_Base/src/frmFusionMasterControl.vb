@@ -1475,7 +1475,7 @@ Public Class frmFusionMasterControl
                 count = 0
                 Do
                     readCnt = readCnt + 1
-                    ProgressBar1.Value = CInt(readCnt) * 16
+                    ProgressBar1.Value = readCnt * 16
                     Dim bufsize As Integer = 32
                     ReDim byteVals(bufsize)
                     Array.Copy(byteReadArray, count - 0, byteVals, 0, bufsize)

@@ -347,7 +347,7 @@ Partial Public Class frmFusionTimersTLEE
             IntSelectedIndex = sender.selectedIndex
             ' An Integer outside 0..255, including -1 when nothing is selected, cannot convert to
             ' Byte and throws.
-            StoreExtendedEEPROMonCPU(NCDComponent1, CInt(&H398) + CInt(IntTag), New Byte() {IntSelectedIndex})
+            StoreExtendedEEPROMonCPU(NCDComponent1, &H398 + IntTag, New Byte() {IntSelectedIndex})
         End If
     End Sub
     Private Sub Hours1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Hours1.ValueChanged, Hours2.ValueChanged, Hours3.ValueChanged, _
@@ -361,7 +361,7 @@ Partial Public Class frmFusionTimersTLEE
             Dim IntValue As Integer
             IntTag = Int(sender.tag) - 1
             IntValue = sender.value
-            StoreExtendedEEPROMonCPU(NCDComponent1, CInt(&H368) + CInt(IntTag), New Byte() {IntValue})
+            StoreExtendedEEPROMonCPU(NCDComponent1, &H368 + IntTag, New Byte() {IntValue})
             ' Sent after every single-byte write, so one command goes out per changed field.
             ReloadLimits()
         End If
@@ -377,7 +377,7 @@ Partial Public Class frmFusionTimersTLEE
             IntTag = Int(sender.tag) - 1
             IntValue = sender.value
             ' Minutes for timer 5 go to &H378 + 4 = &H37C.
-            StoreExtendedEEPROMonCPU(NCDComponent1, CInt(&H378) + CInt(IntTag), New Byte() {IntValue})
+            StoreExtendedEEPROMonCPU(NCDComponent1, &H378 + IntTag, New Byte() {IntValue})
             ReloadLimits()
         End If
 
@@ -394,7 +394,7 @@ Partial Public Class frmFusionTimersTLEE
             IntTag = Int(sender.tag) - 1
             IntValue = sender.value
             ' Seconds for timer 5 go to &H388 + 4 = &H38C.
-            StoreExtendedEEPROMonCPU(NCDComponent1, CInt(&H388) + CInt(IntTag), New Byte() {IntValue})
+            StoreExtendedEEPROMonCPU(NCDComponent1, &H388 + IntTag, New Byte() {IntValue})
             ReloadLimits()
         End If
 
