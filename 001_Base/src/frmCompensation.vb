@@ -34,7 +34,7 @@ Public Class frmCompensation
         Me.Refresh()
 
         ' Bar positions 0 to 30 map to -15 to +15 seconds around the centre at 15.
-        HScrollBarTimeCompensation.Value = 15
+        HScrollBarTimeCompensation.Value = range
         HScrollBarTimeCompensation.Maximum = 30
         lbTimeCompensation.Text = "0"
 
@@ -87,10 +87,10 @@ Public Class frmCompensation
         ' Offset from the centre becomes a byte with the high bit as sign: the value 20 gives +5,
         ' stored as 133 (5 + 128), and 10 gives -5, stored as 5. Load decodes the same way, so
         ' both must change together.
-        If HScrollBarTimeCompensation.Value >= 15 Then
-            sec = HScrollBarTimeCompensation.Value - 15 + 128
+        If HScrollBarTimeCompensation.Value >= range Then
+            sec = HScrollBarTimeCompensation.Value - range + 128
         Else
-            sec = 15 - HScrollBarTimeCompensation.Value
+            sec = range - HScrollBarTimeCompensation.Value
         End If
 
         ' Bit 0 is Sunday through bit 6 Saturday, the same order Load reads. Bit 7 stays 0 because
