@@ -15,10 +15,10 @@ Public Class NcdBaseConfig
 
         If File.Exists(ConfigFilename) Then
             x = New XmlSerializer(GetType(NcdBaseConfig))
-            Dim fs As New FileStream(ConfigFilename, FileMode.Open)
-            ' Fields missing from the saved file keep their initializer defaults.
-            cfg = x.Deserialize(fs)
-            fs.Close()
+            Using fs As New FileStream(ConfigFilename, FileMode.Open)
+                ' Fields missing from the saved file keep their initializer defaults.
+                cfg = x.Deserialize(fs)
+            End Using
         End If
 
         Return cfg
