@@ -5,6 +5,7 @@ Imports System.ComponentModel
 Public Class frm01Channel
     Public NCDComponent1 As NCD.NCDComponent
     Private PwmArray As ArrayList
+    Private Buffer1ReadFailed As Boolean
     Private Channels As Integer = 0
     ''' <summary>
     ''' These field initializers copy the frmBASE flags when the form is constructed. Later changes
@@ -94,6 +95,7 @@ Public Class frm01Channel
             ' remaining slider updates and the status text.
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {253, 1, 0, 1, Channels + 1})
             Dim data() As Byte = ConfigurationUtility.NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, Channels + 1)
+            Buffer1ReadFailed = data Is Nothing
             If Not data Is Nothing Then
                 For i As Integer = 0 To Channels Step 1
                     PwmArray(i).value = data(i)
@@ -101,7 +103,7 @@ Public Class frm01Channel
             End If
             CMD_Data("Reading Buffer 1:", "", False)
         Catch
-
+            Buffer1ReadFailed = True
         End Try
 
     End Sub
@@ -225,6 +227,12 @@ Public Class frm01Channel
         ' Setting Checked raises CheckedChanged only if this button was unchecked. That handler
         ' then reloads the sliders from the device buffer before they are written to memory.
         SliderData1.Checked = True
+        If Buffer1ReadFailed Then
+            StoreCancel()
+            EnableButtons()
+            MsgBox("Unable to Communicate with Controller.")
+            Exit Sub
+        End If
         ' Refresh repaints at once, so the disabled buttons show before the blocking memory writes
         ' start.
         Refresh()
@@ -400,7 +408,7 @@ Public Class frm01Channel
 
     ''' <summary>
     ''' Component fills the Method box, and every caller here passes an empty string. When OneWay is
-    ''' True, the transmit box gets a fixed text instead of the last transmitted bytes.
+    ''' True, the receive box gets a fixed text instead of the last received bytes.
     ''' </summary>
     Public Sub CMD_Data(ByVal Description As String, ByVal Component As String, ByVal OneWay As Boolean)
 
@@ -409,13 +417,12 @@ Public Class frm01Channel
         Else
             CMD_Description.Text = Description & "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
         End If
+        CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString()
         If OneWay = False Then
-            CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString()
+            CMD_Receive.Text = ConfigurationUtility.NCDLib.GetLastReceivingString()
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Receive.Text = "No Bytes Received from This Command"
         End If
-
-        CMD_Receive.Text = ConfigurationUtility.NCDLib.GetLastReceivingString()
         CMD_Method.Text = Component
     End Sub
 
