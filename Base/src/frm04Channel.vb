@@ -8,6 +8,7 @@ Imports ConfigurationUtility
 Public Class frm04Channel
     Public NCDComponent1 As NCD.NCDComponent
     Dim PwmArray As ArrayList
+    Dim Buffer1ReadFailed As Boolean
     ''' <summary>
     ''' This is the last zero-based channel index, not the channel count. Loops run 0 To Channels,
     ''' which covers four sliders, and read requests ask for Channels + 1 = 4 bytes.
@@ -141,9 +142,10 @@ Public Class frm04Channel
             ' Requests Channels + 1 bytes of buffer 1, one per channel, starting at channel 1.
             WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFD, 1, 0, 1, Channels + 1})
             Dim portValuesIn As Byte() = ReadBytesAPI(NCDComponent1, UsingAPI, Channels + 1)
+            Buffer1ReadFailed = portValuesIn Is Nothing
 
             ' If nothing comes back, the sliders keep their old values. Any exception is
-            ' swallowed, so a failed read is silent.
+            ' swallowed; either failure stops a following Store1.
             If portValuesIn IsNot Nothing Then
                 For m As Integer = 0 To Channels
                     PwmArray(m).value = portValuesIn(m)
@@ -152,6 +154,7 @@ Public Class frm04Channel
 
             CMD_Data("Reading Buffer 1:", "", False)
         Catch
+            Buffer1ReadFailed = True
         End Try
     End Sub
 
@@ -290,6 +293,12 @@ Public Class frm04Channel
         ' If this changes the selection, CheckedChanged first reloads the sliders from the
         ' controller's buffer. The values stored are then the device's current ones.
         SliderData1.Checked = True
+        If Buffer1ReadFailed Then
+            StoreCancel()
+            EnableButtons()
+            MsgBox("Unable to Communicate with Controller.")
+            Exit Sub
+        End If
         ' Repaints now, because the loop below holds the UI thread until it finishes.
         Me.Refresh()
         For n As Integer = 0 To Channels
@@ -431,8 +440,8 @@ Public Class frm04Channel
     End Sub
 
     ''' <summary>
-    ''' OneWay False shows the last transmit string from NCDLib. The receive box always shows
-    ''' NCDLib's last received string, even when that string belongs to an earlier command.
+    ''' The transmit box shows the last transmit string from NCDLib. With OneWay False the receive
+    ''' box shows NCDLib's last received string; with OneWay True it shows a no-reply message.
     ''' </summary>
     Sub CMD_Data(ByVal Description As String, ByVal Component As String, ByVal OneWay As Boolean)
         If UsingAPI = False Then
@@ -440,13 +449,13 @@ Public Class frm04Channel
         Else
             CMD_Description.Text = Description & "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
         End If
+        CMD_Transmit.Text = NCDLib.GetLastTransmitString
         If OneWay = False Then
-            CMD_Transmit.Text = NCDLib.GetLastTransmitString
+            CMD_Receive.Text = NCDLib.GetLastReceivingString
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Receive.Text = "No Bytes Received from This Command"
         End If
 
-        CMD_Receive.Text = NCDLib.GetLastReceivingString
         CMD_Method.Text = Component
     End Sub
 
