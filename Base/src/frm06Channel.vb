@@ -5,6 +5,7 @@ Imports NCD.NCDComponent
 Public Class frm06Channel
     Public NCDComponent1 As NCD.NCDComponent
     Private PwmArray As ArrayList
+    Private Buffer1ReadFailed As Boolean
     ''' <summary>
     ''' Channels is the highest PwmArray index, not a count. Loops run 0 To Channels (six sliders),
     ''' and reads ask for Channels + 1 = 6 bytes.
@@ -140,6 +141,7 @@ Public Class frm06Channel
             WriteBytesAPI(NCDComponent1, UsingAPI, 253, 1, 0, 1, Channels + 1)
             Dim buffer() As Byte
             buffer = ReadBytesAPI(NCDComponent1, UsingAPI, Channels + 1)
+            Buffer1ReadFailed = buffer Is Nothing
             ' On a null buffer the sliders keep their old values. Any exception is swallowed,
             ' which also skips the CMD_Data update.
             If Not (buffer Is Nothing) Then
@@ -149,6 +151,7 @@ Public Class frm06Channel
             End If
             CMD_Data("Reading Buffer 1:", "", False)
         Catch ex As Exception
+            Buffer1ReadFailed = True
         End Try
 
     End Sub
@@ -298,6 +301,12 @@ Public Class frm06Channel
         ' If this buffer was not already selected, checking it first reloads the sliders from the
         ' board. The values written are then the board's, not the previous screen's.
         SliderData1.Checked = True
+        If Buffer1ReadFailed Then
+            StoreCancel()
+            EnableButtons()
+            MsgBox("Unable to Communicate with Controller.")
+            Exit Sub
+        End If
         ' Refresh repaints now, because the loop below blocks the UI thread with serial calls.
         Me.Refresh()
         For i As Integer = 0 To Channels
@@ -450,8 +459,8 @@ Public Class frm06Channel
     End Sub
 
     ''' <summary>
-    ''' OneWay marks commands with no reply. The receive box still shows GetLastReceivingString
-    ''' either way.
+    ''' OneWay marks commands with no reply. The receive box then shows a no-reply notice
+    ''' instead of GetLastReceivingString.
     ''' </summary>
     Public Sub CMD_Data(ByVal Description As String, ByVal Component As String, ByVal OneWay As Boolean)
         If UsingAPI = False Then
@@ -460,9 +469,9 @@ Public Class frm06Channel
             CMD_Description.Text = Description & "        " & "NOTE: API Mode is ON, Communication Data are Shown in API Format"
         End If
 
-        If OneWay = False Then CMD_Transmit.Text = GetLastTransmitString()
-        If OneWay = True Then CMD_Transmit.Text = "No Bytes Received from This Command"
-        CMD_Receive.Text = GetLastReceivingString()
+        CMD_Transmit.Text = GetLastTransmitString()
+        If OneWay = False Then CMD_Receive.Text = GetLastReceivingString()
+        If OneWay = True Then CMD_Receive.Text = "No Bytes Received from This Command"
         CMD_Method.Text = Component
 
     End Sub
