@@ -9,6 +9,7 @@ Public Class frm08Channel
     ''' </summary>
     Dim Channels As Integer = 7
     Dim PwmArray As ArrayList
+    Dim Buffer1ReadFailed As Boolean
     Public UsingAPI As Boolean = frmBASE.APISupport
     Public APICapable As Boolean = frmBASE.APICapable
     ''' <summary>
@@ -110,12 +111,13 @@ Public Class frm08Channel
         Label3.Text = "PWM Output Level High"
         Label2.Text = "PWM Output Level Low"
         Label4.Text = "PWM Output Level High"
-        ' The labels above change even if this read fails, because the empty Catch swallows every
+        ' The labels above change even if this read fails, because the Catch swallows every
         ' error. A reply shorter than 8 bytes stops the loop partway. Sliders already set keep
         ' their new values, and the rest keep old ones.
         Try
             WriteBytesAPI(NCDComponent1, UsingAPI, {253, 1, 0, 1, Channels + 1})
             Dim responce() As Byte = ReadBytesAPI(NCDComponent1, UsingAPI, Channels + 1)
+            Buffer1ReadFailed = responce Is Nothing
             Dim i As Integer
             ' With no reply the sliders keep their previous values, but the command text is still
             ' shown.
@@ -126,7 +128,7 @@ Public Class frm08Channel
             End If
             CMD_Data("Reading Buffer 1:", "", False)
         Catch
-
+            Buffer1ReadFailed = True
         End Try
     End Sub
 
@@ -252,6 +254,12 @@ Public Class frm08Channel
         StoreSetup()
         'Make Sure Current Data Control is Selected
         SliderData1.Checked = True
+        If Buffer1ReadFailed Then
+            StoreCancel()
+            EnableButtons()
+            MsgBox("Unable to Communicate with Controller.")
+            Exit Sub
+        End If
         Refresh()
         Dim i As Integer
         For i = 0 To Channels
@@ -406,8 +414,8 @@ Public Class frm08Channel
         CMD_Data("Reboot Device", "", True)
     End Sub
     ''' <summary>
-    ''' OneWay True replaces the transmit text with a fixed message. The receive box always shows
-    ''' the last received string.
+    ''' OneWay True replaces the receive text with a fixed message. The transmit box always shows
+    ''' the last transmitted string.
     ''' </summary>
     Sub CMD_Data(ByVal Description As String, ByVal Component As String, ByVal OneWay As Boolean)
         If UsingAPI = False Then
@@ -415,12 +423,12 @@ Public Class frm08Channel
         Else
             CMD_Description.Text = Description & "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
         End If
+        CMD_Transmit.Text = NCDLib.GetLastTransmitString
         If OneWay = False Then
-            CMD_Transmit.Text = NCDLib.GetLastTransmitString
+            CMD_Receive.Text = NCDLib.GetLastReceivingString
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Receive.Text = "No Bytes Received from This Command"
         End If
-        CMD_Receive.Text = NCDLib.GetLastReceivingString
         CMD_Method.Text = Component
     End Sub
     Sub LinkTo(ByVal Address As String)
