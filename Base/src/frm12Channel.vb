@@ -13,6 +13,7 @@ Public Class frm12Channel
     ''' </summary>
     Dim Channels As Integer = 11
     Dim PwmArray As ArrayList
+    Dim Buffer1ReadFailed As Boolean
     ''' <summary>
     ''' Both flags are copied from frmBASE when the form is created. Later changes there do not
     ''' reach this form.
@@ -145,6 +146,7 @@ Public Class frm12Channel
             ' swallowed, so the labels still change even without a device.
             WriteBytesAPI(NCDComponent1, UsingAPI, {253, 1, 0, 1, Channels + 1})
             Dim valueArr As Byte() = ReadBytesAPI(NCDComponent1, UsingAPI, Channels + 1)
+            Buffer1ReadFailed = valueArr Is Nothing
             If valueArr IsNot Nothing Then
                 For i = 0 To Channels
                     PwmArray(i).value = valueArr(i)
@@ -152,6 +154,7 @@ Public Class frm12Channel
             End If
             CMD_Data("Reading Buffer 1:", "", False)
         Catch
+            Buffer1ReadFailed = True
         End Try
     End Sub
 
@@ -279,6 +282,12 @@ Public Class frm12Channel
         ' first refilled from the device's buffer 1, and those values are stored. If buffer 1 was
         ' already selected, the sliders are stored as shown.
         SliderData1.Checked = True
+        If Buffer1ReadFailed Then
+            StoreCancel()
+            EnableButtons()
+            MsgBox("Unable to Communicate with Controller.")
+            Exit Sub
+        End If
         Refresh()
 
 
@@ -458,8 +467,8 @@ Public Class frm12Channel
     End Sub
 
     ''' <summary>
-    ''' When OneWay is True, the transmit box shows a fixed note in place of the sent bytes. The
-    ''' receive box is always refreshed.
+    ''' When OneWay is True, the receive box shows a fixed note in place of received bytes. The
+    ''' transmit box is always refreshed.
     ''' </summary>
     Public Sub CMD_Data(ByVal Description As String, ByVal Component As String, ByVal OneWay As Boolean)
         If UsingAPI = False Then
@@ -469,13 +478,13 @@ Public Class frm12Channel
                                     "NOTE: API Mode is ON, Communication Data are Shown in API Format"
         End If
 
-        If OneWay = False Then
-            CMD_Transmit.Text = GetLastTransmitString()
-        Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
-        End If
+        CMD_Transmit.Text = GetLastTransmitString()
 
-        CMD_Receive.Text = GetLastReceivingString()
+        If OneWay = False Then
+            CMD_Receive.Text = GetLastReceivingString()
+        Else
+            CMD_Receive.Text = "No Bytes Received from This Command"
+        End If
 
         CMD_Method.Text = Component
 
