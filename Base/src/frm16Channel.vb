@@ -3,6 +3,7 @@ Imports ConfigurationUtility
 Public Class frm16Channel
     Public NCDComponent1 As NCD.NCDComponent
     Dim PwmArray As ArrayList
+    Dim Buffer1ReadFailed As Boolean
     ''' <summary>
     ''' Last channel index, not the count: loops run 0 To Channels over 16 sliders, and block reads
     ''' request Channels + 1 = 16 bytes.
@@ -137,6 +138,7 @@ Public Class frm16Channel
             ' run issues a 16-byte read.
             WriteBytesAPI(NCDComponent1, UsingAPI, 253, 1, 0, 1, Channels + 1)
             Dim Buffer = ReadBytesAPI(NCDComponent1, UsingAPI, Channels + 1)
+            Buffer1ReadFailed = Buffer Is Nothing
             ' A Nothing reply, or any exception caught below, leaves the sliders at their previous
             ' values.
             If Buffer Is Nothing Then
@@ -147,6 +149,7 @@ Public Class frm16Channel
             End If
             CMD_Data("Reading Buffer 1:", "", False)
         Catch
+            Buffer1ReadFailed = True
         End Try
     End Sub
 
@@ -276,6 +279,12 @@ Public Class frm16Channel
         ' Selecting the buffer first reloads the sliders from the device if this buffer wasn't
         ' already selected, so the stored values are what that buffer holds.
         SliderData1.Checked = True
+        If Buffer1ReadFailed Then
+            StoreCancel()
+            EnableButtons()
+            MsgBox("Unable to Communicate with Controller.")
+            Exit Sub
+        End If
         Me.Refresh()
         For i1 As Integer = 0 To Channels
             ' Memory layout is 16 bytes per buffer: buffer 1 at 16..31, 2 at 64..79, 3 at
@@ -422,14 +431,14 @@ Public Class frm16Channel
         Else
             CMD_Description.Text = Description & "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
         End If
-        ' One-way commands show a fixed note in the transmit box. The receive box is still filled
-        ' from the library's last received string.
+        ' One-way commands show a fixed note in the receive box. The transmit box is always filled
+        ' from the library's last transmitted string.
+        CMD_Transmit.Text = NCDLib.GetLastTransmitString
         If OneWay = False Then
-            CMD_Transmit.Text = NCDLib.GetLastTransmitString
+            CMD_Receive.Text = NCDLib.GetLastReceivingString
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Receive.Text = "No Bytes Received from This Command"
         End If
-        CMD_Receive.Text = NCDLib.GetLastReceivingString
         CMD_Method.Text = Component
     End Sub
 
