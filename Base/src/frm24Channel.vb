@@ -5,6 +5,7 @@ Public Partial Class frm24Channel
     ''' late binding at run time.
     ''' </summary>
     Private PwmArray As ArrayList
+    Private Buffer1ReadFailed As Boolean
     ''' <summary>
     ''' Highest zero-based slider index, so loops from 0 to Channels cover all 24 sliders. Channels
     ''' + 1 (24) is also the count byte sent when a buffer is read back.
@@ -154,12 +155,12 @@ Public Partial Class frm24Channel
         Label4.Text = "PWM Output Level High"
 
         Try
-            ' Requests Channels + 1 bytes of buffer 1, then reads them back in slider order. If
-            ' the reply is shorter than 24 bytes, Values(i) throws. The empty Catch then swallows
-            ' it, so earlier sliders keep their new values and CMD_Data is skipped.
+            ' Requests Channels + 1 bytes of buffer 1, then reads them back in slider order. A
+            ' short or missing reply reads as Nothing, so no slider changes.
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {253, 1, 0, 1, CByte(Channels + 1)})
 
             Dim Values() As Byte = ConfigurationUtility.NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, Channels + 1)
+            Buffer1ReadFailed = Values Is Nothing
             If Not IsNothing(Values) Then
                 Dim i As Integer
                 For i = 0 To Channels
@@ -168,6 +169,7 @@ Public Partial Class frm24Channel
             End If
             CMD_Data("Reading Buffer 1:", "", False)
         Catch
+            Buffer1ReadFailed = True
         End Try
     End Sub
 
@@ -300,6 +302,12 @@ Public Partial Class frm24Channel
         StoreSetup()
 
         SliderData1.Checked = True
+        If Buffer1ReadFailed Then
+            StoreCancel()
+            EnableButtons()
+            MsgBox("Unable to Communicate with Controller.")
+            Exit Sub
+        End If
         Refresh()
 
         Dim i As Integer
@@ -502,8 +510,8 @@ Public Partial Class frm24Channel
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 33, 140, 99})
-        ' OneWay is True, so the transmit box gets a fixed note. The receive box still shows the
-        ' last received string, which may be from an earlier command.
+        ' OneWay is True, so the receive box gets a fixed note and the transmit box shows the
+        ' bytes sent.
         CMD_Data("Reboot Device", "", True)
     End Sub
 
@@ -514,15 +522,15 @@ Public Partial Class frm24Channel
             CMD_Description.Text = Description + "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
         End If
 
-        ' OneWay True writes the fixed note into CMD_Transmit; OneWay False copies the last
-        ' transmit string there.
+        ' OneWay True writes the fixed note into CMD_Receive; OneWay False copies the last
+        ' receiving string there.
+        CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString()
         If OneWay = False Then
-            CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString()
+            CMD_Receive.Text = ConfigurationUtility.NCDLib.GetLastReceivingString()
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Receive.Text = "No Bytes Received from This Command"
         End If
 
-        CMD_Receive.Text = ConfigurationUtility.NCDLib.GetLastReceivingString()
         CMD_Method.Text = Component
     End Sub
     Public Sub LinkTo(ByVal Address As String)
