@@ -3,6 +3,7 @@ Imports ConfigurationUtility.NCDLib
 Public Class frm32Channel
     Public NCDComponent1 As NCD.NCDComponent
     Dim PwmArray As ArrayList
+    Dim Buffer1ReadFailed As Boolean
     ''' <summary>
     ''' Last zero-based index into PwmArray, not a count: "0 To Channels" covers all 32 sliders and
     ''' "Channels + 1" is the 32-byte buffer length.
@@ -146,6 +147,7 @@ Public Class frm32Channel
             Dim i As Integer
             ' READ from BUFFER '
             d = ReadBytesAPI(NCDComponent1, UsingAPI, Channels + 1)
+            Buffer1ReadFailed = d Is Nothing
             ' The reply holds one byte per channel in slider order. If nothing is read, the
             ' sliders keep their previous values.
             If (d IsNot Nothing) Then
@@ -155,7 +157,7 @@ Public Class frm32Channel
             End If
             CMD_Data("Reading Buffer 1:", "", False)
         Catch
-
+            Buffer1ReadFailed = True
         End Try
     End Sub
 
@@ -294,6 +296,12 @@ Public Class frm32Channel
         ' sliders first. The values stored are then the ones just read back, not the earlier
         ' slider positions.
         SliderData1.Checked = True
+        If Buffer1ReadFailed Then
+            StoreCancel()
+            EnableButtons()
+            MsgBox("Unable to Communicate with Controller.")
+            Exit Sub
+        End If
         ' The store loop blocks the UI thread, so repaint now to show the mode and slider changes.
         Me.Refresh()
         Dim i As Integer
@@ -445,12 +453,12 @@ Public Class frm32Channel
         Else
             Me.CMD_Description.Text = Description & "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
         End If
+        Me.CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString()
         If (OneWay = False) Then
-            Me.CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString()
+            Me.CMD_Receive.Text = ConfigurationUtility.NCDLib.GetLastReceivingString()
         Else
-            Me.CMD_Transmit.Text = "No Bytes Received from This Command"
+            Me.CMD_Receive.Text = "No Bytes Received from This Command"
         End If
-        Me.CMD_Receive.Text = ConfigurationUtility.NCDLib.GetLastReceivingString()
         Me.CMD_Method.Text = Component
     End Sub
     Public Sub LinkTo(ByVal Address As String)
