@@ -145,6 +145,7 @@ Partial Public Class frmAD1216
 
             ' Refresh repaints the meters after each pass, before the next pass starts.
             Refresh()
+            System.Windows.Forms.Application.DoEvents()
 
         Loop While chkLoop.Checked = True
 
@@ -244,6 +245,7 @@ Partial Public Class frmAD1216
                 End If
             End If
             Refresh()
+            System.Windows.Forms.Application.DoEvents()
         Loop While chkLoop.Checked = True
         EnableInterface()
 
@@ -285,6 +287,11 @@ Partial Public Class frmAD1216
         End If
 
 
+    End Sub
+
+    Private Sub frmAD1216_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Ends any running read loop when the form closes.
+        chkLoop.Checked = False
     End Sub
 
     ''' <summary>
