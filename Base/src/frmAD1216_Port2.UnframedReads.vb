@@ -5,8 +5,8 @@ Partial Public Class frmAD1216_Port2
     Inherits System.Windows.Forms.Form
 
     Public Sub SetLevel(ByVal Item As Integer, ByVal Level As Integer, ByVal Divisor As Integer)
-        ' Yields to the message loop only at the first meter of each device block (0, 16, 32). In
-        ' the bulk-read handlers this is the only place that lets a click on chkLoop through while
+        ' Yields to the message loop only at the first meter of each device block (0, 16, 32). The
+        ' bulk-read handlers also yield once per pass, so a click on chkLoop gets through while
         ' the loop runs.
         If Item = 0 Or Item = 16 Or Item = 32 Then
             Application.DoEvents()
@@ -246,8 +246,7 @@ Partial Public Class frmAD1216_Port2
             End If
             Application.DoEvents()
         Else
-            ' -1 marks "no reply". It skips the 0 to 4095 clamp and goes to SetLevel unchanged.
-            GetWord = -1
+            GetWord = 0
         End If
     End Function
 
@@ -307,6 +306,7 @@ Partial Public Class frmAD1216_Port2
 
             ' Repaints after all selected devices, including when none are checked.
             Me.Refresh()
+            Application.DoEvents()
         Loop Until chkLoop.Checked = False
 
         EnableInterface()
@@ -326,7 +326,7 @@ Partial Public Class frmAD1216_Port2
                     ' The largest Card used is 17, giving 192 + 17 = 209, which still fits in the
                     ' Byte array element.
                     NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, (192 + Card), Chan, 2})
-                    ' GetWord already limits the reading to 0 to 4095, or returns -1 on no reply,
+                    ' GetWord already limits the reading to 0 to 4095, or returns 0 on no reply,
                     ' so 4095 is the full-scale divisor.
                     SetLevel(Chan, GetWord(), 4095)
                     CMD_Data("Read 12-Bit One Channel at a Time Device 1:", "", False)
@@ -354,6 +354,7 @@ Partial Public Class frmAD1216_Port2
                 Next
             End If
             Me.Refresh()
+            Application.DoEvents()
         Loop Until chkLoop.Checked = False
 
         EnableInterface()
@@ -414,6 +415,7 @@ Partial Public Class frmAD1216_Port2
                 End If
             End If
             Me.Refresh()
+            Application.DoEvents()
         Loop Until chkLoop.Checked = False
 
         EnableInterface()
@@ -478,6 +480,7 @@ Partial Public Class frmAD1216_Port2
                 End If
             End If
             Me.Refresh()
+            Application.DoEvents()
         Loop Until chkLoop.Checked = False
 
         EnableInterface()
