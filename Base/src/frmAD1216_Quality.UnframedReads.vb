@@ -116,7 +116,7 @@ Partial Public Class frmAD1216_Quality
 
     ''' <summary>
     ''' Reads two bytes, low byte first, and combines them into one 12-bit value. For example, lsb
-    ''' 255 and msb 15 give 15*256+255 = 4095. Both bytes are added to Checksum. Returns -1 when the
+    ''' 255 and msb 15 give 15*256+255 = 4095. Both bytes are added to Checksum. Returns 0 when the
     ''' read returned Nothing.
     ''' </summary>
     Public Function GetWord()
@@ -135,7 +135,7 @@ Partial Public Class frmAD1216_Quality
             If GetWord < 0 Then GetWord = 0
             Application.DoEvents()
         Else
-            GetWord = -1
+            GetWord = 0
         End If
     End Function
 
@@ -199,6 +199,7 @@ Repeat1:
         End If
 
         'Loop until out of the FOR loop
+        Application.DoEvents()
         If chkLoop.Checked Then GoTo Repeat1
 
         ' This is reached only after a pass ends with chkLoop unchecked. chkLoop is checked only
@@ -257,6 +258,7 @@ Repeat1:
         End If
 
         'Loop until out of the FOR loop
+        Application.DoEvents()
         If chkLoop.Checked Then GoTo Repeat1
 
         EnableInterface()
@@ -326,6 +328,7 @@ Repeat1:
         Me.Refresh()
 
         'Loop until out of the FOR loop
+        Application.DoEvents()
         If chkLoop.Checked Then GoTo Repeat1
 
         EnableInterface()
@@ -394,6 +397,7 @@ Repeat1:
         Me.Refresh()
 
         'Loop until out of the FOR loop
+        Application.DoEvents()
         If chkLoop.Checked Then GoTo Repeat1
 
         EnableInterface()
