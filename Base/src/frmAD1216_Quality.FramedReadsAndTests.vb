@@ -126,6 +126,8 @@ Partial Public Class frmAD1216_Quality
 
             Refresh()
 
+            System.Windows.Forms.Application.DoEvents()
+
         Loop While chkLoop.Checked = True
 
         EnableInterface()
@@ -273,6 +275,8 @@ Partial Public Class frmAD1216_Quality
             End If
 
             Refresh()
+
+            System.Windows.Forms.Application.DoEvents()
 
         Loop While chkLoop.Checked = True
         EnableInterface()
@@ -896,6 +900,7 @@ Partial Public Class frmAD1216_Quality
 
     Private Sub frmAD1216_Quality_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Timer1.Enabled = False
+        chkLoop.Checked = False
         ' A later showing of this form must see both 85 and 86 again. PF0's text is not reset
         ' here.
         Test85 = False
