@@ -20,35 +20,35 @@ Partial Public Class frmAD8
         If BIT8.Checked Then
             Do
                 WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 150}) '150 - READ 8-BIT 1 CHANNEL
-                AD1.Value = ReadByteAPI(NCDComponent1, UsingAPI)
+                AD1.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 1:")
 
                 WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 151}) '151 - READ 8-BIT 2 CHANNEL
-                AD2.Value = ReadByteAPI(NCDComponent1, UsingAPI)
+                AD2.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 2:")
 
                 WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 152}) '152 - READ 8-BIT 3 CHANNEL
-                AD3.Value = ReadByteAPI(NCDComponent1, UsingAPI)
+                AD3.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 3:")
 
                 WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 153}) '153 - READ 8-BIT 4 CHANNEL
-                AD4.Value = ReadByteAPI(NCDComponent1, UsingAPI)
+                AD4.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 4:")
 
                 WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 154}) '154 - READ 8-BIT 5 CHANNEL
-                AD5.Value = ReadByteAPI(NCDComponent1, UsingAPI)
+                AD5.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 5:")
 
                 WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 155}) '155 - READ 8-BIT 6 CHANNEL
-                AD6.Value = ReadByteAPI(NCDComponent1, UsingAPI)
+                AD6.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 6:")
 
                 WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 156}) '156 - READ 8-BIT 7 CHANNEL
-                AD7.Value = ReadByteAPI(NCDComponent1, UsingAPI)
+                AD7.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 7:")
 
                 WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 157}) '157 - READ 8-BIT 8 CHANNEL
-                AD8.Value = ReadByteAPI(NCDComponent1, UsingAPI)
+                AD8.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 8:")
                 RefreshText()
 
@@ -494,6 +494,11 @@ Partial Public Class frmAD8
         If UsingAPI Then
             Me.Text = Me.Text & " (API Mode)"
         End If
+    End Sub
+
+    Private Sub frmAD8_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Ends any running read loop when the form closes.
+        chkLoop.Checked = False
     End Sub
     ''' <summary>
     ''' Call this after the read so the receive box shows the reply to this command. Component
