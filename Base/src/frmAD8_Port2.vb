@@ -30,37 +30,37 @@ Public Class frmAD8_Port2
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, 150, 2})
                 ' These bars keep whatever Maximum the resolution radio buttons last set. A
                 ' ProgressBar throws if Value is greater than Maximum.
-                AD1.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD1.Value = CInt(GetByte())
                 ' Called after the read, so NCDLib's last transmit and receive strings belong to
                 ' this command.
                 CMD_Data("Read 8-Bit Channel 1:", "", False)
 
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, 151, 2})
-                AD2.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD2.Value = CInt(GetByte())
                 CMD_Data("Read 8-Bit Channel 2:", "", False)
 
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, 152, 2})
-                AD3.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD3.Value = CInt(GetByte())
                 CMD_Data("Read 8-Bit Channel 3:", "", False)
 
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, 153, 2})
-                AD4.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD4.Value = CInt(GetByte())
                 CMD_Data("Read 8-Bit Channel 4:", "", False)
 
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, 154, 2})
-                AD5.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD5.Value = CInt(GetByte())
                 CMD_Data("Read 8-Bit Channel 5:", "", False)
 
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, 155, 2})
-                AD6.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD6.Value = CInt(GetByte())
                 CMD_Data("Read 8-Bit Channel 6:", "", False)
 
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, 156, 2})
-                AD7.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD7.Value = CInt(GetByte())
                 CMD_Data("Read 8-Bit Channel 7:", "", False)
 
                 NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, 157, 2})
-                AD8.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD8.Value = CInt(GetByte())
                 CMD_Data("Read 8-Bit Channel 8:", "", False)
 
                 RefreshText()
@@ -462,6 +462,11 @@ Public Class frmAD8_Port2
     Private Sub frmAD8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Marks the title so the user knows the displayed bytes are in API format.
         If (UsingAPI) Then Text = Text & " (API Mode)"
+    End Sub
+
+    Private Sub frmAD8_Port2_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Ends any running read loop when the form closes.
+        chkLoop.Checked = False
     End Sub
 
     ''' <summary>
