@@ -553,7 +553,9 @@ Public Class frmAPICodec
         GroupBox1.Visible = False
         GroupBox3.Visible = False
         GroupBox4.Visible = False
-        Encode()
+        TxAPI1.Text = ""
+        RxAPI1.Text = ""
+        Rx1.Text = ""
     End Sub
 
     ''' <summary>
