@@ -232,6 +232,7 @@ Public Class frmCMR8
         Dim tmp As Integer
         WriteBytesAPI(NCDComponent1, UsingAPI, &HFE, &H7C, &H1)
         tmp = Me.Confirm
+        If tmp < 0 Then tmp = 0
         ' Same bit layout as the mask built in GUIRefresh.
         If (tmp And 1) = 1 Then Relay1.Text = "ON" Else Relay1.Text = "OFF"
         If (tmp And 2) = 2 Then Relay2.Text = "ON" Else Relay2.Text = "OFF"
@@ -258,16 +259,18 @@ Public Class frmCMR8
         Dim Tarray() As Byte = ReadExtendedEEPROMonCPU(NCDComponent1, 133, 8)
         If Tarray IsNot Nothing Then
             Try
-                ' NumericUpDown throws when a stored byte is outside 120-135. The empty Catch then
-                ' leaves this and every later channel at its previous value.
-                CTune1.Value = Tarray(0)
-                CTune2.Value = Tarray(1)
-                CTune3.Value = Tarray(2)
-                CTune4.Value = Tarray(3)
-                CTune5.Value = Tarray(4)
-                CTune6.Value = Tarray(5)
-                CTune7.Value = Tarray(6)
-                CTune8.Value = Tarray(7)
+                ' NumericUpDown throws when a stored byte is outside 120-135. LoadTune checks each
+                ' channel on its own and lists the channels whose stored byte it cannot show.
+                Dim OutOfRange As String = ""
+                LoadTune(CTune1, Tarray(0), OutOfRange)
+                LoadTune(CTune2, Tarray(1), OutOfRange)
+                LoadTune(CTune3, Tarray(2), OutOfRange)
+                LoadTune(CTune4, Tarray(3), OutOfRange)
+                LoadTune(CTune5, Tarray(4), OutOfRange)
+                LoadTune(CTune6, Tarray(5), OutOfRange)
+                LoadTune(CTune7, Tarray(6), OutOfRange)
+                LoadTune(CTune8, Tarray(7), OutOfRange)
+                If OutOfRange <> "" Then MsgBox("Stored tuning value out of range for channel:" & OutOfRange)
             Catch
             End Try
         End If
@@ -275,6 +278,14 @@ Public Class frmCMR8
         ' Cleared only after the tuning values are loaded, so setting them above does not fire
         ' CTune and write them back to the device.
         FormLoading = False
+    End Sub
+
+    Private Sub LoadTune(ByVal Ctl As NumericUpDown, ByVal Value As Byte, ByRef OutOfRange As String)
+        If Value >= Ctl.Minimum AndAlso Value <= Ctl.Maximum Then
+            Ctl.Value = Value
+        Else
+            OutOfRange &= " " & Ctl.Tag
+        End If
     End Sub
 
     Public Function GetByte()
