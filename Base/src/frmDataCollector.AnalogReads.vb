@@ -23,35 +23,35 @@ Partial Public Class frmDataCollector
                 ' Every command is &HFE followed by one byte. The 8-bit single-channel commands
                 ' run &H96 to &H9D for channels 1 to 8, and each returns a single byte.
                 ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H96})
-                AD1.Value = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD1.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 1:", "", False)
 
                 ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H97})
-                AD2.Value = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD2.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 2:", "", False)
 
                 ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H98})
-                AD3.Value = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD3.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 3:", "", False)
 
                 ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H99})
-                AD4.Value = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD4.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 4:", "", False)
 
                 ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H9A})
-                AD5.Value = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD5.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 5:", "", False)
 
                 ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H9B})
-                AD6.Value = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD6.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 6:", "", False)
 
                 ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H9C})
-                AD7.Value = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD7.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 7:", "", False)
 
                 ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H9D})
-                AD8.Value = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD8.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 8:", "", False)
 
                 RefreshText()
