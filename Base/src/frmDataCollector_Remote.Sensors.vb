@@ -215,6 +215,7 @@ Partial Public Class frmDataCollector_Remote
                     ' bytes 3-9, padded with two zeros to keep the 10-argument shape.
                     temp3 = NCDLib.ReactorV2.CommandToText(cmd1(0) - 2, cmd1(3), cmd1(4), cmd1(5), cmd1(6), cmd1(7), cmd1(8), cmd1(9), 0, 0)
                 Catch ex As Exception
+                    temp3 = ""
                     MsgBox("Remote Device is No-Longer Available.  You will need to reconfigure Remote data sources.")
                 End Try
 
@@ -228,10 +229,11 @@ Partial Public Class frmDataCollector_Remote
                 DataSources(x).SelectedItem = temp3
                 ' The list names the current sensor type (EEPROM 238) after the channel; the record does not.
                 If DataSources(x).SelectedIndex < 0 And temp3.StartsWith("Current Monitoring") Then DataSources(x).SelectedIndex = DataSources(x).FindString(temp3.Substring(0, 39))
+                If DataSources(x).SelectedIndex < 0 Then Throw New ArgumentException(temp3)
             Catch ex As Exception
                 DataSourceMessage = DataSourceMessage + (x + 1).ToString + " "
                 DataSourceNotAvailablePreviousMessage = True
-                DataSources(x).SelectedIndex = 0
+                If DataSources(x).Items.Count > 0 Then DataSources(x).SelectedIndex = 0
             End Try
 
 
@@ -255,13 +257,13 @@ Partial Public Class frmDataCollector_Remote
         Else
             CMD_Description.Text = Description + "  Data Shown in API Format"
         End If
+        CMD_Transmit.Text = NCDLib.GetLastTransmitString
+        ' The received bytes are shown only when the command expects a reply.
         If OneWay = False Then
-            CMD_Transmit.Text = NCDLib.GetLastTransmitString
+            CMD_Receive.Text = NCDLib.GetLastReceivingString
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Receive.Text = "No Bytes Received from This Command"
         End If
-        ' The received bytes are shown in every case, whatever OneWay is.
-        CMD_Receive.Text = NCDLib.GetLastReceivingString
         CMD_Method.Text = Component
 
     End Sub
@@ -309,7 +311,11 @@ Partial Public Class frmDataCollector_Remote
         ' Reads the single byte just before the channel's 10-byte record, e.g. tag 0 reads 297
         ' while the record starts at 298.
         CMD = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, 297 + (Int(sender.tag) * 32), 1)
-        If CMD IsNot Nothing Then B(0) = CMD(0)
+        If CMD Is Nothing Then
+            Timer1.Enabled = True
+            Exit Sub
+        End If
+        B(0) = CMD(0)
         ' Extraction methods 6, A, B, C and D open the digital forms; every other value opens the
         ' analog forms.
         If B(0) <> &H6 And B(0) <> &HA And B(0) <> &HB And B(0) <> &HC And B(0) <> &HD Then
