@@ -168,6 +168,9 @@ Public Class frmDeviceMemory
     End Sub
 
     Private Sub btnStoreMemory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStoreMemory.Click
+        ' The values are taken when Store is clicked, so edits made while the slots are written
+        ' do not change what is stored.
+        Dim memText() As String = {PubMem1.Text, PubMem2.Text, PubMem3.Text, PubMem4.Text, PubMem5.Text, PubMem6.Text, PubMem7.Text, PubMem8.Text}
         ' CheckMode refreshes the mode button first, because the run-mode test below reads the
         ' mode from that button's colour.
         CheckMode()
@@ -180,15 +183,7 @@ Public Class frmDeviceMemory
             End If
         End If
         For x = 1 To 8
-            Dim dataCharV As Integer
-            If x = 1 Then dataCharV = Int(PubMem1.Text)
-            If x = 2 Then dataCharV = Int(PubMem2.Text)
-            If x = 3 Then dataCharV = Int(PubMem3.Text)
-            If x = 4 Then dataCharV = Int(PubMem4.Text)
-            If x = 5 Then dataCharV = Int(PubMem5.Text)
-            If x = 6 Then dataCharV = Int(PubMem6.Text)
-            If x = 7 Then dataCharV = Int(PubMem7.Text)
-            If x = 8 Then dataCharV = Int(PubMem8.Text)
+            Dim dataCharV As Integer = Int(memText(x - 1))
             ' Command 254, 52 writes slot x (1 to 8) with one value. CByte only succeeds here
             ' because Store stays disabled unless ValidateMemoryCheck accepted all eight boxes as
             ' 0 to 255.
