@@ -78,17 +78,16 @@ Public Class frmDeviceMode
 
     Public Sub CMD_Data(ByVal Description As String, ByVal Component As String, ByVal OneWay As Boolean)
         CMD_Description.Text = Description
-        If OneWay = False Then
-            If UsingAPI Then
-                CMD_Transmit.Text = NCDLib.GetLastTransmitString & " Data Shown in API Format"
-            Else
-                CMD_Transmit.Text = NCDLib.GetLastTransmitString
-            End If
+        If UsingAPI Then
+            CMD_Transmit.Text = NCDLib.GetLastTransmitString & " Data Shown in API Format"
         Else
-            ' The receive box below is still filled from the last receiving string.
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Transmit.Text = NCDLib.GetLastTransmitString
         End If
-        CMD_Receive.Text = NCDLib.GetLastReceivingString
+        If OneWay = False Then
+            CMD_Receive.Text = NCDLib.GetLastReceivingString
+        Else
+            CMD_Receive.Text = "No Bytes Received from This Command"
+        End If
         CMD_Method.Text = Component
     End Sub
 
