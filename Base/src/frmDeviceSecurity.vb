@@ -12,6 +12,7 @@ Public Class frmDeviceSecurity
         Dim response As Integer = NCDComponent1.ReadByte()
         If response = -1 Then
             MsgBox("Unable to Communicate with Controller.")
+            Return
         ElseIf response = Asc("U") Then
             MsgBox("AVA Security Cannot be Configured in Run Mode.  Switch to Configuration Mode and Try Again.")
             Return
