@@ -77,6 +77,7 @@ Public Class frmE3C
         Dim frmDisco As New frmE3CDiscovery
         frmDisco.NCDComponent1 = NCDComponent1
         frmDisco.ShowDialog()
+        frmDisco.Dispose()
 
     End Sub
 
@@ -90,16 +91,16 @@ Public Class frmE3C
     Public Sub CMD_Data(ByVal Description As String, ByVal Component As String, ByVal OneWay As Boolean)
 
         CMD_Description.Text = Description
-        If OneWay = False Then
-            If UsingAPI = True Then
-                CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString & " Data Shown in API Format"
-            Else
-                CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString
-            End If
+        If UsingAPI = True Then
+            CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString & " Data Shown in API Format"
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString
         End If
-        CMD_Receive.Text = ConfigurationUtility.NCDLib.GetLastReceivingString
+        If OneWay = False Then
+            CMD_Receive.Text = ConfigurationUtility.NCDLib.GetLastReceivingString
+        Else
+            CMD_Receive.Text = "No Bytes Received from This Command"
+        End If
         CMD_Method.Text = Component
 
     End Sub
