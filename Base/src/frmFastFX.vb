@@ -52,7 +52,7 @@ Public Class frmFastFX
         End If
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {253, 152, CByte(FXSpeed.Value), CByte(HScrollBar6.Value)})
         Result = CInt(Confirm())
-        CMD_Data("Stop FX2:", "", False)
+        CMD_Data("Chase FX2:", "", False)
     End Sub
     Private Sub Cylon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cylon.Click
         Dim Result As Integer
