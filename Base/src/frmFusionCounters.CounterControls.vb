@@ -468,13 +468,13 @@ Partial Public Class frmFusionCounters
 
         If FormLoading = False Then
             Dim Index As Integer = Int(sender.tag) - 1
-            Dim Num As Integer = sender.Value
             'Range check the value of Powerup
             If PowerUpArray(Index).value < MinArray(Index).value Then
                 PowerUpArray(Index).value = MinArray(Index).Value
             ElseIf PowerUpArray(Index).value > MaxArray(Index).value Then
                 PowerUpArray(Index).value = MaxArray(Index).Value
             End If
+            Dim Num As Integer = PowerUpArray(Index).value
             Dim WStr(0) As Byte
             'Save the Limit Power up
             WStr(0) = Num
@@ -555,6 +555,7 @@ Partial Public Class frmFusionCounters
         Dim frmMap As New frmRelayStatusMap
         frmMap.NCDComponent1 = NCDComponent1
         frmMap.ShowDialog()
+        frmMap.Dispose()
         Timer1.Enabled = True
     End Sub
 End Class
