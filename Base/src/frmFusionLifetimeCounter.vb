@@ -110,12 +110,12 @@ Public Class frmFusionLifetimeCounter
         Else
             CMD_Description.Text = Description
         End If
+        CMD_Transmit.Text = NCDLib.GetLastTransmitString
         If OneWay = False Then
-            CMD_Transmit.Text = NCDLib.GetLastTransmitString
+            CMD_Receive.Text = NCDLib.GetLastReceivingString
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Receive.Text = "No Bytes Received from This Command"
         End If
-        CMD_Receive.Text = NCDLib.GetLastReceivingString
         CMD_Method.Text = Component
     End Sub
 
@@ -139,7 +139,7 @@ Public Class frmFusionLifetimeCounter
 
     Private Sub RebootNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RebootNow.Click
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 33, 140, 99})
-        CMD_Data("Reboot Command", "", False) 'no bytes received back
+        CMD_Data("Reboot Command", "", True) 'no bytes received back
     End Sub
 
     Private Sub btnChangeMode_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChangeMode.Click
