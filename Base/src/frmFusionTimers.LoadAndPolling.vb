@@ -95,16 +95,20 @@ Partial Public Class frmFusionTimers
         If Not ConstantEvent Is Nothing Then
             Dim i As Integer
             For i = 0 To 16 - 1
-                ' A stored byte is used as the index unchanged, so it must lie within the menu's
-                ' item count.
-                ConstantEventArray.Item(i).selectedindex = ConstantEvent(i)
+                ' A stored byte is used as the index only when it lies within the menu's item
+                ' count; otherwise the menu keeps its current selection.
+                If ConstantEvent(i) < ConstantEventArray.Item(i).Items.Count Then
+                    ConstantEventArray.Item(i).selectedindex = ConstantEvent(i)
+                End If
             Next
         End If
         EndEvent = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, 936, 16)
         If Not EndEvent Is Nothing Then
             Dim i As Integer
             For i = 0 To 16 - 1
-                EndEventArray.Item(i).selectedindex = EndEvent(i)
+                If EndEvent(i) < EndEventArray.Item(i).Items.Count Then
+                    EndEventArray.Item(i).selectedindex = EndEvent(i)
+                End If
             Next
         End If
     End Sub
