@@ -11,11 +11,14 @@ Public Class frmFusionTimersConfiguration
 
 
     Dim EventArray As New ArrayList
+    Dim BlockLoaded As Boolean = False
 
 
     Private Sub frmFusionTimersConfiguration_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Saving runs on every close, even when nothing changed or the load read nothing.
-        StoreBlock(DataSource)
+        ' Saving runs on every close, unless the load read nothing.
+        If BlockLoaded Then
+            StoreBlock(DataSource)
+        End If
     End Sub
 
 
@@ -91,16 +94,16 @@ Public Class frmFusionTimersConfiguration
 
         ' If the read returns nothing, the boxes keep their designer text and no index is set.
         If Data IsNot Nothing Then
+            BlockLoaded = True
 
             'insures that the data is clean.  ffh can be a valid timer event, but not for throttled events in this module
             For Index = 0 To 11
-                If Data(Index) = &HFF Then
+                If Data(Index) > ReactorV2.MasterEventList.EventListSize_All Then
                     Data(Index) = 0
                 End If
             Next
 
-            ' Each stored byte is a list position, so the lists must already be filled. A value
-            ' past the list length throws.
+            ' Each stored byte is a list position, so the lists must already be filled.
             Event1.SelectedIndex = Data(0)
             Event2.SelectedIndex = Data(1)
             Event3.SelectedIndex = Data(2)
