@@ -133,6 +133,7 @@ Partial Public Class frmFusionTimersTLEE
         Owner.DataSource = Int(sender.tag)
         ' ShowDialog blocks until the dialog closes, then Refresh repaints this form.
         Owner.ShowDialog()
+        Owner.Dispose()
         Refresh()
     End Sub
 
