@@ -312,21 +312,21 @@ Partial Public Class frmI2C
     End Sub
 
     ''' <summary>
-    ''' When OneWay is true, the transmit box shows a fixed notice instead of the last transmit
-    ''' string. The receive box is refreshed in every case.
+    ''' When OneWay is true, the receive box shows a fixed notice instead of the last receive
+    ''' string. The transmit box is refreshed in every case.
     ''' </summary>
     Public Sub CMD_Data(Description As String, Component As String, OneWay As Boolean)
         CMD_Description.Text = Description
-        If OneWay = False Then
-            If UsingAPI Then
-                CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString & "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
-            Else
-                CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString
-            End If
+        If UsingAPI Then
+            CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString & "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Transmit.Text = ConfigurationUtility.NCDLib.GetLastTransmitString
         End If
-        CMD_Receive.Text = ConfigurationUtility.NCDLib.GetLastReceivingString
+        If OneWay = False Then
+            CMD_Receive.Text = ConfigurationUtility.NCDLib.GetLastReceivingString
+        Else
+            CMD_Receive.Text = "No Bytes Received from This Command"
+        End If
         CMD_Method.Text = Component
     End Sub
 
