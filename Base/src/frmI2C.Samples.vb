@@ -20,10 +20,13 @@ Partial Public Class frmI2C
         Dim y As Integer
         Dim z As Integer
         Dim Max As Integer
-        ' TopNode is the first fully visible node in the tree view, not the root of the selected
-        ' node. So the EEPROM demos below run only while the EEPROM node is the topmost node
-        ' shown, and scrolling the tree changes whether they fire.
-        If Samples.TopNode.ToString = "TreeNode: 24LC515 EEPROM" Then
+        ' Root is the root of the selected node, found by walking up its parents. So the EEPROM
+        ' demos below run only when the selected node sits under the EEPROM node.
+        Dim Root As System.Windows.Forms.TreeNode = Samples.SelectedNode
+        Do While Root.Parent IsNot Nothing
+            Root = Root.Parent
+        Loop
+        If Root.ToString = "TreeNode: 24LC515 EEPROM" Then
             ' Max is 16 data bytes, plus 2 leading bytes, plus 1 for the count slot. Read Demo
             ' derives RXBytes = Max - 3 = 16 from it, so the write and read demos cover the same
             ' length.
@@ -1034,6 +1037,7 @@ Partial Public Class frmI2C
         End If
         If Samples.SelectedNode.ToString = "TreeNode: BH1750 Read Result" Then
             ' Sends no command byte (TXBytes 1 is the count slot only) and reads two bytes.
+            A0.Text = 1
             TXBytes.Value = 1
             RXBytes.Value = 2
             I2C_COM()
@@ -1430,11 +1434,11 @@ Partial Public Class frmI2C
             Address.Value = Convert.ToInt32("1100000", 2)
         End If
         If Samples.SelectedNode.ToString = "TreeNode: TLC59116 Sequence" Then
-            ' These calls pass &H60, &H61 and &H62. The Dark Colors demo calls the same routine
-            ' with &HC0, &HC2 and &HC4, which are these values shifted left one bit.
-            I2C_OUT_FAST(1, &H60, &H2, &HFF)
-            I2C_OUT_FAST(1, &H61, &H2, &H10)
-            I2C_OUT_FAST(1, &H62, &H2, &H10)
+            ' These calls pass &HC0, &HC2 and &HC4, which are &H60, &H61 and &H62 shifted left one
+            ' bit, the same values the Dark Colors demo passes to this routine.
+            I2C_OUT_FAST(1, &HC0, &H2, &HFF)
+            I2C_OUT_FAST(1, &HC2, &H2, &H10)
+            I2C_OUT_FAST(1, &HC4, &H2, &H10)
             Address.Value = Convert.ToInt32("1100000", 2)
             TXBytes.Value = 3
             txArray(1).Text = 0
