@@ -62,38 +62,38 @@ Partial Public Class frmInputRuleMaker
             Do
                 ' Channels 1 to 8 use FE followed by 96h to 9Dh. Each reply is read as one byte.
                 Call NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H96})
-                AD1.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD1.Value = GetByte()
                 ' CMD_Data runs after each read, so the last transmit and receive strings belong
                 ' to this channel.
                 CMD_Data("Read 8-Bit Channel 1:", "")
 
 
                 Call NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H97})
-                AD2.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD2.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 2:", "")
 
                 Call NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H98})
-                AD3.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD3.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 3:", "")
 
                 Call NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H99})
-                AD4.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD4.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 4:", "")
 
                 Call NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H9A})
-                AD5.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD5.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 5:", "")
 
                 Call NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H9B})
-                AD6.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD6.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 6:", "")
 
                 Call NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H9C})
-                AD7.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD7.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 7:", "")
 
                 Call NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H9D})
-                AD8.Value = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
+                AD8.Value = GetByte()
                 CMD_Data("Read 8-Bit Channel 8:", "")
 
 
@@ -219,14 +219,14 @@ Partial Public Class frmInputRuleMaker
         Else
 
 
-            AD1.Maximum = 4095
-            AD2.Maximum = 4095
-            AD3.Maximum = 4095
-            AD4.Maximum = 4095
-            AD5.Maximum = 4095
-            AD6.Maximum = 4095
-            AD7.Maximum = 4095
-            AD8.Maximum = 4095
+            AD1.Maximum = 1023
+            AD2.Maximum = 1023
+            AD3.Maximum = 1023
+            AD4.Maximum = 1023
+            AD5.Maximum = 1023
+            AD6.Maximum = 1023
+            AD7.Maximum = 1023
+            AD8.Maximum = 1023
 
             Do
                 ' Command 167 (A7h) is answered with sixteen bytes, one MSB/LSB pair per channel.
@@ -296,6 +296,10 @@ Partial Public Class frmInputRuleMaker
     End Sub
 
     Private Sub BIT8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BIT8.CheckedChanged
+        If BIT8.Checked = False Then
+            BIT10_CheckedChanged(sender, e)
+            Exit Sub
+        End If
         AD1.Maximum = 255
         AD2.Maximum = 255
         AD3.Maximum = 255
