@@ -360,7 +360,7 @@ Public Class frmIxbelioIIB_Fusion_EDIT_TIME
 
             d = bytes(5)
             If (d <> -1) Then
-                lbSetTimeDayOfWeek.Text = WeekdayName(NCDLib.Math.ConvertFromBCD(d), True, FirstDayOfWeek.System)
+                lbSetTimeDayOfWeek.Text = WeekdayName(NCDLib.Math.ConvertFromBCD(d), True, FirstDayOfWeek.Sunday)
 
             Else
                 Throw New Exception
@@ -434,8 +434,8 @@ Public Class frmIxbelioIIB_Fusion_EDIT_TIME
 
         Try
 
-            ' If any field fails Integer.Parse, the Catch ends the method with nothing sent and no
-            ' message.
+            ' If any field fails Integer.Parse, the Catch ends the method with nothing sent and
+            ' shows a message.
             Dim second As Integer = Integer.Parse(txtSecond.Text)
             Dim minute As Integer = Integer.Parse(txtMinute.Text)
             Dim hour As Integer = Integer.Parse(txtHour.Text)
@@ -450,7 +450,7 @@ Public Class frmIxbelioIIB_Fusion_EDIT_TIME
             SetTimeToChip(year, month, dayofMonth, dayofWeek, hour, minute, second)
 
         Catch ex As Exception
-
+            MessageBox.Show("The time was not set. Please enter valid numbers for the time and date.")
         End Try
     End Sub
     Private Sub btnSyncWithPC_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSyncWithPC.Click
