@@ -216,9 +216,9 @@ Public Class frmIxbelioIIB_fusion_EDIT_EVENT
         frame(8) = ConfigurationUtility.NCDLib.Math.ConvertToBCD(cmbSecond.SelectedIndex)
         frame(9) = cmbEvent.SelectedIndex
         If cmbEvent.SelectedIndex <> 12 Then
-            frame(10) = cmbBank.SelectedIndex
-            frame(11) = cmbRelay.SelectedIndex
-            frame(12) = cmbMatching.SelectedIndex
+            frame(10) = If(cmbBank.SelectedIndex >= 0, cmbBank.SelectedIndex, 0)
+            frame(11) = If(cmbRelay.SelectedIndex >= 0, cmbRelay.SelectedIndex, 0)
+            frame(12) = If(cmbMatching.SelectedIndex >= 0, cmbMatching.SelectedIndex, 0)
             frame(13) = 0
             frame(14) = 0
             frame(15) = 0
