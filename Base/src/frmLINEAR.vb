@@ -140,22 +140,21 @@ Public Class frmLINEAR
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H35, &HA0, 23})
         ' The 24 reply bytes hold eight big-endian limits in bytes 0 to 15, Begin then End for
         ' each actuator, and a model index in each odd byte from 17 to 23. A limit above 1023
-        ' makes the NumericUpDown throw. A SelectedIndex must be -1 or below the item count, which
-        ' is one for each list.
+        ' shows as 1023, and a model index past the list (one item each) leaves the list empty.
         dat = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 8 * 3)
         If dat IsNot Nothing Then
-            Begin1.Value = (dat(0) * 256) + dat(1)
-            End1.Value = (dat(2) * 256) + dat(3)
-            Begin2.Value = (dat(4) * 256) + dat(5)
-            End2.Value = (dat(6) * 256) + dat(7)
-            Begin3.Value = (dat(8) * 256) + dat(9)
-            End3.Value = (dat(10) * 256) + dat(11)
-            Begin4.Value = (dat(12) * 256) + dat(13)
-            End4.Value = (dat(14) * 256) + dat(15)
-            Model1.SelectedIndex = dat(17)
-            Model2.SelectedIndex = dat(19)
-            Model3.SelectedIndex = dat(21)
-            Model4.SelectedIndex = dat(23)
+            Begin1.Value = NCDLib.Safe.Limit_10BIT((dat(0) * 256) + dat(1))
+            End1.Value = NCDLib.Safe.Limit_10BIT((dat(2) * 256) + dat(3))
+            Begin2.Value = NCDLib.Safe.Limit_10BIT((dat(4) * 256) + dat(5))
+            End2.Value = NCDLib.Safe.Limit_10BIT((dat(6) * 256) + dat(7))
+            Begin3.Value = NCDLib.Safe.Limit_10BIT((dat(8) * 256) + dat(9))
+            End3.Value = NCDLib.Safe.Limit_10BIT((dat(10) * 256) + dat(11))
+            Begin4.Value = NCDLib.Safe.Limit_10BIT((dat(12) * 256) + dat(13))
+            End4.Value = NCDLib.Safe.Limit_10BIT((dat(14) * 256) + dat(15))
+            Model1.SelectedIndex = If(dat(17) < Model1.Items.Count, dat(17), -1)
+            Model2.SelectedIndex = If(dat(19) < Model2.Items.Count, dat(19), -1)
+            Model3.SelectedIndex = If(dat(21) < Model3.Items.Count, dat(21), -1)
+            Model4.SelectedIndex = If(dat(23) < Model4.Items.Count, dat(23), -1)
         End If
 
         Timer1.Enabled = True
