@@ -148,22 +148,22 @@ Public Class frmLINEAR_SPEED
         If Values IsNot Nothing Then
             ' FormLoading is still True here, so the ValueChanged handlers that these assignments
             ' raise return without writing the values back to EEPROM.
-            Begin1.Value = Values(0) * 256 + Values(1)
-            End1.Value = Values(2) * 256 + Values(3)
-            Begin2.Value = Values(4) * 256 + Values(5)
-            End2.Value = Values(6) * 256 + Values(7)
-            Begin3.Value = Values(8) * 256 + Values(9)
-            End3.Value = Values(10) * 256 + Values(11)
-            Begin4.Value = Values(12) * 256 + Values(13)
-            End4.Value = Values(14) * 256 + Values(15)
+            Begin1.Value = NCDLib.Safe.Limit_10BIT(Values(0) * 256 + Values(1))
+            End1.Value = NCDLib.Safe.Limit_10BIT(Values(2) * 256 + Values(3))
+            Begin2.Value = NCDLib.Safe.Limit_10BIT(Values(4) * 256 + Values(5))
+            End2.Value = NCDLib.Safe.Limit_10BIT(Values(6) * 256 + Values(7))
+            Begin3.Value = NCDLib.Safe.Limit_10BIT(Values(8) * 256 + Values(9))
+            End3.Value = NCDLib.Safe.Limit_10BIT(Values(10) * 256 + Values(11))
+            Begin4.Value = NCDLib.Safe.Limit_10BIT(Values(12) * 256 + Values(13))
+            End4.Value = NCDLib.Safe.Limit_10BIT(Values(14) * 256 + Values(15))
         End If
 
         'Load the type of actuator from the ee
         If Values IsNot Nothing Then
-            Model1.SelectedIndex = Values(17)
-            Model2.SelectedIndex = Values(19)
-            Model3.SelectedIndex = Values(21)
-            Model4.SelectedIndex = Values(23)
+            Model1.SelectedIndex = If(Values(17) < Model1.Items.Count, Values(17), -1)
+            Model2.SelectedIndex = If(Values(19) < Model2.Items.Count, Values(19), -1)
+            Model3.SelectedIndex = If(Values(21) < Model3.Items.Count, Values(21), -1)
+            Model4.SelectedIndex = If(Values(23) < Model4.Items.Count, Values(23), -1)
         End If
 
 
@@ -425,6 +425,7 @@ Public Class frmLINEAR_SPEED
     End Function
 
     Function CalculateLength(ByVal part As String, ByVal low As Integer, ByVal high As Integer, ByVal val As Integer) As Decimal
+        If part = "" Or high = low Then Exit Function
         Dim maxLen As Integer = GetLength(part)
         ' Maps a raw count linearly from the Start..Stop limits onto the stroke length, then
         ' clamps the result to 0..stroke. For example, with stroke 6, low 100, high 900 and val
