@@ -78,6 +78,8 @@ Partial Class frmLimitsPRO
         Dim Value As Integer
         If BIT8.Checked Then
             Value = 255
+        Else
+            Value = 1023
         End If
         ' Str puts a leading space before non-negative numbers, and Mid keeps the first 7
         ' characters of the voltage. In 8-bit mode the full scale is 5 V over 255, so a reading of
@@ -115,7 +117,7 @@ Partial Class frmLimitsPRO
 
         Else
 
-            AD1.Maximum = 4095
+            AD1.Maximum = 1023
 
             Dim TempArray10() As Byte
 
@@ -204,6 +206,11 @@ Partial Class frmLimitsPRO
         End If
     End Sub
 
+    Private Sub frmLimitsPRO_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Ends any running read loop when the form closes.
+        chkLoop.Checked = False
+    End Sub
+
     
     Public Sub CMD_Data(ByVal Description As String, ByVal Component As String, ByVal OneWay As Boolean)
         If Not UsingAPI Then
@@ -212,12 +219,12 @@ Partial Class frmLimitsPRO
             CMD_Description.Text = Description & "  Data Shown in API Format"
         End If
 
+        CMD_Transmit.Text = NCDLib.GetLastTransmitString
         If Not OneWay Then
-            CMD_Transmit.Text = NCDLib.GetLastTransmitString
+            CMD_Receive.Text = NCDLib.GetLastReceivingString
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Receive.Text = "No Bytes Received from This Command"
         End If
-        CMD_Receive.Text = NCDLib.GetLastReceivingString
         CMD_Method.Text = Component
     End Sub
 
