@@ -179,6 +179,7 @@ Partial Public Class frmoverview
 
     Private Sub TriggerAgain_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TriggerAgain.Click
         ' The event number sent is the combo's zero-based selected index.
+        If TriggerEvent.SelectedIndex < 0 Then Exit Sub
         NCDLib.WriteBytesAPI(NCDComponent1, True, New Byte() {&HE9, &H6C, TriggerEvent.SelectedIndex})
     End Sub
 
@@ -188,6 +189,7 @@ Partial Public Class frmoverview
         Dim RelayMap As New frmRelayStatusMap
         RelayMap.NCDComponent1 = NCDComponent1
         RelayMap.ShowDialog()
+        RelayMap.Dispose()
         Timer1.Enabled = True
     End Sub
 
