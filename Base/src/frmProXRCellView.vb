@@ -99,7 +99,7 @@ Public Class frmProXRCellView
         K = 32
         If K >= 32 Then
             'must get back a return before writing again in this mode
-            ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H97, Convert.ToByte(SelectCell.Value)})
+            ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFE, &H47, Convert.ToByte(SelectCell.Value)})
             ' Exactly 32 reply bytes are read, and byte I-1 belongs to bank I. If Response is
             ' Nothing, the rows stay blank.
             Response = ConfigurationUtility.NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
