@@ -20,7 +20,8 @@ Partial Public Class frmProXRFusion
         ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 124, SetBank.Value})
         Dim RelayStat As Integer = Confirm()
         ' Bit 0 goes to Button1 and so on up to bit 7 for Button8. A -1 from Confirm(), which
-        ' GetEE treats as a failed read, has every bit set, so all eight buttons would show ON.
+        ' GetEE treats as a failed read, leaves the buttons as they were.
+        If RelayStat = -1 Then Return
         If (RelayStat And 1) = 1 Then
             Button1.Text = "ON"
         Else
@@ -73,7 +74,7 @@ Partial Public Class frmProXRFusion
             Me.Text = Me.Text + " (API Mode)"
         End If
         SetBank.Maximum = GetAttachedBanks()
-        SetBank.Value = 1
+        If SetBank.Maximum >= 1 Then SetBank.Value = 1
         RelayArray.Add(Relay1)
         RelayArray.Add(Relay2)
         RelayArray.Add(Relay3)
@@ -208,7 +209,9 @@ Partial Public Class frmProXRFusion
         Dim FRM As New frmProXRRelayFlashers
         ' The dialog is given this form's NCDComponent1, so both forms use the same connection.
         FRM.NCDComponent1 = NCDComponent1
+        Timer1.Enabled = False
         FRM.ShowDialog()
+        Timer1.Enabled = True
     End Sub
 
     ''' <summary>
@@ -270,6 +273,7 @@ Partial Public Class frmProXRFusion
         Dim FRM As New frmRelayStatusMap
         FRM.NCDComponent1 = NCDComponent1
         FRM.ShowDialog()
+        FRM.Dispose()
         Timer1.Enabled = True
     End Sub
 
@@ -584,21 +588,21 @@ Partial Public Class frmProXRFusion
                 'start with 1 (for the first version of this file format).  
                 Dim totalSize As Integer
                 Dim startLoc As Integer
-                Dim MyFile As BinaryWriter
-                MyFile = New BinaryWriter(File.Open(strFilename, FileMode.Create))
-                Dim index As Integer = 1
-                ' Length counts the inclusive upper bound, so this stores 65 + 2113537 = 2113602.
-                totalSize = PreambleByte.Length + fullbyte.Length                ' this is used to cache the total size, even though it is not necessary in this version
-                startLoc = 0                                       ' always start at location 0 in the array               
-                ' BinaryWriter writes each Integer as four little-endian bytes, so the file is 4 +
-                ' 4 + 64 + 2113536 = 2113608 bytes long.
-                MyFile.Write(index)
-                MyFile.Write(totalSize)
-                MyFile.Write(PreambleByte, 0, 64)
-                MyFile.Write(fullbyte, 0, 2113536)
-                'now flush out the file and ship it to the file system
-                MyFile.Flush()
-                MyFile.Close()
+                Using MyFile As New BinaryWriter(File.Open(strFilename, FileMode.Create))
+                    Dim index As Integer = 1
+                    ' Length counts the inclusive upper bound, so this stores 65 + 2113537 = 2113602.
+                    totalSize = PreambleByte.Length + fullbyte.Length                ' this is used to cache the total size, even though it is not necessary in this version
+                    startLoc = 0                                       ' always start at location 0 in the array               
+                    ' BinaryWriter writes each Integer as four little-endian bytes, so the file is 4 +
+                    ' 4 + 64 + 2113536 = 2113608 bytes long.
+                    MyFile.Write(index)
+                    MyFile.Write(totalSize)
+                    MyFile.Write(PreambleByte, 0, 64)
+                    MyFile.Write(fullbyte, 0, 2113536)
+                    'now flush out the file and ship it to the file system
+                    MyFile.Flush()
+                    MyFile.Close()
+                End Using
 
             Catch ex As Exception
 
