@@ -31,7 +31,7 @@ Public Class frmProXRIndividualRelaysStandard
     End Function
 
     Function Confirm()
-        Confirm = NCDComponent1.ReadByte
+        Confirm = NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
 
     ''' <summary>
