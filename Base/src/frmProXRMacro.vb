@@ -221,7 +221,7 @@ Public Class frmProXRMacro
         ' Each request returns 32 status bytes, one block at a time. The extra fourth byte (1, 2
         ' or 3) selects banks 33-64, 65-96 or 97-128. Q counts banks across all blocks so the
         ' display stops at the attached count.
-        If Banks >= 32 Then
+        If Banks > 0 Then
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, &H0})
             RetArray = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of First 32 Banks: ", "")
@@ -237,7 +237,7 @@ Public Class frmProXRMacro
             End If
             Refresh()
         End If
-        If Banks >= 64 Then
+        If Banks > 32 Then
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, &H0, 1})
             RetArray = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of Banks 33-64: ", "")
@@ -251,7 +251,7 @@ Public Class frmProXRMacro
             End If
             Refresh()
         End If
-        If Banks >= 96 Then
+        If Banks > 64 Then
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, &H0, 2})
             RetArray = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of Banks 65-96: ", "")
@@ -265,7 +265,7 @@ Public Class frmProXRMacro
             End If
             Refresh()
         End If
-        If Banks >= 128 Then
+        If Banks > 96 Then
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, &H0, 3})
             RetArray = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of Banks 97-128: ", "")
@@ -374,12 +374,12 @@ Done:
             CMD_Description.Text = Description + " Data Shown in API Format"
         End If
 
+        CMD_Transmit.Text = NCDLib.GetLastTransmitString()
         If OneWay = False Then
-            CMD_Transmit.Text = NCDLib.GetLastTransmitString()
+            CMD_Receive.Text = NCDLib.GetLastReceivingString()
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Receive.Text = "No Bytes Received from This Command"
         End If
-        CMD_Receive.Text = NCDLib.GetLastReceivingString()
         CMD_Method.Text = Component
     End Sub
 
