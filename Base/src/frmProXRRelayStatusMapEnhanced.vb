@@ -106,6 +106,7 @@ Public Class frmProXRRelayStatusMapEnhanced
         Dim Column As Integer
         Dim Row As Integer = 0
         For A = 1 To AttachedBanks
+            If A > 128 Then Exit For
             If A < 129 Then Column = 9
             If A < 97 Then Column = 6
             If A < 65 Then Column = 3
@@ -175,7 +176,7 @@ Public Class frmProXRRelayStatusMapEnhanced
         AttachedBanks = GetAttachedBanks()
         For Z = 1 To AttachedBanks
             TempStat = GetOneStat(Z)
-            DisplayBox(Z, TempStat)
+            If TempStat <> -1 Then DisplayBox(Z, TempStat)
             DataTable.Update()
         Next
         btnReadSlow.Enabled = True
@@ -200,9 +201,9 @@ Public Class frmProXRRelayStatusMapEnhanced
         Dim DX As Integer = 0
         Dim AttachedBanks As Integer = GetAttachedBanks()
         btnReadFast.Enabled = False
-        ' A block of 32 is requested only when the controller reports at least that many banks.
-        ' With 40 banks, only the first block is read.
-        If AttachedBanks >= 32 Then
+        ' A block of 32 is requested when the controller reports at least one bank in it.
+        ' With 40 banks, the first two blocks are read.
+        If AttachedBanks > 0 Then
             ' The first block is requested with a single 0 after the command. Later blocks add a
             ' block index of 1, 2 or 3.
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, 0})
@@ -221,7 +222,7 @@ Public Class frmProXRRelayStatusMapEnhanced
             Me.Refresh()
         End If
 
-        If AttachedBanks >= 64 Then
+        If AttachedBanks > 32 Then
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, 0, 1})
             Dim Stat2() As Byte = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of Banks 33-64: ")
@@ -236,7 +237,7 @@ Public Class frmProXRRelayStatusMapEnhanced
             Me.Refresh()
         End If
 
-        If AttachedBanks >= 96 Then
+        If AttachedBanks > 64 Then
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, 0, 2})
             Dim Stat3() As Byte = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of Banks 65-96: ")
@@ -251,7 +252,7 @@ Public Class frmProXRRelayStatusMapEnhanced
             Me.Refresh()
         End If
 
-        If AttachedBanks >= 128 Then
+        If AttachedBanks > 96 Then
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, 0, 3})
             Dim Stat4() As Byte = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of Banks 97-128: ")
@@ -281,7 +282,7 @@ hell:
         Dim DX As Integer = 0
         Dim AttachedBanks As Integer = GetAttachedBanks()
         btnReadPowerupStatusFast.Enabled = False
-        If AttachedBanks >= 32 Then
+        If AttachedBanks > 0 Then
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H8F, 0})
             Dim Stat1() As Byte = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Powerup Status of First 32 Banks: ")
@@ -296,7 +297,7 @@ hell:
             Me.Refresh()
         End If
 
-        If AttachedBanks >= 64 Then
+        If AttachedBanks > 32 Then
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H8F, 0, 1})
             Dim Stat2() As Byte = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Powerup Status of Banks 33-64: ")
@@ -311,7 +312,7 @@ hell:
             Me.Refresh()
         End If
 
-        If AttachedBanks >= 96 Then
+        If AttachedBanks > 64 Then
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H8F, 0, 2})
             Dim Stat3() As Byte = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Powerup Status of Banks 65-96: ")
@@ -326,7 +327,7 @@ hell:
             Me.Refresh()
         End If
 
-        If AttachedBanks >= 128 Then
+        If AttachedBanks > 96 Then
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H8F, 0, 3})
             Dim Stat4() As Byte = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Powerup Status of Banks 97-100: ")
@@ -374,7 +375,7 @@ hell:
         btnReadPowerupStatus.Enabled = False
         For Z = 1 To GetAttachedBanks()
             TempStat = GetPowerupOneStat(Z)
-            DisplayBox(Z, TempStat)
+            If TempStat <> -1 Then DisplayBox(Z, TempStat)
         Next
         btnReadPowerupStatus.Enabled = True
 
@@ -399,6 +400,7 @@ hell:
     ''' </summary>
     Public Sub DisplayBox(ByVal I As Integer, ByVal Stat As Integer)
         Dim Column, Row As Integer
+        If I > 128 Then Exit Sub
         If I < 129 Then Column = 10 : Row = I - 97
         If I < 97 Then Column = 7 : Row = I - 65
         If I < 65 Then Column = 4 : Row = I - 33
