@@ -219,7 +219,7 @@ Public Class frmProXRRelayStatusMapStandard
         For I = 1 To 32
 
             Stat = GetOneStat(I)
-            DisplayBox(I, Stat)
+            If Stat <> -1 Then DisplayBox(I, Stat)
             ' Repaints after each one-byte read so the rows fill in as replies arrive.
             DataTable.Update()
 
@@ -594,7 +594,7 @@ ReadDone:
         For I = 1 To 32
 
             Stat = GetPowerupOneStat(I)
-            Call DisplayBox(I, Stat)
+            If Stat <> -1 Then Call DisplayBox(I, Stat)
 
         Next
 
