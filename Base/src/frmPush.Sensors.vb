@@ -147,6 +147,7 @@ Partial Public Class frmPush
             xData = &H12A + idx * &H20
             ' Ten bytes are read per slot, and indexes 0 to 9 are used below.
             CmdData = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, xData, 10)
+            If CmdData Is Nothing Then CmdData = New Byte(9) {}
 
             ' A second byte of &HF marks the slot as remote, and the bytes are then read in the
             ' remote layout below. Any other value is treated as local, with entry 0 selected in
@@ -199,6 +200,7 @@ Partial Public Class frmPush
                     DS = NCDLib.ReactorV2.CommandToText(CmdData(0) - 2, CmdData(3), CmdData(4), CmdData(5), CmdData(6), CmdData(7), CmdData(8), CmdData(9), 0, 0)
 
                 Catch ex As Exception
+                    DS = ""
                     MsgBox("Remote Device is No-Longer Available.  You will need to reconfigure Remote data sources.")
                 End Try
             End If
@@ -212,10 +214,13 @@ Partial Public Class frmPush
             ' idx 2 and 7 produce "3 8 ".
             Try
                 DataSources(idx).SelectedItem = DS
+                ' The list names the current sensor type (EEPROM 238) after the channel; the record does not.
+                If DataSources(idx).SelectedIndex < 0 And DS.StartsWith("Current Monitoring") Then DataSources(idx).SelectedIndex = DataSources(idx).FindString(DS.Substring(0, 39))
+                If DataSources(idx).SelectedIndex < 0 Then Throw New ArgumentException(DS)
             Catch ex As Exception
                 DS_Text = DS_Text + ((idx + 1).ToString + " ")
                 ReplaceNeeded = True
-                DataSources(idx).SelectedIndex = 0
+                If DataSources(idx).Items.Count > 0 Then DataSources(idx).SelectedIndex = 0
             End Try
 
 
