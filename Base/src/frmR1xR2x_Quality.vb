@@ -205,6 +205,10 @@ Public Class frmR1xR2x_Quality
         Timer1.Enabled = False
     End Sub
 
+    Private Sub frmProXR_Quality_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Enter
+        Timer1.Enabled = True
+    End Sub
+
     ''' <summary>
     ''' The bank count is the relay count divided by 8, so 16 relays give 2 banks and 64 relays give
     ''' 8.
