@@ -225,10 +225,12 @@ Public Class frmR8X
         System.Threading.Thread.Sleep(100)
         NCDComponent1.E3C.ProgramDeviceNumber(0)
         UpdateAllRelayStatus()
-        ' Setting Value from code does not raise Scroll, so the number labels are not refreshed
-        ' here.
+        ' Setting Value from code does not raise Scroll, so the number labels are refreshed
+        ' here by hand.
         HScrollBarEmulationDeviceNumber.Value = 0
         HScrollBarE3CDeviceNumber.Value = 0
+        lbEmulationDeviceNumber.Text = HScrollBarEmulationDeviceNumber.Value.ToString()
+        lbE3CDeviceNumber.Text = HScrollBarE3CDeviceNumber.Value.ToString()
     End Sub
 
     Private Sub btnReadDeviceIdentificationData_Click(sender As Object, e As EventArgs) Handles btnReadDeviceIdentificationData.Click
