@@ -3,8 +3,10 @@
 ''' </summary>
 Public Class frmRS232Special
     Public NCDComponent1 As NCD.NCDComponent
+    Private SettingSelection As Boolean
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BAUD.SelectedIndexChanged
+        If SettingSelection Then Exit Sub
         NCDComponent1.Purge()
         NCDComponent1.WriteByte(254)
         NCDComponent1.WriteByte(33)
@@ -18,8 +20,9 @@ Public Class frmRS232Special
             NCDComponent1.WriteByte(168)
             TEMP2 = NCDComponent1.ReadByte()
             If TEMP2 <> -1 Then
-                ' Selecting a different entry raises SelectedIndexChanged again and re-enters this
-                ' handler.
+                ' Selecting a different entry raises SelectedIndexChanged again; the flag keeps it
+                ' from re-entering this handler.
+                SettingSelection = True
                 If TEMP2 = 1 Then BAUD.SelectedItem = "2400 Baud"
                 If TEMP2 = 2 Then BAUD.SelectedItem = "4800 Baud"
                 If TEMP2 = 3 Then BAUD.SelectedItem = "9600 Baud"
@@ -27,6 +30,7 @@ Public Class frmRS232Special
                 If TEMP2 = 5 Then BAUD.SelectedItem = "38.4K Baud"
                 If TEMP2 = 6 Then BAUD.SelectedItem = "57.6K Baud"
                 If TEMP2 = 7 Then BAUD.SelectedItem = "115.2K Baud"
+                SettingSelection = False
                 MsgBox("Please Move the Program/Run Jumper on the controller to the Program (PGM) Position " & _
                        "and Try Again.")
                 Exit Sub
@@ -52,6 +56,7 @@ Public Class frmRS232Special
         TEMP2 = NCDComponent1.ReadByte()
         ' A reply of -1 leaves the list unselected.
         If TEMP2 <> -1 Then
+            SettingSelection = True
             If TEMP2 = 1 Then BAUD.SelectedItem = "2400 Baud"
             If TEMP2 = 2 Then BAUD.SelectedItem = "4800 Baud"
             If TEMP2 = 3 Then BAUD.SelectedItem = "9600 Baud"
@@ -59,6 +64,7 @@ Public Class frmRS232Special
             If TEMP2 = 5 Then BAUD.SelectedItem = "38.4K Baud"
             If TEMP2 = 6 Then BAUD.SelectedItem = "57.6K Baud"
             If TEMP2 = 7 Then BAUD.SelectedItem = "115.2K Baud"
+            SettingSelection = False
         End If
     End Sub
 End Class
