@@ -121,7 +121,8 @@ Public Class frmReactorAD8_Quality
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The timer is stopped for the whole tick so a slow read, or the DoEvents in RefreshText,
-        ' cannot start a second tick on top of this one. It is restarted at the end of the tick.
+        ' cannot start a second tick on top of this one. It is restarted at the end of the tick
+        ' while the form is shown.
         Timer1.Enabled = False
         Dim ad As Integer
         Dim adc1 As Integer
@@ -337,6 +338,6 @@ Public Class frmReactorAD8_Quality
             ' The FormClosing handler then stops the timer restarted below.
             Me.DialogResult = Windows.Forms.DialogResult.Cancel
         End If
-        Timer1.Enabled = True
+        If Visible Then Timer1.Enabled = True
     End Sub
 End Class
