@@ -207,6 +207,7 @@ Public Class frmReactor_V2
                     Array.Copy(ConfigPacket, 0, FileContents, 1032 * 32 * 4, 32 * 1032) 'filecontents(132096)=config(0)
                 Else
                     MsgBox("Error Downloading Configuration from Controller.")
+                    ProgressBar1.Visible = False
                     Exit Sub
                 End If
 
@@ -251,7 +252,7 @@ Public Class frmReactor_V2
             fName = SaveFileDialog1.FileName
             Try
 
-                Dim fsNcdFile As New IO.BinaryWriter(IO.File.Open(fName, System.IO.FileMode.Create))
+                Using fsNcdFile As New IO.BinaryWriter(IO.File.Open(fName, System.IO.FileMode.Create))
                 Dim totalLen As Integer
                 Dim magic1 As Integer
                 Dim magic2 As Integer
@@ -266,6 +267,7 @@ Public Class frmReactor_V2
                 fsNcdFile.Flush()
 
                 fsNcdFile.Close()
+                End Using
             Catch ex As Exception
                 Throw New Exception("Write ncd file failure")
             End Try
@@ -300,7 +302,7 @@ Public Class frmReactor_V2
             Dim fName As String
             fName = OpenFileDialog1.FileName
             Try
-                Dim fs1 As New IO.BinaryReader(IO.File.Open(fName, System.IO.FileMode.Open))
+                Using fs1 As New IO.BinaryReader(IO.File.Open(fName, System.IO.FileMode.Open))
                 Dim totalLen As Integer
                 Dim totalCode As Integer
                 totalCode = fs1.ReadInt32()
@@ -310,6 +312,7 @@ Public Class frmReactor_V2
                 variables = fs1.ReadBytes(64)
                 FileContents = fs1.ReadBytes(2113536)
                 fs1.Close()
+                End Using
             Catch ex As Exception
                 Throw New Exception("Corrupt NCD File")
             End Try
@@ -329,7 +332,7 @@ Public Class frmReactor_V2
                     If Berr = 1012 Then
                         NN = 4
                     End If
-                    ReDim databk(NN)
+                    ReDim databk(NN - 1)
                     Array.Copy(ConfigPacket, Berr - 276, databk, 0, NN)
                     NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, Berr, databk)
                     Berr = Berr + 32
@@ -363,9 +366,9 @@ Public Class frmReactor_V2
             ' Called after every settings write in this form, both here and in
             ' RestoreReactor_Click.
             ReloadLimits()
-            ProgressBar1.Visible = False
 
         End If
+        ProgressBar1.Visible = False
     End Sub
     Public Function GetLastUsedFilename() As String
         Dim lastFile As String
@@ -623,7 +626,7 @@ Public Class frmReactor_V2
             If loc = 1000 Then
                 NN = 16
             End If
-            ReDim databk(NN)
+            ReDim databk(NN - 1)
             Array.Copy(Reload, loc - 296, databk, 0, NN)
             NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, loc, databk)
 
