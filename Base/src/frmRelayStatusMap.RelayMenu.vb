@@ -279,6 +279,7 @@ Partial Public Class frmRelayStatusMap
         Dim OverrideController As New frmOverrideController_fusion
         OverrideController.NCDComponent1 = NCDComponent1
         OverrideController.ShowDialog()
+        OverrideController.Dispose()
         Timer1.Enabled = True
     End Sub
 
