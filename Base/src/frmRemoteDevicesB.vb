@@ -219,6 +219,7 @@ Public Class frmRemoteDevicesB
             Else
                 ' The Active box is cleared and disabled here too, so StoreOne and StoreMap later
                 ' write this slot as inactive.
+                StatusArray.Item(Element).text = "Tunnel Location Could Not Be Read."
                 ActiveArray.Item(Element).checked = False
                 ActiveArray.Item(Element).Enabled = False
                 StatusArray.Item(Element).backcolor = Color.Yellow
@@ -445,10 +446,10 @@ Public Class frmRemoteDevicesB
             Next i
             If frmBASE.TLEEExpansionModuleInstalled = True Then
 
-                ' &H9FE is the even record of page index 15, slot index 15: &H800 + 15 * 32 + 15 *
-                ' 2.
-                For i = &H800 To &H9FE Step 1
-                    ' With 511 blocks, (i - &H800) / 5 rises to 102, so the check keeps the value
+                ' &H9FF is the odd record of page index 15, slot index 15: &H800 + 15 * 32 + 15 *
+                ' 2 + 1.
+                For i = &H800 To &H9FF Step 1
+                    ' With 512 blocks, (i - &H800) / 5 rises to 102, so the check keeps the value
                     ' at or below RSSI.Maximum.
                     If Int((i - &H800) / &H5) <= RSSI.Maximum Then
                         RSSI.Value = Int((i - &H800) / &H5)
@@ -473,21 +474,22 @@ Public Class frmRemoteDevicesB
             ' fails.
             Dim myfile As String = SaveFileDialog1.FileName
             Try
-                Dim bw As New BinaryWriter(File.Open(myfile, FileMode.Create))
-                Dim curlen As Integer
-                Dim fulllen As Integer
-                Dim version As Integer
-                version = 1
-                fulllen = deviceinfo.Length + filelenbuf.Length
-                curlen = 0
-                ' The file layout is a version Int32, a length Int32, 64 header bytes, then
-                ' &H204000 data bytes. Upload reads the same sequence back.
-                bw.Write(version)
-                bw.Write(fulllen)
-                bw.Write(deviceinfo, 0, &H40)
-                bw.Write(filelenbuf, 0, &H204000)
-                bw.Flush()
-                bw.Close()
+                Using bw As New BinaryWriter(File.Open(myfile, FileMode.Create))
+                    Dim curlen As Integer
+                    Dim fulllen As Integer
+                    Dim version As Integer
+                    version = 1
+                    fulllen = deviceinfo.Length + filelenbuf.Length
+                    curlen = 0
+                    ' The file layout is a version Int32, a length Int32, 64 header bytes, then
+                    ' &H204000 data bytes. Upload reads the same sequence back.
+                    bw.Write(version)
+                    bw.Write(fulllen)
+                    bw.Write(deviceinfo, 0, &H40)
+                    bw.Write(filelenbuf, 0, &H204000)
+                    bw.Flush()
+                    bw.Close()
+                End Using
             Catch ex As Exception
                 Throw New Exception("Write ncd file failure")
             End Try
@@ -512,16 +514,17 @@ Public Class frmRemoteDevicesB
             Dim infilename As String
             infilename = OpenFileDialog1.FileName
             Try
-                Dim br As New BinaryReader(File.Open(infilename, FileMode.Open))
-                Dim version As Integer
-                Dim fulllen As Integer
-                version = br.ReadInt32
-                fulllen = br.ReadInt32
-                If fulllen <> &H7D0 Then
-                End If
-                deviceinfo = br.ReadBytes(&H40)
-                configuration = br.ReadBytes(&H204000)
-                br.Close()
+                Using br As New BinaryReader(File.Open(infilename, FileMode.Open))
+                    Dim version As Integer
+                    Dim fulllen As Integer
+                    version = br.ReadInt32
+                    fulllen = br.ReadInt32
+                    If fulllen <> &H7D0 Then
+                    End If
+                    deviceinfo = br.ReadBytes(&H40)
+                    configuration = br.ReadBytes(&H204000)
+                    br.Close()
+                End Using
             Catch ex As Exception
                 Throw New Exception("Corrupt NCD File")
             End Try
@@ -537,7 +540,7 @@ Public Class frmRemoteDevicesB
                 fePoint = 0
                 Dim FullBuffer(15) As Byte
 
-                For fePoint = &H800 To &H9FE Step 1
+                For fePoint = &H800 To &H9FF Step 1
                     If Int((fePoint - &H800) / &H5) <= RSSI.Maximum Then
                         RSSI.Value = Int((fePoint - &H800) / &H5)
                     Else
@@ -555,8 +558,8 @@ Public Class frmRemoteDevicesB
             Call LoadMap(Page)
             Call RefreshLabels()
             Call ReloadLimits()
-            RSSI.Visible = False
         End If
+        RSSI.Visible = False
     End Sub
 
     Public Sub LinkTo(ByVal Address As String)
