@@ -70,6 +70,7 @@ Public Class frmSCANEnhanced
         Me.ReadOne.Enabled = False
         Me.Read16x3.Enabled = False
         Me.Read48x2.Enabled = False
+        Me.StartBank.Enabled = False
         DisplayBankNumbers()
         Dim C As Integer = 0
         Dim GetO As Integer
@@ -89,6 +90,7 @@ Public Class frmSCANEnhanced
         Me.ReadOne.Enabled = True
         Me.Read16x3.Enabled = True
         Me.Read48x2.Enabled = True
+        Me.StartBank.Enabled = True
     End Sub
     Function GetSCAN(ByVal Addr As Integer)
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 175, Addr})
@@ -166,15 +168,17 @@ Public Class frmSCANEnhanced
         RS2 = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 16)
         CMD_Data("Read Second Group of 16 Inputs:", "", False)
         Me.Refresh()
-        GetO = 4
-        For i = 0 To 15
-            GetI = RS2(i)
-            If GetI = -1 Then GoTo ExitRead
-            Me.DataTable.Item(GetO, C).Value = GetI
-            Me.DataTable.Item(GetO + 1, C).Value = BIN(Me.DataTable.Item(GetO, C).Value)
-            C = C + 1
-            If C = 16 Then C = 0
-        Next
+        If Not RS2 Is Nothing Then
+            GetO = 4
+            For i = 0 To 15
+                GetI = RS2(i)
+                If GetI = -1 Then GoTo ExitRead
+                Me.DataTable.Item(GetO, C).Value = GetI
+                Me.DataTable.Item(GetO + 1, C).Value = BIN(Me.DataTable.Item(GetO, C).Value)
+                C = C + 1
+                If C = 16 Then C = 0
+            Next
+        End If
         'end of second read
 
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 175, Me.StartBank.Value + 32, 15})
@@ -182,15 +186,17 @@ Public Class frmSCANEnhanced
         RS3 = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 16)
         CMD_Data("Read Third Group of 16 Inputs:", "", False)
         Me.Refresh()
-        GetO = 7
-        For i = 0 To 15
-            GetI = RS3(i)
-            If GetI = -1 Then Exit For
-            Me.DataTable.Item(GetO, C).Value = GetI
-            Me.DataTable.Item(GetO + 1, C).Value = BIN(Me.DataTable.Item(GetO, C).Value)
-            C = C + 1
-            If C = 16 Then C = 0
-        Next
+        If Not RS3 Is Nothing Then
+            GetO = 7
+            For i = 0 To 15
+                GetI = RS3(i)
+                If GetI = -1 Then Exit For
+                Me.DataTable.Item(GetO, C).Value = GetI
+                Me.DataTable.Item(GetO + 1, C).Value = BIN(Me.DataTable.Item(GetO, C).Value)
+                C = C + 1
+                If C = 16 Then C = 0
+            Next
+        End If
 ExitRead:
         Me.ReadOne.Enabled = True
         Me.Read16x3.Enabled = True
