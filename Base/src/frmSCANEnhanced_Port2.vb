@@ -76,6 +76,7 @@ Public Class frmSCANEnhanced_Port2
         ReadOne.Enabled = False
         Read16x3.Enabled = False
         Read48x2.Enabled = False
+        StartBank.Enabled = False
 
         Call DisplayBankNumbers()
 
@@ -106,6 +107,7 @@ Public Class frmSCANEnhanced_Port2
         ReadOne.Enabled = True
         Read16x3.Enabled = True
         Read48x2.Enabled = True
+        StartBank.Enabled = True
     End Sub
 
     Function GetSCAN(ByVal Addr As Integer)
@@ -191,19 +193,21 @@ Public Class frmSCANEnhanced_Port2
 
         ' K has wrapped to 0 after the first 16 banks, so this group starts at row 0 of the second
         ' column group.
-        J = 4
-        For I = 0 To 15
+        If (Data2 IsNot Nothing) Then
+            J = 4
+            For I = 0 To 15
 
-            GetI = Data2(I)
-            If GetI = -1 Then GoTo ReadDone
+                GetI = Data2(I)
+                If GetI = -1 Then GoTo ReadDone
 
-            DataTable(J, K).Value = GetI
-            DataTable(J + 1, K).Value = BIN(DataTable(J, K).Value)
+                DataTable(J, K).Value = GetI
+                DataTable(J + 1, K).Value = BIN(DataTable(J, K).Value)
 
-            K = K + 1
-            If (K = 16) Then K = 0
+                K = K + 1
+                If (K = 16) Then K = 0
 
-        Next I
+            Next I
+        End If
 
         WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &HAF, StartBank.Value + 32, 15, 2})
 
@@ -212,19 +216,21 @@ Public Class frmSCANEnhanced_Port2
         Call CMD_Data("Read Third Group of 16 Inputs:", "", False)
         Call Me.Refresh()
 
-        J = 7
-        For I = 0 To 15
+        If (Data3 IsNot Nothing) Then
+            J = 7
+            For I = 0 To 15
 
-            GetI = Data3(I)
-            If GetI = -1 Then Exit For
+                GetI = Data3(I)
+                If GetI = -1 Then Exit For
 
-            DataTable(J, K).Value = GetI
-            DataTable(J + 1, K).Value = BIN(DataTable(J, K).Value)
+                DataTable(J, K).Value = GetI
+                DataTable(J + 1, K).Value = BIN(DataTable(J, K).Value)
 
-            K = K + 1
-            If (K = 16) Then K = 0
+                K = K + 1
+                If (K = 16) Then K = 0
 
-        Next I
+            Next I
+        End If
 
 ReadDone:
         ReadOne.Enabled = True
