@@ -322,6 +322,8 @@ Public Class frmSCANSpon
 
         Me.rxFormatA = rxFormatA
         Me.rxFormatB = rxFormatB
+        If (rxFormatA And 64) = 0 Then CheckBox10.Checked = False
+        If (rxFormatA And 32) = 0 Then CheckBox1.Checked = False
 
         LoadSCANSet.Enabled = True
         Timer1.Enabled = True
