@@ -61,6 +61,7 @@ Public Class frmSCANStandard
         ' Confirm calls DoEvents, so the button is disabled to stop a second click from starting a
         ' nested scan.
         ReadOne.Enabled = False
+        StartBank.Enabled = False
         DisplayBankNumbers()
 
         For I As Integer = 0 To 47
@@ -81,6 +82,7 @@ Public Class frmSCANStandard
             If Row = 16 Then Row = 0
         Next
         ReadOne.Enabled = True
+        StartBank.Enabled = True
 
     End Sub
     Function GetSCAN(ByVal Addr As Integer)
