@@ -96,7 +96,6 @@ Public Class frmSONAR
                         If NCDLib.Safe.Limit_10BIT(ConvertWord(inbytes(2), inbytes(3))) > 0 Then
                             Label2.BackColor = Color.LightGreen
                             Distance2.Value = NCDLib.Safe.Limit_10BIT(ConvertWord(inbytes(2), inbytes(3)))
-                            OOR.Visible = False
                         Else
                             Label2.BackColor = Color.Red
                             OOR.Visible = True
@@ -138,7 +137,6 @@ Public Class frmSONAR
                         If NCDLib.Safe.Limit_10BIT(ConvertWord(inbytes(2), inbytes(3))) > 0 Then
                             Label2.BackColor = Color.LightGreen
                             Distance2.Value = NCDLib.Safe.Limit_10BIT(ConvertWord(inbytes(2), inbytes(3)))
-                            OOR.Visible = False
                         Else
                             Label2.BackColor = Color.Red
                             OOR.Visible = True
@@ -482,6 +480,11 @@ Public Class frmSONAR
         End If
     End Sub
 
+    Private Sub frmSONAR_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Ends any running read loop when the form closes.
+        chkLoop.Checked = False
+    End Sub
+
     ''' <summary>
     ''' Fills the communication details box. Description is the heading, and Component goes into the
     ''' method box. Transmit and receive text come from the most recent NCDLib exchange.
@@ -566,7 +569,6 @@ Public Class frmSONAR
                 If NCDLib.Safe.Limit_10BIT(ConvertWord(inbytes(2), inbytes(3))) > 0 Then
                     Label2.BackColor = Color.LightGreen
                     Distance2.Value = NCDLib.Safe.Limit_10BIT(ConvertWord(inbytes(2), inbytes(3)))
-                    OOR.Visible = False
                 Else
                     Label2.BackColor = Color.Red
                     OOR.Visible = True
