@@ -528,7 +528,7 @@ Public Class frmSetupEvaluationParametersAnalogTLEE
         Timer1.Enabled = False
         'Check Active Limit Order
         If CheckLimits() = False Then
-            Message.Visible = True : Limits.Value = 0
+            Message.Visible = True : Limits.Value = 0 : Timer1.Enabled = False
         Else
             Message.Visible = False
             WriteDrops(Evaluator)
@@ -643,6 +643,13 @@ Public Class frmSetupEvaluationParametersAnalogTLEE
 
         If Not EEPROM3 Is Nothing Then
             If Not (EEPROM3(16) = &HF0 AndAlso EEPROM3(15) = &HFF) Then
+                'Protect Values from being wrongly entered into the EEPROM by setting out of bound numbers to "Do Nothing" (0)
+                Dim Index2 As Integer
+                For Index2 = 0 To 15
+                    If EEPROM3(Index2) > NCDLib.ReactorV2.MasterEventList.EventListSize_All Then
+                        EEPROM3(Index2) = 0
+                    End If
+                Next
                 EventD1.SelectedIndex = EEPROM3(0)
                 EventD2.SelectedIndex = EEPROM3(1)
                 EventD3.SelectedIndex = EEPROM3(2)
