@@ -55,8 +55,8 @@ Partial Public Class frmSetupEvaluationParametersDigitalTLEE
 
                 ' Bytes 0 to 7 alternate as match value and GEB event; bytes 8 to 15 are the OFF
                 ' events for bits 0 to 7.
-                For k = 8 To 15
-                    If ArrayofValues(k) > NCDLib.ReactorV2.MasterEventList.EventListSize_All Then
+                For k = 1 To 15
+                    If (k >= 8 OrElse k Mod 2 = 1) AndAlso ArrayofValues(k) > NCDLib.ReactorV2.MasterEventList.EventListSize_All Then
                         ArrayofValues(k) = 0
                     End If
                 Next
