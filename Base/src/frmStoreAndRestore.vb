@@ -85,7 +85,7 @@ Public Class frmStoreAndRestore
     Sub DisplayBankNumbers()
         Dim I As Integer = 0
         Dim B As Integer
-        For A = 1 To AttachedBanks
+        For A = 1 To System.Math.Min(AttachedBanks, 128)
             ' Same widest-to-narrowest order as DisplayBox. Banks 1-32 go to column 0, 33-64 to 3,
             ' 65-96 to 6 and 97-128 to 9, with the row cycling 0 to 31.
             If A < 129 Then B = 9
@@ -171,9 +171,9 @@ Public Class frmStoreAndRestore
         Dim LeastAddress As Integer = 0
         Dim X As Integer = GetAttachedBanks()
         btnReadFast.Enabled = False
-        ' A block of 32 banks is requested only when the controller has the whole block. With 40
-        ' banks, only banks 1-32 are read.
-        If X >= 32 Then
+        ' A block of 32 banks is requested when the controller has at least one bank in it. With 40
+        ' banks, banks 1-40 are read.
+        If X > 0 Then
             ' FE 7C 0 returns banks 1-32. FE 7C 0 n, with n from 1 to 3, returns banks 32n+1 to
             ' 32n+32.
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, 0})
@@ -197,7 +197,7 @@ Public Class frmStoreAndRestore
             End If
             Refresh()
         End If
-        If X >= 64 Then
+        If X > 32 Then
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, 0, 1})
             SecondBytes = ConfigurationUtility.NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of Banks 33-64: ", "", False)
@@ -216,7 +216,7 @@ Public Class frmStoreAndRestore
             End If
             Refresh()
         End If
-        If X >= 96 Then
+        If X > 64 Then
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, 0, 2})
             ThirdBytes = ConfigurationUtility.NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of Banks 65-96: ", "", False)
@@ -235,7 +235,7 @@ Public Class frmStoreAndRestore
             End If
             Refresh()
         End If
-        If X >= 128 Then
+        If X > 96 Then
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, 0, 3})
             FourthBytes = ConfigurationUtility.NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of Banks 97-128: ", "", False)
@@ -268,7 +268,7 @@ Done:
         Dim LeastAddress As Integer = 0
         Dim X As Integer = GetAttachedBanks()
         btnReadPowerupStatusFast.Enabled = False
-        If X >= 32 Then
+        If X > 0 Then
             ' Same block scheme as btnReadFast_Click, using FE 8F for power-up states.
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H8F, 0})
             FirstBytes = ConfigurationUtility.NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
@@ -288,7 +288,7 @@ Done:
             End If
             Refresh()
         End If
-        If X >= 64 Then
+        If X > 32 Then
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H8F, 0, 1})
             SecondBytes = ConfigurationUtility.NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Powerup Status of Banks 33-64: ", "", False)
@@ -307,7 +307,7 @@ Done:
             End If
             Refresh()
         End If
-        If X >= 96 Then
+        If X > 64 Then
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H8F, 0, 2})
             ThirdBytes = ConfigurationUtility.NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Powerup Status of Banks 65-96: ", "", False)
@@ -326,7 +326,7 @@ Done:
             End If
             Refresh()
         End If
-        If X >= 128 Then
+        If X > 96 Then
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H8F, 0, 3})
             FourthBytes = ConfigurationUtility.NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Powerup Status of Banks 97-100: ", "", False)
@@ -392,6 +392,7 @@ Done:
         Dim R As Integer
         ' The tests run from widest to narrowest range so the last true one wins. For example,
         ' bank 70 ends at C=7, R=5. Only banks 1 to 128 map to a cell.
+        If I > 128 Then Exit Sub
         If I < 129 Then C = 10 : R = I - 96 - 1
         If I < 97 Then C = 7 : R = I - 64 - 1
         If I < 65 Then C = 4 : R = I - 32 - 1
