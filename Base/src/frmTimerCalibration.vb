@@ -144,6 +144,7 @@ Public Class frmTimerCalibration
         End If
         ' The flag is reset so the next test does not stop at once.
         If CancelTestClick = True Then CancelTestClick = False : TextBox1.Text = "Test Canceled by User."
+        NCDComponent1.ReadTimeOut = 1000
         CancelTest.Visible = False
     End Sub
     Private Sub TestCal2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestCal2.Click
