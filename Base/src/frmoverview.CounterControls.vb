@@ -547,13 +547,13 @@ Partial Public Class frmoverview
             Dim Index As Integer
             Dim data As Integer
             Index = Int(sender.tag) - 1
-            data = sender.value
             'We then fix the new value not below to go beyond the accepted minimum and maximum
             If PowerUpArray(Index).value < MinArray(Index).value Then
                 PowerUpArray(Index).value = MinArray(Index).Value
             ElseIf PowerUpArray(Index).value > MaxArray(Index).value Then
                 PowerUpArray(Index).value = MaxArray(Index).Value
             End If
+            data = PowerUpArray(Index).value
             NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, 808 + Index, {data})
             ReloadLimits()
             ChangeCounterDisplay(Index)
