@@ -655,7 +655,7 @@ Partial Public Class NCDLib
                 ' File layout, little-endian as BinaryWriter writes it: Int32 format (1) at offset
                 ' 0, Int32 length at 4, the data from 8, then an Int32 checksum. A 256-byte image
                 ' gives a 268-byte file.
-                Dim bw As New BinaryWriter(File.Open(filename, FileMode.Create))
+                Using bw As New BinaryWriter(File.Open(filename, FileMode.Create))
                 Dim i As Integer
 
                 Dim Format As Integer = FILE_FORMAT
@@ -673,6 +673,7 @@ Partial Public Class NCDLib
                 bw.Write(checksum)
                 bw.Flush()
                 bw.Close()
+                End Using
                 Me.DumpEEPROM()
             Catch ex As Exception
                 ' Every failure, including a bad path, is rethrown as one Exception with this
@@ -691,7 +692,7 @@ Partial Public Class NCDLib
             Dim FILE_FORMAT As Integer
             Dim returnvalue As Byte() = Nothing
             Try
-                Dim br As New BinaryReader(File.Open(filename, FileMode.Open))
+                Using br As New BinaryReader(File.Open(filename, FileMode.Open))
                 Dim format As Integer
                 Dim templength As Integer
                 Dim rcv As Integer
@@ -711,6 +712,7 @@ Partial Public Class NCDLib
                 If rcv <> checksum Then Throw New Exception("Corrupt ALDAVO File")
 
                 br.Close()
+                End Using
             Catch ex As Exception
                 Throw New Exception("Corrupt ALDAVO File")
             End Try
