@@ -350,6 +350,7 @@ Partial Public Class NCDLib
                     End If
 
                 Catch
+                    ReturnBlock = Nothing
                     SendErr = 2
                 End Try
                 If SendErr = 0 Then
@@ -414,6 +415,7 @@ Partial Public Class NCDLib
                     End If
 
                 Catch
+                    ReturnBlock = Nothing
                     SendErr = 2
                 End Try
                 If SendErr = 0 Then
