@@ -4,6 +4,7 @@ Public Class frm02Channel
 
     Public NCDComponent1 As NCD.NCDComponent
     Private PwmArray As ArrayList
+    Private Buffer1ReadFailed As Boolean
     Private Channels As Integer = 1
     Public UsingAPI As Boolean = frmBASE.APISupport
     Public APICapable As Boolean = frmBASE.APICapable
@@ -118,6 +119,7 @@ Public Class frm02Channel
             ' Asks for Channels + 1 = 2 bytes from buffer 1, one per channel, in PwmArray order.
             WriteBytesAPI(Me.NCDComponent1, UsingAPI, New Byte() {253, 1, 0, 1, Channels + 1})
             Dim dat = ReadBytesAPI(Me.NCDComponent1, UsingAPI, Channels + 1)
+            Buffer1ReadFailed = dat Is Nothing
 
             ' If no data comes back, or the exchange throws (swallowed below), the sliders keep
             ' their old values.
@@ -128,6 +130,7 @@ Public Class frm02Channel
             End If
             CMD_Data("Reading Buffer 1:", "", False)
         Catch
+            Buffer1ReadFailed = True
         End Try
     End Sub
     Private Sub SliderData2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SliderData2.CheckedChanged
@@ -246,6 +249,12 @@ Public Class frm02Channel
         ' If this buffer was not already selected, this first reads it from the device into the
         ' sliders. Those read-back values are what gets stored.
         SliderData1.Checked = True
+        If Buffer1ReadFailed Then
+            StoreCancel()
+            EnableButtons()
+            MsgBox("Unable to Communicate with Controller.")
+            Exit Sub
+        End If
         Refresh()
         For I = 0 To Channels
             PutEE_Extended((16 + I), PwmArray(I).value)
@@ -411,12 +420,12 @@ Public Class frm02Channel
         Else
             CMD_Description.Text = Description + "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
         End If
+        CMD_Transmit.Text = (GetLastTransmitString())
         If OneWay = False Then
-            CMD_Transmit.Text = (GetLastTransmitString())
+            CMD_Receive.Text = (GetLastReceivingString())
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Receive.Text = "No Bytes Received from This Command"
         End If
-        CMD_Receive.Text = (GetLastReceivingString())
         CMD_Method.Text = Component
     End Sub
     Public Sub LinkTo(ByVal Address As String)
