@@ -5,6 +5,7 @@ Partial Public Class frm03Channel
 	Public NCDComponent1 As NCD.NCDComponent
 
 	Dim PwmArray As ArrayList
+	Dim Buffer1ReadFailed As Boolean
 	''' <summary>
 	''' Highest zero-based slider index rather than a count, so "0 To Channels" covers all three
 	''' channels and "Channels + 1" (3) is the byte count for each buffer read.
@@ -184,6 +185,7 @@ Partial Public Class frm03Channel
 			NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HFD, 1, 0, 1, Channels + 1})
 
 			Dim vals() As Byte = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, Channels + 1)
+			Buffer1ReadFailed = vals Is Nothing
 
 
 			If vals Is Nothing = False Then
@@ -195,6 +197,7 @@ Partial Public Class frm03Channel
 			CMD_Data("Reading Buffer 1:", "", False)
 
 		Catch
+			Buffer1ReadFailed = True
 		End Try
 
 	End Sub
@@ -386,6 +389,12 @@ Partial Public Class frm03Channel
 
 
 		SliderData1.Checked = True
+		If Buffer1ReadFailed Then
+			StoreCancel()
+			EnableButtons()
+			MsgBox("Unable to Communicate with Controller.")
+			Exit Sub
+		End If
 		Me.Refresh()
 
 
@@ -640,14 +649,14 @@ Partial Public Class frm03Channel
 			CMD_Description.Text = Description & "        " & "NOTE: API Mode is ON, Communication Data are Shown in API Format"
 		End If
 
+		CMD_Transmit.Text = NCDLib.GetLastTransmitString()
 		If OneWay = False Then
-			CMD_Transmit.Text = NCDLib.GetLastTransmitString()
+			CMD_Receive.Text = NCDLib.GetLastReceivingString()
 		Else
-			CMD_Transmit.Text = "No Bytes Received from This Command"
+			CMD_Receive.Text = "No Bytes Received from This Command"
 		End If
 
 
-		CMD_Receive.Text = NCDLib.GetLastReceivingString()
 		CMD_Method.Text = Component
 
 	End Sub
