@@ -71,6 +71,15 @@ Public Class DimmerTests
              End Sub)
     End Sub
 
+    <Fact> Public Sub RebootShowsTheSentBytesAndNoReply()
+        OnUI(Sub()
+                 Dim F = Open(Of frm01Channel)(Connect())
+                 Click(F.Button1)
+                 Assert.Contains("254 33 140 99 ", F.CMD_Transmit.Text)
+                 Assert.Equal("No Bytes Received from This Command", F.CMD_Receive.Text)
+             End Sub)
+    End Sub
+
     <Fact> Public Sub AllOnAndAllOffSetEveryChannel()
         OnUI(Sub()
                  Dim F = Open(Of frm02Channel)(Connect())
@@ -139,6 +148,15 @@ Public Class DimmerTests
                  F.Close()
                  F = Open(Of frmLINEAR)(Main)
                  Assert.Equal({700D, 650D}, {F.Begin1.Value, F.End2.Value})
+             End Sub)
+    End Sub
+
+    <Fact> Public Sub LinearScreensOpenOnAnErasedLimitMemory()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 ConfigurationUtility.NCDLib.StoreExtendedEEPROMonCPU(Main.NcdComponent1, 160, Enumerable.Repeat(CByte(255), 24).ToArray)
+                 Assert.Equal(1023D, Open(Of frmLINEAR)(Main).End1.Value)
+                 Assert.Equal("0.00 Inches", Open(Of frmLINEAR_SPEED)(Main).Actual_UNIT1.Text)
              End Sub)
     End Sub
 
