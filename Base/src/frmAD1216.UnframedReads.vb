@@ -335,7 +335,7 @@ Partial Public Class frmAD1216
     End Function
 
     ''' <summary>
-    ''' Reads one 12-bit level as two bytes, low byte first. Returns -1 when the read gives no data.
+    ''' Reads one 12-bit level as two bytes, low byte first. Returns 0 when the read gives no data.
     ''' </summary>
     Function GetWord()
 
@@ -362,8 +362,7 @@ Partial Public Class frmAD1216
             If GetWord < 0 Then GetWord = 0 'Signed value
             Application.DoEvents()
         Else
-            ' -1 is not caught here and is passed on as the level.
-            GetWord = -1
+            GetWord = 0
         End If
 
     End Function
@@ -434,6 +433,7 @@ Partial Public Class frmAD1216
             End If
 
             Me.Refresh()
+            Application.DoEvents()
 
         Loop While chkLoop.Checked = True
 
@@ -486,6 +486,7 @@ Partial Public Class frmAD1216
                 Next
             End If
             Me.Refresh()
+            Application.DoEvents()
 
         Loop While chkLoop.Checked = True
 
@@ -550,6 +551,7 @@ Partial Public Class frmAD1216
                 End If
             End If
             Me.Refresh()
+            Application.DoEvents()
 
         Loop While chkLoop.Checked = True
 
@@ -628,6 +630,7 @@ Partial Public Class frmAD1216
                 End If
             End If
             Me.Refresh()
+            Application.DoEvents()
 
         Loop While chkLoop.Checked = True
 
