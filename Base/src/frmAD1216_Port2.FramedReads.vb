@@ -105,6 +105,7 @@ Partial Public Class frmAD1216_Port2
             ' The loop runs inside the click handler, so the meters are repainted here on every
             ' pass rather than only when the handler returns.
             Me.Refresh()
+            Application.DoEvents()
         Loop Until chkLoop.Checked = False
         ' The inputs are re-enabled only after the loop ends.
         Call EnableInterface()
@@ -217,6 +218,7 @@ Partial Public Class frmAD1216_Port2
                 End If
             End If
             Me.Refresh()
+            Application.DoEvents()
         Loop Until chkLoop.Checked = False
         Call EnableInterface()
     End Sub
@@ -260,6 +262,11 @@ Partial Public Class frmAD1216_Port2
             ' CMD_Data adds a matching note to each description in API mode.
             Me.Text = Me.Text + " (API Mode)"
         End If
+    End Sub
+
+    Private Sub frmAD1216_Port2_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Ends any running read loop when the form closes.
+        chkLoop.Checked = False
     End Sub
 
     Public Sub CMD_Data(ByVal Description As String, ByVal Component As String, ByVal OneWay As Boolean)
