@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>The AD8 limiter panels, the I2C console, the sonar screen, the contact-input board test and stream, and device identification.</summary>
+''' <summary>The AD8 limiter panels, the I2C console, the sonar screen, the AD8 and AD1216 screens, the contact-input board test and stream, and device identification.</summary>
 Public Class InputScreensTests
 
     <Fact>
@@ -81,12 +81,111 @@ Public Class InputScreensTests
     End Sub
 
     <Fact>
+    Public Sub I2CConsoleRunsTheEEPROMSampleWithTheTreeScrolled()
+        OnUI(Sub()
+                 Dim F = Open(Of frmI2C)(Connect())
+                 Sample(F, "24LC515 Address 0")
+                 F.Samples.Nodes(0).Expand()
+                 F.Samples.TopNode = F.Samples.Nodes(0).Nodes(3)
+                 Sample(F, "Write Demo 1")
+                 Sample(F, "Read Demo")
+                 Assert.Equal("16", F.RX16.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub I2CConsoleSendsTheLEDDriverSequenceToTheDrivers()
+        OnUI(Sub()
+                 Dim F = Open(Of frmI2C)(Connect())
+                 F.Samples.SelectedNode = F.Samples.Nodes.Cast(Of TreeNode).First(Function(N) N.Text = "TLC59116 LED Driver").Nodes(0)
+                 ' The sequence sets register 2 of the driver at address 96 on port 1 to 255.
+                 F.Port.Value = 1
+                 F.TXBytes.Value = 2
+                 F.TX1.Text = "2"
+                 F.RXBytes.Value = 1
+                 Click(F.SendI2C)
+                 Assert.Equal("255", F.RX1.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SonarSingleReadShowsAValueAbove255()
         OnUI(Sub()
                  Dim F = Open(Of frmSONAR)(Connect())
                  Click(F.Button7)
                  Assert.Equal(336, F.Distance7.Value)
                  Assert.Equal(" 336", F.RAW7.Text)
+             End Sub)
+    End Sub
+
+    ''' <summary>Links the main window, and so its screens, to a board that takes commands but never answers.</summary>
+    Private Shared Function Silence(ByVal Main As frmBASE) As Net.Sockets.TcpListener
+        Dim Board As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Board.Start()
+        Main.NcdComponent1.OpenTcp("127.0.0.1", CType(Board.LocalEndpoint, Net.IPEndPoint).Port)
+        Main.NcdComponent1.ReadTimeOut = 20
+        Return Board
+    End Function
+
+    ''' <summary>
+    ''' Starts a read with Loop ticked and lets the user do Act while it runs; the read must then end.
+    ''' Should it never end, the screen loses its link after 5 s, so that its next command throws.
+    ''' </summary>
+    Private Shared Sub ReadInALoopAnd(ByVal Act As Action, ByVal F As Form, ByVal LoopBox As CheckBox, ByVal Read As Button)
+        LoopBox.Checked = True
+        F.BeginInvoke(Act)
+        Dim Guard As New Threading.Thread(Sub()
+                                              Threading.Thread.Sleep(5000)
+                                              F.GetType().GetField("NCDComponent1").SetValue(F, Nothing)
+                                          End Sub)
+        Guard.IsBackground = True
+        Guard.Start()
+        Click(Read)
+        Assert.False(LoopBox.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub AnalogScreensShowZeroWhenTheBoardDoesNotAnswer()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim AD8 = Open(Of frmAD8)(Main), AD8Port2 = Open(Of frmAD8_Port2)(Main)
+                 Dim AD1216 = Open(Of frmAD1216)(Main), AD1216Port2 = Open(Of frmAD1216_Port2)(Main), Quality = Open(Of frmAD1216_Quality)(Main)
+                 Click(AD8.btnReadOneInput)
+                 Assert.Equal(25, AD8.AD1.Value)
+                 Dim Board = Silence(Main)
+                 ' AD8: 8 bits one channel at a time; AD1216: 12 bits one channel at a time.
+                 Click(AD8.btnReadOneInput)
+                 Click(AD8Port2.btnReadOneInput)
+                 Click(AD1216.BIT12A)
+                 Click(AD1216Port2.BIT12A)
+                 Click(Quality.BIT12A)
+                 Assert.Equal({0, 0, 0, 0, 0}, {AD8.AD1.Value, AD8Port2.AD8.Value, AD1216.AD1.Value, AD1216Port2.AD16.Value, Quality.AD1.Value})
+                 Assert.True(AD8.btnReadOneInput.Enabled AndAlso AD8Port2.btnReadOneInput.Enabled AndAlso AD1216.BIT12A.Enabled AndAlso AD1216Port2.BIT12A.Enabled AndAlso Quality.BIT12A.Enabled)
+                 Board.Stop()
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnalogReadLoopsEndWhenLoopIsUntickedWhileTheBoardIsSilent()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim AD1216 = Open(Of frmAD1216)(Main), AD1216Port2 = Open(Of frmAD1216_Port2)(Main), Quality = Open(Of frmAD1216_Quality)(Main)
+                 Dim Board = Silence(Main)
+                 ReadInALoopAnd(Sub() AD1216.chkLoop.Checked = False, AD1216, AD1216.chkLoop, AD1216.BIT8C)
+                 ReadInALoopAnd(Sub() AD1216Port2.chkLoop.Checked = False, AD1216Port2, AD1216Port2.chkLoop, AD1216Port2.BIT8B)
+                 ReadInALoopAnd(Sub() Quality.chkLoop.Checked = False, Quality, Quality.chkLoop, Quality.BIT8B)
+                 Board.Stop()
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingAnAnalogScreenEndsItsReadLoop()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim AD8Port2 = Open(Of frmAD8_Port2)(Main), AD1216 = Open(Of frmAD1216)(Main)
+                 ReadInALoopAnd(AddressOf AD8Port2.Close, AD8Port2, AD8Port2.chkLoop, AD8Port2.btnRead8)
+                 ReadInALoopAnd(AddressOf AD1216.Close, AD1216, AD1216.chkLoop, AD1216.BIT8C)
+                 Assert.True(AD8Port2.IsDisposed AndAlso AD1216.IsDisposed)
              End Sub)
     End Sub
 
