@@ -226,6 +226,7 @@ Partial Public Class frmDataCollector
                 DataSources(DS_Counter).SelectedItem = Temp
                 ' The list names the current sensor type (EEPROM 238) after the channel; the record does not.
                 If DataSources(DS_Counter).SelectedIndex < 0 And Temp.StartsWith("Current Monitoring") Then DataSources(DS_Counter).SelectedIndex = DataSources(DS_Counter).FindString(Temp.Substring(0, 39))
+                If DataSources(DS_Counter).SelectedIndex < 0 Then Throw New ArgumentException(Temp)
             Catch ex As Exception
                 ErrorText = ErrorText & (DS_Counter + 1).ToString & " "
                 ErrorThrown = True
@@ -296,10 +297,11 @@ Partial Public Class frmDataCollector
         End If
         Dim CMD As Byte()
         CMD = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, 297 + (Int(sender.tag) * 32), 1)
-        ' If the read returns Nothing, B(0) keeps whatever value it last held.
-        If CMD IsNot Nothing Then
-            B(0) = CMD(0)
+        If CMD Is Nothing Then
+            Timer1.Enabled = True
+            Exit Sub
         End If
+        B(0) = CMD(0)
         ' Extraction methods 6, 10, 11, 12 and 13 open the digital evaluation forms. Every other
         ' value opens the analog forms.
         If B(0) <> 6 And B(0) <> 10 And B(0) <> 11 And B(0) <> 12 And B(0) <> 13 Then
