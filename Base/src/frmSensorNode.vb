@@ -117,6 +117,7 @@ Public Class frmSensorNode 'Push Notification Setup
             ProgressBar1.Value = i
             Block = 298 + (32 * i)
             Data = ReadExtendedEEPROMonCPU(NCDComponent1, Block, 10)
+            If Data Is Nothing Then Data = New Byte(9) {}
             ' A second byte of 15 marks a row that reads from a remote device. The third byte is
             ' then the device number, the bytes passed to CommandToText start at the fourth, and
             ' the first byte is reduced by 2 before conversion. Any other value is a local source
@@ -126,9 +127,7 @@ Public Class frmSensorNode 'Push Notification Setup
                 Value = ReactorV2.CommandToText(Data(0), Data(1), Data(2), Data(3), Data(4), Data(5), Data(6), Data(7), Data(8), Data(9))
             Else
                 ' Device numbers above 15 match no case and leave the source selection as it was.
-                ' An exception anywhere in this block shows the message. Value then still holds
-                ' the text from the previous row, and the selection below tries to apply that
-                ' text.
+                ' An exception anywhere in this block shows the message and leaves Value empty.
                 Try
                     Select Case Data(2)
                         Case 0
@@ -166,6 +165,7 @@ Public Class frmSensorNode 'Push Notification Setup
                     End Select
                     Value = ReactorV2.CommandToText(Data(0) - 2, Data(3), Data(4), Data(5), Data(6), Data(7), Data(8), Data(9), 0, 0)
                 Catch
+                    Value = ""
                     MsgBox("Remote Device is No-Longer Available.  You will need to reconfigure Remote data sources.")
                 End Try
             End If
@@ -176,10 +176,13 @@ Public Class frmSensorNode 'Push Notification Setup
                 ' A failed selection records the 1-based row number and falls back to index 0. All
                 ' failing rows are reported together in one message after the loop.
                 DataSources(i).SelectedItem = Value
+                ' The list names the current sensor type (EEPROM 238) after the channel; the record does not.
+                If DataSources(i).SelectedIndex < 0 And Value.StartsWith("Current Monitoring") Then DataSources(i).SelectedIndex = DataSources(i).FindString(Value.Substring(0, 39))
+                If DataSources(i).SelectedIndex < 0 Then Throw New ArgumentException(Value)
             Catch ex As Exception
                 ComboBoxesFailingToSetup = ComboBoxesFailingToSetup + (i + 1).ToString + " "
                 IgnoreAllRemaining = True
-                DataSources(i).SelectedIndex = 0
+                If DataSources(i).Items.Count > 0 Then DataSources(i).SelectedIndex = 0
             End Try
         Next
         If IgnoreAllRemaining = True Then
