@@ -169,6 +169,40 @@ Public Class ReactorTests
     End Sub
 
     <Fact>
+    Public Sub RestoreLeavesTheEepromPastTheReactorAlone()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 NCDLib.StoreExtendedEEPROMonCPU(Main.NcdComponent1, 1016, {77})
+                 Click(Open(Of frmReactor_V2)(Main).RestoreReactor)
+                 Assert.Equal(77, NCDLib.ReadExtendedEEPROMonCPU(Main.NcdComponent1, 1016, 1)(0))
+             End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A TLEE block written only in part keeps an erased byte (255, past the event list) in event
+    ''' D2 of an analog evaluator and in GEB1 of a digital one; both setups open and show "Do Nothing".
+    ''' </summary>
+    <Fact>
+    Public Sub TleeSetupsOpenWithAnErasedEvent()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 NCDLib.StoreExtendedEEPROMonCPU(Main.NcdComponent1, 243, {255, 0, 255})
+                 Main.ReadIdentity()
+                 Dim Part(15) As Byte
+                 Part(1) = 255
+                 NCDLib.Fusion.SaveTLEEBlock(Main.NcdComponent1, 2664, Part)
+                 NCDLib.Fusion.SaveTLEEBlock(Main.NcdComponent1, 2616, Part)
+                 Collector(Open(Of frmReactor_V2)(Main),
+                     Sub(F)
+                         F.DS1.SelectedItem = "AD8 Port 1 Input 1 (10-Bit)"
+                         Modal(Of frmSetupEvaluationParametersAnalogTLEE)(Sub() Click(F.SetupEval1), Sub(S) Assert.Equal(0, S.EventD2.SelectedIndex))
+                         F.DS1.SelectedItem = "SCAN UXP Port 1 Contact Closure Input Bank 1"
+                         Modal(Of frmSetupEvaluationParametersDigitalTLEE)(Sub() Click(F.SetupEval1), Sub(S) Assert.Equal(0, S.GEB1.SelectedIndex))
+                     End Sub)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EveryListedSourceTurnsIntoACommandAndBack()
         OnUI(Sub()
                  Dim Main = Connect()
