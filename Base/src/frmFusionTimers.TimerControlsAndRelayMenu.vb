@@ -282,6 +282,7 @@ Partial Public Class frmFusionTimers
         Dim EvForm As New frmRelayStatusMap
         EvForm.NCDComponent1 = NCDComponent1
         EvForm.ShowDialog()
+        EvForm.Dispose()
         Timer1.Enabled = True
     End Sub
 
