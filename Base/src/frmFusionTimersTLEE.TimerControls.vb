@@ -412,6 +412,7 @@ Partial Public Class frmFusionTimersTLEE
         Dim frmRelayStatusMapTENew As New frmRelayStatusMap
         frmRelayStatusMapTENew.NCDComponent1 = NCDComponent1
         frmRelayStatusMapTENew.ShowDialog()
+        frmRelayStatusMapTENew.Dispose()
         ' Reached only after the dialog closes, since ShowDialog blocks until then.
         Timer1.Enabled = True
     End Sub
