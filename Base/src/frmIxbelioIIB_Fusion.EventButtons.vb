@@ -398,6 +398,7 @@ Partial Public Class frmIxbelioIIB_Fusion
         Dim RelayDetailMap As New frmRelayStatusMap
         RelayDetailMap.NCDComponent1 = NCDComponent1
         RelayDetailMap.ShowDialog()
+        RelayDetailMap.Dispose()
 
         timerUpdateTimer.Enabled = True
     End Sub
