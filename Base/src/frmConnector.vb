@@ -67,9 +67,8 @@ Public Class frmConnector
         If PrimaryValues IsNot Nothing Then
             For i = 0 To 15
                 ' These list items are Object, so the calls are late bound. A stored byte above 48
-                ' is past the 49 entries, and setting SelectedIndex then throws
-                ' ArgumentOutOfRangeException.
-                PrimaryArray(i).selectedindex = PrimaryValues(i)
+                ' is past the 49 entries and leaves the selection as it was.
+                If PrimaryValues(i) < PrimaryArray(i).Items.Count Then PrimaryArray(i).selectedindex = PrimaryValues(i)
                 ' List indexes 0 to 32 are "not controlled" or a timer, which need no counter bit.
                 ' Indexes 33 to 48 pick Counter 1 to 16, so the bit box is shown.
                 If PrimaryValues(i) <= 32 Then
@@ -83,8 +82,8 @@ Public Class frmConnector
         Dim SecondaryValues() As Byte = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, 968, 16)
         If SecondaryValues IsNot Nothing Then
             For i = 0 To 15
-                ' A stored value above 7 is past the eight bit entries and throws.
-                SecondaryArray(i).selectedindex = SecondaryValues(i)
+                ' A stored value above 7 is past the eight bit entries and is skipped.
+                If SecondaryValues(i) < SecondaryArray(i).Items.Count Then SecondaryArray(i).selectedindex = SecondaryValues(i)
             Next
         End If
     End Sub
@@ -93,7 +92,7 @@ Public Class frmConnector
         Dim PrimaryValues() As Byte = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, 984, 16)
         If PrimaryValues IsNot Nothing Then
             For i = 0 To 15
-                PrimaryArray(i).selectedindex = PrimaryValues(i)
+                If PrimaryValues(i) < PrimaryArray(i).Items.Count Then PrimaryArray(i).selectedindex = PrimaryValues(i)
                 If PrimaryValues(i) <= 32 Then
                     SecondaryArray(i).visible = False
                 Else
@@ -104,7 +103,7 @@ Public Class frmConnector
         Dim SecondaryValues() As Byte = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, 1000, 16)
         If SecondaryValues IsNot Nothing Then
             For i = 0 To 15
-                SecondaryArray(i).selectedindex = SecondaryValues(i)
+                If SecondaryValues(i) < SecondaryArray(i).Items.Count Then SecondaryArray(i).selectedindex = SecondaryValues(i)
             Next
         End If
     End Sub
