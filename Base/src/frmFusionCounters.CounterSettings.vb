@@ -88,7 +88,7 @@ Partial Public Class frmFusionCounters
             For loopX = 0 To 15
                 ' The stored byte is used directly as the list position, which matches the mode
                 ' number because items are added in mode order.
-                CounterTypeArray(loopX).selectedindex() = dat(loopX)
+                If dat(loopX) < CounterTypeArray(loopX).Items.Count Then CounterTypeArray(loopX).selectedindex() = dat(loopX)
             Next loopX
         Else
             Exit Sub
