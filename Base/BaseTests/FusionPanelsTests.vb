@@ -28,6 +28,16 @@ Public Class FusionPanelsTests
     End Sub
 
     <Fact>
+    Public Sub OverviewTriggerWithNoEventSelectedSendsNothing()
+        OnUI(Sub()
+                 Dim F = Show(Of frmoverview)(Connect())
+                 F.TriggerEvent.SelectedIndex = -1
+                 Click(F.TriggerAgain)
+                 Assert.Equal("", F.TriggerEvent.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CountersStepAndTheirSettingsReadBack()
         OnUI(Sub()
                  Dim Main = Connect()
@@ -45,6 +55,18 @@ Public Class FusionPanelsTests
                  Assert.Equal(255D, F.Max1.Value)
                  Click(F.TestDown2)
                  Assert.Equal("9", F.CounterRaw2.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CounterPowerUpIsStoredWithinItsLimits()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Show(Of frmFusionCounters)(Main)
+                 F.Min1.Value = 5
+                 F.PowerUp1.Value = 2
+                 Assert.Equal(5D, F.PowerUp1.Value)
+                 Assert.Equal(5, ConfigurationUtility.NCDLib.ReadExtendedEEPROMonCPU(Main.NcdComponent1, 808, 1)(0))
              End Sub)
     End Sub
 
@@ -159,6 +181,24 @@ Public Class FusionPanelsTests
                  Assert.Equal(3, F.Secondary1.SelectedIndex)
                  Assert.True(F.Secondary1.Visible)
                  Assert.False(F.Secondary2.Visible)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScreensLoadOverErasedMenuSettings()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 ' Erased bytes (255) lie past every menu: timer 1's constant event, counter 1's
+                 ' mode, relay 1's connector choice and counter bit.
+                 ConfigurationUtility.NCDLib.StoreExtendedEEPROMonCPU(Main.NcdComponent1, 920, 255, 7)
+                 ConfigurationUtility.NCDLib.StoreExtendedEEPROMonCPU(Main.NcdComponent1, 856, 255, 5)
+                 ConfigurationUtility.NCDLib.StoreExtendedEEPROMonCPU(Main.NcdComponent1, 952, 255, 34)
+                 ConfigurationUtility.NCDLib.StoreExtendedEEPROMonCPU(Main.NcdComponent1, 968, 255, 3)
+                 Assert.Equal(7, Show(Of frmFusionTimers)(Main).ConstantEvent2.SelectedIndex)
+                 Assert.Equal(5, Show(Of frmFusionCounters)(Main).CounterType2.SelectedIndex)
+                 Dim C = Show(Of frmConnector)(Main)
+                 Assert.Equal(34, C.Primary2.SelectedIndex)
+                 Assert.Equal(3, C.Secondary2.SelectedIndex)
              End Sub)
     End Sub
 
