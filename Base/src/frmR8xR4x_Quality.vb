@@ -224,6 +224,10 @@ Public Class frmR8xR4x_Quality
         Timer1.Enabled = False
     End Sub
 
+    Private Sub frmProXR_Quality_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Enter
+        Timer1.Enabled = True
+    End Sub
+
     ''' <summary>
     ''' Each extra eight relays adds one bank, so 16 relays gives 2 and 64 gives 8.
     ''' </summary>
