@@ -179,6 +179,10 @@ Public Class frmZR1xZR2x_Quality
     Private Sub frmProXR_Quality_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles Me.LostFocus
         Timer1.Enabled = False
     End Sub
+
+    Private Sub frmProXR_Quality_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
+        Timer1.Enabled = True
+    End Sub
     ''' <summary>
     ''' Bank count is the relay count divided by 8, so 64 relays give 8. Bank itself is not reset
     ''' here.
