@@ -57,6 +57,10 @@ Partial Public Class frmSCAN_Quality
         ' Only the timer stops here. The Change caption is left unchanged.
         Timer1.Enabled = False
     End Sub
+
+    Private Sub frmProXR_Quality_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Enter
+        If Change.Text = "Change Boards" Then Timer1.Enabled = True
+    End Sub
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Relay16.CheckedChanged
         ' TestBanks.Value is the bank count, one bank per 8 relays: 16 relays gives 2.
         TestBanks.Value = 2
