@@ -191,6 +191,7 @@ Partial Public Class frmProXRFusion
         If SetBank.Value > 0 Then
             WriteBytesAPI(NCDComponent1, UsingAPI, 254, 124, CByte(SetBank.Value))
             ButtonStatus = Confirm()
+            If ButtonStatus = -1 Then Exit Sub
 
             ' The status byte holds one bit per relay: bit 0 (&H1) is relay 1 and bit 7 (&H80) is
             ' relay 8. For example, 37 (&H25) turns on relays 1, 3 and 6.
