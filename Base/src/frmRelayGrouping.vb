@@ -34,6 +34,7 @@ Public Class frmRelayGrouping
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, SetBank.Value})
 
             Input = Confirm()
+            If Input = -1 Then Exit Sub
             ' Each bit of the status byte is one relay, from bit 0 for relay 1 up to bit 7 for
             ' relay 8. A reply of 5 (binary 00000101) shows relays 1 and 3 ON and the rest OFF.
             If (Input And 1) = 1 Then Button1.Text = "ON" Else Button1.Text = "OFF"
@@ -60,6 +61,7 @@ Public Class frmRelayGrouping
         Dim Input As Integer
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, SetBank.Value})
         Input = Confirm()
+        If Input = -1 Then Exit Sub
         ' Same bit mapping as in BankChange. Because the captions come from the controller, relays
         ' switched along with a group are shown correctly.
         If (Input And 1) = 1 Then Button1.Text = "ON" Else Button1.Text = "OFF"
