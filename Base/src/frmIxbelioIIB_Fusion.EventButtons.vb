@@ -319,6 +319,7 @@ Partial Public Class frmIxbelioIIB_Fusion
         Dim ctlOverride As New frmOverrideController
         ctlOverride.NCDComponent1 = NCDComponent1
         ctlOverride.ShowDialog()
+        ctlOverride.Dispose()
         Me.Refresh()
         timerUpdateTimer.Enabled = True
     End Sub
