@@ -1,9 +1,15 @@
 ''' <summary>frmProXRFusion, the Fusion relay hub, and the screens its buttons open.</summary>
 Public Class ProXRFusionTests
 
-    ''' <summary>Opens the hub on a Fusion controller with the TLEE module, all relays given to ProXR.</summary>
-    Private Function Fusion() As frmProXRFusion
-        Dim F = Open(Of frmProXRFusion)(Connect())
+    ''' <summary>
+    ''' Opens the hub on a Fusion controller with the TLEE module and Banks attached relay banks, all
+    ''' relays given to ProXR.
+    ''' </summary>
+    Private Function Fusion(Optional ByVal Banks As Byte = 32) As frmProXRFusion
+        Dim Main = Connect()
+        ConfigurationUtility.NCDLib.WriteBytesAPI(Main.NcdComponent1, True, 254, 54, 10, Banks)
+        ConfigurationUtility.NCDLib.ReadByteAPI(Main.NcdComponent1, True)
+        Dim F = Open(Of frmProXRFusion)(Main)
         F.GiveAllRelaysToProXRToolStripMenuItem.PerformClick()
         Return F
     End Function
@@ -125,6 +131,40 @@ Public Class ProXRFusionTests
                      End Sub)
                  Wait(1300)
                  Assert.Equal("1", F.Relay3.Text)
+             End Sub)
+    End Sub
+
+    <Fact> Public Sub HubOpensAndSwitchesWhenTheControllerReportsNoBanks()
+        OnUI(Sub()
+                 Dim Message As Boolean
+                 Dim Watch As New Timer With {.Interval = 100}
+                 AddHandler Watch.Tick, Sub()
+                                            For Each M In Application.OpenForms.Cast(Of Form).Where(Function(W) W.GetType().Name = "MessageBoxForm").ToArray
+                                                Message = True
+                                                M.Close()
+                                            Next
+                                        End Sub
+                 Watch.Start()
+                 Dim F = Fusion(0)
+                 Watch.Dispose()
+                 Assert.True(Message, "no message that the controller did not answer")
+                 Click(F.Button1)
+                 Wait(1300)
+                 Assert.Equal("1", F.Relay1.Text)
+             End Sub)
+    End Sub
+
+    <Fact> Public Sub StatusMapReadsFewerThan32BanksAtOnce()
+        OnUI(Sub()
+                 Dim F = Fusion(20)
+                 Click(F.Button1)
+                 Dialog(Of frmProXRRelayStatusMapEnhanced)(F.btnDisplayRelayStatusMap,
+                     Sub(D)
+                         Click(D.btnReadFast)
+                         Assert.Equal(1, CInt(D.DataTable.Item(1, 0).Value))
+                         Click(D.btnReadPowerupStatusFast)
+                         Assert.NotNull(D.DataTable.Item(1, 19).Value)
+                     End Sub)
              End Sub)
     End Sub
 
