@@ -994,6 +994,7 @@ Partial Public Class frmIxbelioIIB
         Try
             SetTimeToChip(Integer.Parse(txtYear.Text) - 2000, cmbSetTimeMonth.SelectedIndex + 1, Integer.Parse(txtDay.Text), cmbSetTimeWeekDay.SelectedIndex + 1, Integer.Parse(txtHour.Text), Integer.Parse(txtMinute.Text), Integer.Parse(txtSecond.Text))
         Catch ex As Exception
+            MessageBox.Show("The time was not set. Please enter valid numbers for the time and date.")
         End Try
     End Sub
 
