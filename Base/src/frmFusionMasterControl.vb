@@ -655,17 +655,18 @@ Public Class frmFusionMasterControl
                 ' exception is not kept. BinaryReader.ReadBytes returns fewer bytes at end of
                 ' stream instead of throwing, so a short file only shows up as short arrays after
                 ' this block.
-                Dim binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
+                Using binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
 
-                ReadCount = binReader.ReadInt32
-                BytesRead = binReader.ReadInt32
-                If BytesRead <> 2000 Then
-                End If
+                    ReadCount = binReader.ReadInt32
+                    BytesRead = binReader.ReadInt32
+                    If BytesRead <> 2000 Then
+                    End If
 
-                readVals = binReader.ReadBytes(64)
-                readBuffer = binReader.ReadBytes(2113536)
+                    readVals = binReader.ReadBytes(64)
+                    readBuffer = binReader.ReadBytes(2113536)
 
-                binReader.Close()
+                    binReader.Close()
+                End Using
             Catch ex As Exception
                 Throw New Exception("Corrupt NCD File")
             End Try
@@ -693,9 +694,8 @@ Public Class frmFusionMasterControl
                 Loop Until count > 191
             End If
 
-            ProgressBar1.Visible = False
-
         End If
+        ProgressBar1.Visible = False
 
     End Sub
 
@@ -755,21 +755,22 @@ Public Class frmFusionMasterControl
                 Dim A As Integer
                 Dim total As Integer
                 ' FileMode.Create replaces any existing file of that name.
-                Dim binWrite As New BinaryWriter(File.Open(FileName, FileMode.Create))
-                A = 1
-                ' The length written is configBytes.Length + fBuffer.Length, 65 + 2113537 =
-                ' 2113602. Only 64 flag bytes and 2113536 data bytes follow, so the file is 4 + 4
-                ' + 64 + 2113536 = 2113608 bytes long. The upload routines read both header
-                ' integers but do not act on them.
-                total = configBytes.Length + fBuffer.Length
-                count = 0
-                binWrite.Write(A)
-                binWrite.Write(total)
-                binWrite.Write(configBytes, 0, 64)
-                binWrite.Write(fBuffer, 0, 2113536)
+                Using binWrite As New BinaryWriter(File.Open(FileName, FileMode.Create))
+                    A = 1
+                    ' The length written is configBytes.Length + fBuffer.Length, 65 + 2113537 =
+                    ' 2113602. Only 64 flag bytes and 2113536 data bytes follow, so the file is 4 + 4
+                    ' + 64 + 2113536 = 2113608 bytes long. The upload routines read both header
+                    ' integers but do not act on them.
+                    total = configBytes.Length + fBuffer.Length
+                    count = 0
+                    binWrite.Write(A)
+                    binWrite.Write(total)
+                    binWrite.Write(configBytes, 0, 64)
+                    binWrite.Write(fBuffer, 0, 2113536)
 
-                binWrite.Flush()
-                binWrite.Close()
+                    binWrite.Flush()
+                    binWrite.Close()
+                End Using
 
             Catch ex As Exception
                 Throw New Exception("Write ncd file failure")
@@ -810,17 +811,18 @@ Public Class frmFusionMasterControl
             SetLastUsedFilename_ProXR(OpenFileDialog1.FileName)
             FileName = OpenFileDialog1.FileName
             Try
-                Dim binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
+                Using binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
 
-                i = binReader.ReadInt32
-                BytesRead = binReader.ReadInt32
-                If BytesRead <> 2000 Then
-                End If
+                    i = binReader.ReadInt32
+                    BytesRead = binReader.ReadInt32
+                    If BytesRead <> 2000 Then
+                    End If
 
-                readVals = binReader.ReadBytes(64)
-                readArray = binReader.ReadBytes(2113536)
+                    readVals = binReader.ReadBytes(64)
+                    readArray = binReader.ReadBytes(2113536)
 
-                binReader.Close()
+                    binReader.Close()
+                End Using
             Catch ex As Exception
                 Throw New Exception("Corrupt NCD File")
             End Try
@@ -845,9 +847,8 @@ Public Class frmFusionMasterControl
                 Next count
             End If
 
-            ProgressBar1.Visible = False
-
         End If
+        ProgressBar1.Visible = False
     End Sub
 
     ''' <summary>
@@ -926,17 +927,18 @@ Public Class frmFusionMasterControl
             Try
                 Dim A As Integer
                 Dim total As Integer
-                Dim binWrite As New BinaryWriter(File.Open(FileName, FileMode.Create))
-                A = 1
-                total = configBytes.Length + fBuffer.Length
-                count = 0
-                binWrite.Write(A)
-                binWrite.Write(total)
-                binWrite.Write(configBytes, 0, 64)
-                binWrite.Write(fBuffer, 0, 2113536)
+                Using binWrite As New BinaryWriter(File.Open(FileName, FileMode.Create))
+                    A = 1
+                    total = configBytes.Length + fBuffer.Length
+                    count = 0
+                    binWrite.Write(A)
+                    binWrite.Write(total)
+                    binWrite.Write(configBytes, 0, 64)
+                    binWrite.Write(fBuffer, 0, 2113536)
 
-                binWrite.Flush()
-                binWrite.Close()
+                    binWrite.Flush()
+                    binWrite.Close()
+                End Using
 
             Catch ex As Exception
                 Throw New Exception("Write ncd file failure")
@@ -970,17 +972,18 @@ Public Class frmFusionMasterControl
             SetLastUsedFilename_Reactor(OpenFileDialog1.FileName)
             Dim FileName As String = OpenFileDialog1.FileName
             Try
-                Dim binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
+                Using binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
 
-                ReadCount = binReader.ReadInt32
-                BytesRead = binReader.ReadInt32
-                If BytesRead <> 2000 Then
-                End If
+                    ReadCount = binReader.ReadInt32
+                    BytesRead = binReader.ReadInt32
+                    If BytesRead <> 2000 Then
+                    End If
 
-                readVals = binReader.ReadBytes(64)
-                readBuffer = binReader.ReadBytes(2113536)
+                    readVals = binReader.ReadBytes(64)
+                    readBuffer = binReader.ReadBytes(2113536)
 
-                binReader.Close()
+                    binReader.Close()
+                End Using
             Catch ex As Exception
                 Throw New Exception("Corrupt NCD File")
             End Try
@@ -1032,9 +1035,9 @@ Public Class frmFusionMasterControl
             End If
 
             ReloadLimits()
-            ProgressBar1.Visible = False
 
         End If
+        ProgressBar1.Visible = False
 
     End Sub
 
@@ -1113,17 +1116,18 @@ Public Class frmFusionMasterControl
             Try
                 Dim A As Integer
                 Dim total As Integer
-                Dim binWrite As New BinaryWriter(File.Open(FileName, FileMode.Create))
-                A = 1
-                total = configBytes.Length + fBuffer.Length
-                count = 0
-                binWrite.Write(A)
-                binWrite.Write(total)
-                binWrite.Write(configBytes, 0, 64)
-                binWrite.Write(fBuffer, 0, 2113536)
+                Using binWrite As New BinaryWriter(File.Open(FileName, FileMode.Create))
+                    A = 1
+                    total = configBytes.Length + fBuffer.Length
+                    count = 0
+                    binWrite.Write(A)
+                    binWrite.Write(total)
+                    binWrite.Write(configBytes, 0, 64)
+                    binWrite.Write(fBuffer, 0, 2113536)
 
-                binWrite.Flush()
-                binWrite.Close()
+                    binWrite.Flush()
+                    binWrite.Close()
+                End Using
 
             Catch ex As Exception
                 Throw New Exception("Write ncd file failure")
@@ -1133,7 +1137,7 @@ Public Class frmFusionMasterControl
     End Sub
 
     ''' <summary>
-    ''' Restores section 6 to blocks 2048 to 2558: 511 blocks taken from offset (count - 2048) * 16.
+    ''' Restores section 6 to blocks 2048 to 2559: 512 blocks taken from offset (count - 2048) * 16.
     ''' </summary>
     Private Sub UploadRemoteAccess_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UploadRemoteAccess.Click
 
@@ -1161,17 +1165,18 @@ Public Class frmFusionMasterControl
             SetLastUsedFilename_RemoteAccess(OpenFileDialog1.FileName)
             FileName = OpenFileDialog1.FileName
             Try
-                Dim binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
+                Using binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
 
-                i = binReader.ReadInt32
-                BytesRead = binReader.ReadInt32
-                If BytesRead <> 2000 Then
-                End If
+                    i = binReader.ReadInt32
+                    BytesRead = binReader.ReadInt32
+                    If BytesRead <> 2000 Then
+                    End If
 
-                readVals = binReader.ReadBytes(64)
-                readArray = binReader.ReadBytes(2113536)
+                    readVals = binReader.ReadBytes(64)
+                    readArray = binReader.ReadBytes(2113536)
 
-                binReader.Close()
+                    binReader.Close()
+                End Using
             Catch ex As Exception
                 Throw New Exception("Corrupt NCD File")
             End Try
@@ -1186,7 +1191,7 @@ Public Class frmFusionMasterControl
                 readCnt = 0
                 Dim tmpTLEEArray(15) As Byte
 
-                For count = 2048 To 2558 Step 1
+                For count = 2048 To 2559 Step 1
                     ' Int((count - 2048) / 5) reaches 102 at count 2558. The guard leaves the bar
                     ' alone for counts 2553 and above instead of passing Maximum 100.
                     If Int((count - 2048) / 5) <= ProgressBar1.Maximum Then ProgressBar1.Value = Int((count - 2048) / 5)
@@ -1196,14 +1201,14 @@ Public Class frmFusionMasterControl
             End If
 
             ReloadLimits()
-            ProgressBar1.Visible = False
 
         End If
+        ProgressBar1.Visible = False
 
     End Sub
 
     ''' <summary>
-    ''' Fills section 6 from blocks 2048 to 2558, each stored at (count - 2048) * 16.
+    ''' Fills section 6 from blocks 2048 to 2559, each stored at (count - 2048) * 16.
     ''' </summary>
     Private Sub DownloadRemoteAccess_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DownloadRemoteAccess.Click
         If frmBASE.TLEEExpansionModuleInstalled = 0 Then
@@ -1243,7 +1248,7 @@ Public Class frmFusionMasterControl
 
             If frmBASE.TLEEExpansionModuleInstalled Then
                 Dim tmpTLEEArray(15) As Byte
-                For count = 2048 To 2558 Step 1
+                For count = 2048 To 2559 Step 1
                     If Int((count - 2048) / 5) <= ProgressBar1.Maximum Then ProgressBar1.Value = Int((count - 2048) / 5)
                     tmpTLEEArray = ConfigurationUtility.NCDLib.Fusion.LoadTLEEBlock(NCDComponent1, count)
                     If Not tmpTLEEArray Is Nothing Then
@@ -1259,17 +1264,18 @@ Public Class frmFusionMasterControl
             Try
                 Dim A As Integer
                 Dim total As Integer
-                Dim binWrite As New BinaryWriter(File.Open(FileName, FileMode.Create))
-                A = 1
-                total = configBytes.Length + fBuffer.Length
-                count = 0
-                binWrite.Write(A)
-                binWrite.Write(total)
-                binWrite.Write(configBytes, 0, 64)
-                binWrite.Write(fBuffer, 0, 2113536)
+                Using binWrite As New BinaryWriter(File.Open(FileName, FileMode.Create))
+                    A = 1
+                    total = configBytes.Length + fBuffer.Length
+                    count = 0
+                    binWrite.Write(A)
+                    binWrite.Write(total)
+                    binWrite.Write(configBytes, 0, 64)
+                    binWrite.Write(fBuffer, 0, 2113536)
 
-                binWrite.Flush()
-                binWrite.Close()
+                    binWrite.Flush()
+                    binWrite.Close()
+                End Using
 
             Catch ex As Exception
                 Throw New Exception("Write ncd file failure")
@@ -1308,17 +1314,18 @@ Public Class frmFusionMasterControl
             SetLastUsedFilename_Ixbelio(OpenFileDialog1.FileName)
             FileName = OpenFileDialog1.FileName
             Try
-                Dim binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
+                Using binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
 
-                i = binReader.ReadInt32
-                BytesRead = binReader.ReadInt32
-                If BytesRead <> 2000 Then
-                End If
+                    i = binReader.ReadInt32
+                    BytesRead = binReader.ReadInt32
+                    If BytesRead <> 2000 Then
+                    End If
 
-                readVals = binReader.ReadBytes(64)
-                readArray = binReader.ReadBytes(2113536)
+                    readVals = binReader.ReadBytes(64)
+                    readArray = binReader.ReadBytes(2113536)
 
-                binReader.Close()
+                    binReader.Close()
+                End Using
             Catch ex As Exception
                 Throw New Exception("Corrupt NCD File")
             End Try
@@ -1340,9 +1347,8 @@ Public Class frmFusionMasterControl
                 Next count
             End If
 
-            ProgressBar1.Visible = False
-
         End If
+        ProgressBar1.Visible = False
     End Sub
 
     ''' <summary>
@@ -1403,17 +1409,18 @@ Public Class frmFusionMasterControl
             Try
                 Dim A As Integer
                 Dim total As Integer
-                Dim binWrite As New BinaryWriter(File.Open(FileName, FileMode.Create))
-                A = 1
-                total = configBytes.Length + fBuffer.Length
-                count = 0
-                binWrite.Write(A)
-                binWrite.Write(total)
-                binWrite.Write(configBytes, 0, 64)
-                binWrite.Write(fBuffer, 0, 2113536)
+                Using binWrite As New BinaryWriter(File.Open(FileName, FileMode.Create))
+                    A = 1
+                    total = configBytes.Length + fBuffer.Length
+                    count = 0
+                    binWrite.Write(A)
+                    binWrite.Write(total)
+                    binWrite.Write(configBytes, 0, 64)
+                    binWrite.Write(fBuffer, 0, 2113536)
 
-                binWrite.Flush()
-                binWrite.Close()
+                    binWrite.Flush()
+                    binWrite.Close()
+                End Using
 
             Catch ex As Exception
                 Throw New Exception("Write ncd file failure")
@@ -1447,17 +1454,18 @@ Public Class frmFusionMasterControl
             SetLastUsedFilename_All(OpenFileDialog1.FileName)
             Dim FileName As String = OpenFileDialog1.FileName
             Try
-                Dim binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
+                Using binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
 
-                ReadCount = binReader.ReadInt32
-                BytesRead = binReader.ReadInt32
-                If BytesRead <> 2000 Then
-                End If
+                    ReadCount = binReader.ReadInt32
+                    BytesRead = binReader.ReadInt32
+                    If BytesRead <> 2000 Then
+                    End If
 
-                readVals = binReader.ReadBytes(64)
-                readBuffer = binReader.ReadBytes(2113536)
+                    readVals = binReader.ReadBytes(64)
+                    readBuffer = binReader.ReadBytes(2113536)
 
-                binReader.Close()
+                    binReader.Close()
+                End Using
             Catch ex As Exception
                 Throw New Exception("Corrupt NCD File")
             End Try
@@ -1549,7 +1557,7 @@ Public Class frmFusionMasterControl
                 Dim i As Integer
                 Dim tmpTLEEArray(15) As Byte
 
-                For i = 2048 To 2558 Step 1
+                For i = 2048 To 2559 Step 1
                     If Int((i - 2048) / 5) <= ProgressBar1.Maximum Then ProgressBar1.Value = Int((i - 2048) / 5)
                     Array.Copy(byteReadArray, (i - 2048) * 16, tmpTLEEArray, 0, 16)
                     ConfigurationUtility.NCDLib.Fusion.SaveTLEEBlock(NCDComponent1, i, tmpTLEEArray)
@@ -1558,9 +1566,9 @@ Public Class frmFusionMasterControl
             End If
 
             ReloadLimits()
-            ProgressBar1.Visible = False
 
         End If
+        ProgressBar1.Visible = False
     End Sub
 
     ''' <summary>
@@ -1666,7 +1674,7 @@ Public Class frmFusionMasterControl
 
             If frmBASE.TLEEExpansionModuleInstalled Then
                 Dim i As Integer
-                For i = 2048 To 2558 Step 1
+                For i = 2048 To 2559 Step 1
                     If Int((i - 2048) / 5) <= ProgressBar1.Maximum Then ProgressBar1.Value = Int((i - 2048) / 5)
                     byteVals = ConfigurationUtility.NCDLib.Fusion.LoadTLEEBlock(NCDComponent1, i)
                     If Not byteVals Is Nothing Then
@@ -1682,17 +1690,18 @@ Public Class frmFusionMasterControl
             Try
                 Dim A As Integer
                 Dim total As Integer
-                Dim binWrite As New BinaryWriter(File.Open(FileName, FileMode.Create))
-                A = 1
-                total = configBytes.Length + fBuffer.Length
-                count = 0
-                binWrite.Write(A)
-                binWrite.Write(total)
-                binWrite.Write(configBytes, 0, 64)
-                binWrite.Write(fBuffer, 0, 2113536)
+                Using binWrite As New BinaryWriter(File.Open(FileName, FileMode.Create))
+                    A = 1
+                    total = configBytes.Length + fBuffer.Length
+                    count = 0
+                    binWrite.Write(A)
+                    binWrite.Write(total)
+                    binWrite.Write(configBytes, 0, 64)
+                    binWrite.Write(fBuffer, 0, 2113536)
 
-                binWrite.Flush()
-                binWrite.Close()
+                    binWrite.Flush()
+                    binWrite.Close()
+                End Using
 
             Catch ex As Exception
                 Throw New Exception("Write ncd file failure")
