@@ -40,22 +40,22 @@ Partial Public Class frmProXRFusion
             Dim Ret As String
             Ret = OpenFileDialog1.FileName
             Dim Count As Integer
-            Dim br As BinaryReader
             Dim fi As Integer
             Try
-                br = New BinaryReader(File.Open(Ret, FileMode.Open))
-                ' The file layout is an Int32 write count, an Int32 byte count, a 64-byte header,
-                ' then up to 2113536 bytes of device data. fi and Count only move the reader
-                ' forward; neither changes what is uploaded.
-                fi = br.ReadInt32 ' Number of Writes in the file
-                Count = br.ReadInt32 'number of bytes in the file
+                Using br As New BinaryReader(File.Open(Ret, FileMode.Open))
+                    ' The file layout is an Int32 write count, an Int32 byte count, a 64-byte header,
+                    ' then up to 2113536 bytes of device data. fi and Count only move the reader
+                    ' forward; neither changes what is uploaded.
+                    fi = br.ReadInt32 ' Number of Writes in the file
+                    Count = br.ReadInt32 'number of bytes in the file
 
-                If Not Count = 2000 Then
-                End If
+                    If Not Count = 2000 Then
+                    End If
 
-                hexstring = br.ReadBytes(64)
-                RAWDEVICEDATA = br.ReadBytes(2113536)
-                br.Close()
+                    hexstring = br.ReadBytes(64)
+                    RAWDEVICEDATA = br.ReadBytes(2113536)
+                    br.Close()
+                End Using
 
             Catch ex As Exception
                 ' Any failure while opening or reading the file surfaces as this single message.
@@ -101,8 +101,8 @@ Partial Public Class frmProXRFusion
 
             End If
 
-            ProgressBar2.Visible = False
         End If
+        ProgressBar2.Visible = False
     End Sub
 
     Private Sub GiveControlOfThisRelayToIxbelioToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GiveControlOfThisRelayToIxbelioToolStripMenuItem.Click
