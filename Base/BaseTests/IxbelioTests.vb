@@ -119,6 +119,56 @@ Public Class IxbelioTests
     End Sub
 
     <Fact>
+    Public Sub ReactorEventTurnedIntoARelayEventIsKept()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim F = Open(Of frmIxbelioIIB_Fusion)(Main)
+                 Click(F.btnAddEvent)
+                 Dim Failure As Exception = Nothing
+                 For Each NewEvent As Integer In {12, 1}
+                     Dialogs(Sub(D)
+                                 Dim E = CType(D, frmIxbelioIIB_fusion_EDIT_EVENT)
+                                 E.txtEventDescription.Text = "Pump"
+                                 E.chkEventActive.Checked = True
+                                 E.cmbEvent.SelectedIndex = NewEvent
+                                 Try
+                                     Click(E.OK)
+                                 Catch ex As Exception
+                                     Failure = ex
+                                     D.Close()
+                                 End Try
+                             End Sub)
+                     F.lstTimerEvent.Items(0).Selected = True
+                     Click(F.btnEditEvent)
+                 Next
+                 If Failure IsNot Nothing Then Throw Failure
+                 Assert.Equal("* 0001 Pump", F.lstTimerEvent.Items(0).Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EditTimeShowsTheChipWeekdayOnAMondayFirstLocale()
+        OnUI(Sub()
+                 Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                 Dim Main = Connect()
+                 Dim F = Open(Of frmIxbelioIIB_Fusion)(Main)
+                 Dim Shown As String = ""
+                 Dialogs(Sub(D)
+                             Dim T = CType(D, frmIxbelioIIB_Fusion_EDIT_TIME)
+                             ' Tuesday 6 May 2031.
+                             T.txtYear.Text = "2031" : T.cmbSetTimeMonth.SelectedIndex = 4 : T.txtDay.Text = "6"
+                             T.cmbSetTimeWeekDay.SelectedIndex = 2 : T.txtHour.Text = "7" : T.txtMinute.Text = "8" : T.txtSecond.Text = "9"
+                             Click(T.btnSetTime)
+                             WaitFor(Function() T.lbSetTimeYear.Text = "2031")
+                             Shown = T.lbSetTimeDayOfWeek.Text
+                             D.Close()
+                         End Sub)
+                 Click(F.SetTime)
+                 Assert.Equal(Globalization.CultureInfo.CurrentCulture.DateTimeFormat.AbbreviatedDayNames(DayOfWeek.Tuesday), Shown)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ClockIsSetAndReadBack()
         OnUI(Sub()
                  Dim Main = Connect()
