@@ -73,18 +73,16 @@ Public Class frmE3CStandard
 
 
         CMD_Description.Text = Description
-        ' With OneWay set, the last transmit string is not shown.
-        If Not OneWay Then
-            If UsingAPI Then
-                CMD_Transmit.Text = NCDLib.GetLastTransmitString & " Data Shown in API Format"
-            Else
-                CMD_Transmit.Text = NCDLib.GetLastTransmitString
-            End If
+        If UsingAPI Then
+            CMD_Transmit.Text = NCDLib.GetLastTransmitString & " Data Shown in API Format"
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Transmit.Text = NCDLib.GetLastTransmitString
         End If
-
-        CMD_Receive.Text = NCDLib.GetLastReceivingString
+        If Not OneWay Then
+            CMD_Receive.Text = NCDLib.GetLastReceivingString
+        Else
+            CMD_Receive.Text = "No Bytes Received from This Command"
+        End If
 
         CMD_Method.Text = Component
     End Sub
