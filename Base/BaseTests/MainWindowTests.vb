@@ -80,4 +80,68 @@ Public Class MainWindowTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub E3CDisableAllShowsTheBytesSentAndNoReply()
+        OnUI(Sub()
+                 Dim F = Open(Of frmE3C)(Connect())
+                 Click(F.DisableAll)
+                 Assert.StartsWith("170 2 254 249 ", F.CMD_Transmit.Text)
+                 Assert.Equal("No Bytes Received from This Command", F.CMD_Receive.Text)
+             End Sub)
+    End Sub
+
+    ''' <summary>A sample button sends its own command only, not the one left in the boxes.</summary>
+    <Fact>
+    Public Sub APICodecSampleSendsOnlyItsOwnCommand()
+        OnUI(Sub()
+                 Dim F = Open(Of frmAPICodec)(Connect())
+                 F.CommandBytes.Value = 3
+                 F.Tx1.Text = "254" : F.Tx2.Text = "108" : F.Tx3.Text = "1" ' relay 1 on, typed but not sent
+                 Click(F.R2On)
+                 ConfigurationUtility.NCDLib.WriteBytesAPI(F.NCDComponent1, True, 254, 124, 1)
+                 Assert.Equal(2, ConfigurationUtility.NCDLib.ReadByteAPI(F.NCDComponent1, True))
+             End Sub)
+    End Sub
+
+    ''' <summary>In run mode the baud screen opens on the stored speed without a message, and refuses a new pick with one.</summary>
+    <Fact>
+    Public Sub BaudScreenInRunModeOpensQuietlyAndRefusesAPickOnce()
+        OnUI(Sub()
+                 Dim Messages As Integer
+                 Dim Watch As New Timer With {.Interval = 100}
+                 AddHandler Watch.Tick, Sub()
+                                            For Each M In Application.OpenForms.Cast(Of Form).Where(Function(W) W.GetType().Name = "MessageBoxForm").ToArray
+                                                Messages += 1
+                                                M.Close()
+                                            Next
+                                        End Sub
+                 Watch.Start()
+                 Dim F = Open(Of frmRS232Special)(Connect())
+                 Assert.Equal(0, Messages)
+                 F.BAUD.SelectedIndex = 0
+                 Watch.Dispose()
+                 Assert.Equal(1, Messages)
+                 Assert.Equal("57.6K Baud", F.BAUD.SelectedItem)
+             End Sub)
+    End Sub
+
+    ''' <summary>A box edited while Store writes the scratchpad changes nothing that this Store writes.</summary>
+    <Fact>
+    Public Sub ScratchpadStoreWritesTheValuesShownAtTheClick()
+        OnUI(Sub()
+                 Dim F = Open(Of frmDeviceMemory)(Connect())
+                 F.PubMem8.Text = "42"
+                 Dim Edit As New Timer With {.Interval = 1}
+                 AddHandler Edit.Tick, Sub()
+                                           Edit.Stop()
+                                           F.PubMem8.Text = "x"
+                                       End Sub
+                 Edit.Start()
+                 Click(F.btnStoreMemory)
+                 Edit.Dispose()
+                 Click(F.btnReadMemory)
+                 Assert.Equal("42", F.PubMem8.Text)
+             End Sub)
+    End Sub
+
 End Class
