@@ -228,8 +228,8 @@ Partial Public Class frmFusionTimers
     Private Sub EndEventChanged(sender As System.Object, e As System.EventArgs) Handles EndEvent1.SelectedIndexChanged, EndEvent2.SelectedIndexChanged, EndEvent3.SelectedIndexChanged, EndEvent4.SelectedIndexChanged, EndEvent5.SelectedIndexChanged, EndEvent6.SelectedIndexChanged, EndEvent7.SelectedIndexChanged, EndEvent8.SelectedIndexChanged, EndEvent9.SelectedIndexChanged, EndEvent10.SelectedIndexChanged, EndEvent11.SelectedIndexChanged, EndEvent12.SelectedIndexChanged, EndEvent13.SelectedIndexChanged, EndEvent14.SelectedIndexChanged, EndEvent15.SelectedIndexChanged, EndEvent16.SelectedIndexChanged
 
         If FormLoading = False Then
-            ' This handler adds the tag itself, with no -1 as in the other handlers, so tag 1
-            ' writes &H3A9 and tag 16 writes &H3B8.
+            ' The end event boxes are tagged 0 to 15, so this handler adds the tag itself, with no
+            ' -1 as in the other handlers: tag 0 writes &H3A8 and tag 15 writes &H3B7.
             Dim index As Integer = Int(sender.tag)
             Dim Value As Integer = sender.SelectedIndex
             ConfigurationUtility.NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, &H3A8 + index, {Value})
