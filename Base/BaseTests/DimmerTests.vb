@@ -133,14 +133,7 @@ Public Class DimmerTests
                  Dim Main = Connect()
                  Dim F = Open(Of frmLINEAR)(Main)
                  Dim Message As Boolean
-                 Dim Watch As New Timer With {.Interval = 100}
-                 AddHandler Watch.Tick, Sub()
-                                            For Each M In Application.OpenForms.Cast(Of Form).Where(Function(W) W.GetType().Name = "MessageBoxForm").ToArray
-                                                Message = True
-                                                M.Close()
-                                            Next
-                                        End Sub
-                 Watch.Start()
+                 Dim Watch = CloseMessageBoxes(Sub() Message = True)
                  F.Begin1.Value = 700
                  F.End2.Value = 650
                  Watch.Dispose()

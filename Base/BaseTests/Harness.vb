@@ -71,4 +71,17 @@ Public Module Harness
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Closes each message box as it opens and calls Seen for it, until the returned timer is disposed.</summary>
+    Public Function CloseMessageBoxes(ByVal Seen As Action) As Timer
+        Dim Watch As New Timer With {.Interval = 100}
+        AddHandler Watch.Tick, Sub()
+                                   For Each M In Application.OpenForms.Cast(Of Form).Where(Function(W) W.GetType().Name = "MessageBoxForm").ToArray
+                                       Seen()
+                                       M.Close()
+                                   Next
+                               End Sub
+        Watch.Start()
+        Return Watch
+    End Function
+
 End Module

@@ -108,14 +108,7 @@ Public Class MainWindowTests
     Public Sub BaudScreenInRunModeOpensQuietlyAndRefusesAPickOnce()
         OnUI(Sub()
                  Dim Messages As Integer
-                 Dim Watch As New Timer With {.Interval = 100}
-                 AddHandler Watch.Tick, Sub()
-                                            For Each M In Application.OpenForms.Cast(Of Form).Where(Function(W) W.GetType().Name = "MessageBoxForm").ToArray
-                                                Messages += 1
-                                                M.Close()
-                                            Next
-                                        End Sub
-                 Watch.Start()
+                 Dim Watch = CloseMessageBoxes(Sub() Messages += 1)
                  Dim F = Open(Of frmRS232Special)(Connect())
                  Assert.Equal(0, Messages)
                  F.BAUD.SelectedIndex = 0

@@ -137,14 +137,7 @@ Public Class ProXRFusionTests
     <Fact> Public Sub HubOpensAndSwitchesWhenTheControllerReportsNoBanks()
         OnUI(Sub()
                  Dim Message As Boolean
-                 Dim Watch As New Timer With {.Interval = 100}
-                 AddHandler Watch.Tick, Sub()
-                                            For Each M In Application.OpenForms.Cast(Of Form).Where(Function(W) W.GetType().Name = "MessageBoxForm").ToArray
-                                                Message = True
-                                                M.Close()
-                                            Next
-                                        End Sub
-                 Watch.Start()
+                 Dim Watch = CloseMessageBoxes(Sub() Message = True)
                  Dim F = Fusion(0)
                  Watch.Dispose()
                  Assert.True(Message, "no message that the controller did not answer")
