@@ -145,7 +145,7 @@ Partial Public Class frmAD1216
 
             ' Refresh repaints the meters after each pass, before the next pass starts.
             Refresh()
-            System.Windows.Forms.Application.DoEvents()
+            Application.DoEvents()
 
         Loop While chkLoop.Checked = True
 
@@ -245,7 +245,7 @@ Partial Public Class frmAD1216
                 End If
             End If
             Refresh()
-            System.Windows.Forms.Application.DoEvents()
+            Application.DoEvents()
         Loop While chkLoop.Checked = True
         EnableInterface()
 

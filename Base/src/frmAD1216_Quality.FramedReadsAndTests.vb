@@ -126,7 +126,7 @@ Partial Public Class frmAD1216_Quality
 
             Refresh()
 
-            System.Windows.Forms.Application.DoEvents()
+            Application.DoEvents()
 
         Loop While chkLoop.Checked = True
 
@@ -276,7 +276,7 @@ Partial Public Class frmAD1216_Quality
 
             Refresh()
 
-            System.Windows.Forms.Application.DoEvents()
+            Application.DoEvents()
 
         Loop While chkLoop.Checked = True
         EnableInterface()
