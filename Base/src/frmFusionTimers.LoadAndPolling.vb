@@ -97,18 +97,14 @@ Partial Public Class frmFusionTimers
             For i = 0 To 16 - 1
                 ' A stored byte is used as the index only when it lies within the menu's item
                 ' count; otherwise the menu keeps its current selection.
-                If ConstantEvent(i) < ConstantEventArray.Item(i).Items.Count Then
-                    ConstantEventArray.Item(i).selectedindex = ConstantEvent(i)
-                End If
+                If ConstantEvent(i) < ConstantEventArray.Item(i).Items.Count Then ConstantEventArray.Item(i).selectedindex = ConstantEvent(i)
             Next
         End If
         EndEvent = NCDLib.ReadExtendedEEPROMonCPU(NCDComponent1, 936, 16)
         If Not EndEvent Is Nothing Then
             Dim i As Integer
             For i = 0 To 16 - 1
-                If EndEvent(i) < EndEventArray.Item(i).Items.Count Then
-                    EndEventArray.Item(i).selectedindex = EndEvent(i)
-                End If
+                If EndEvent(i) < EndEventArray.Item(i).Items.Count Then EndEventArray.Item(i).selectedindex = EndEvent(i)
             Next
         End If
     End Sub
