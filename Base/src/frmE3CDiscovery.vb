@@ -91,9 +91,7 @@ Public Class frmE3CDiscovery
         CancelDiscovery.Enabled = True
 
         NCDComponent1.Purge()
-        NCDComponent1.WriteByte(&HFE)
-        NCDComponent1.WriteByte(&HF7)
-        NCDComponent1.WriteByte(&H2)
+        ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, &HFE, &HF7, &H2)
 
         Count = 0
         Sum = 0
