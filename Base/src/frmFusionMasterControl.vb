@@ -266,10 +266,10 @@ Public Class frmFusionMasterControl
         Dim Reactor As Byte
 
 
-        ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&H41, &HF6, 1})
+        ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&H41, &HF6, 2})
         Ixbelio = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
 
-        ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HE9, &HF6, 1})
+        ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HE9, &HF6, 2})
         Reactor = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
 
         If Ixbelio = 1 Then IxbelioOn.Checked = True Else IxbelioOff.Checked = True
