@@ -270,6 +270,25 @@ Public Class FusionPanelsTests
     End Sub
 
     <Fact>
+    Public Sub MasterControlUploadAllRestoresBothBlocksOfACellAndNoEepromPastItsSection()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 Dim C = Main.NcdComponent1
+                 Dim Path = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString)).FullName, "all.ncd")
+                 ' Memory cell 0 is blocks 3000 (erased) and 3001; EEPROM 192 lies just past the device section.
+                 ConfigurationUtility.NCDLib.Fusion.SaveTLEEBlock(C, 3001, New Byte() {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16})
+                 ConfigurationUtility.NCDLib.StoreExtendedEEPROMonCPU(C, 192, {77})
+                 Dim F = Open(Of frmFusionMasterControl)(Main)
+                 Answer(F.SaveFileDialog1, Path, Sub() Click(F.DownloadAll))
+                 ConfigurationUtility.NCDLib.Fusion.SaveTLEEBlock(C, 3001, New Byte(15) {})
+                 Answer(F.OpenFileDialog1, Path, Sub() Click(F.UploadAll))
+                 Assert.Equal(16, CType(ConfigurationUtility.NCDLib.Fusion.LoadTLEEBlock(C, 3001), Byte())(15))
+                 Assert.Equal(77, ConfigurationUtility.NCDLib.ReadExtendedEEPROMonCPU(C, 192, 1)(0))
+                 IO.Directory.Delete(IO.Path.GetDirectoryName(Path), True)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TimerCalibrationIsReadAndStored()
         OnUI(Sub()
                  Dim Main = Connect()

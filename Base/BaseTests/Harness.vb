@@ -71,6 +71,25 @@ Public Module Harness
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Runs Act, which shows the file dialog D, and answers it with Path as a user types it, once the
+    ''' dialog waits. The dialog opens in Path's folder, which holds no pictures: Mono's dialog hangs
+    ''' when it closes while drawing their thumbnails.
+    ''' </summary>
+    Public Sub Answer(ByVal D As FileDialog, ByVal Path As String, ByVal Act As Action)
+        D.InitialDirectory = IO.Path.GetDirectoryName(Path)
+        Dim Part = Function(N As String) GetType(FileDialog).GetField(N, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(D)
+        Dim Type As EventHandler = Nothing
+        Type = Sub()
+                   If Not CType(Part("form"), Form).Visible Then Return
+                   RemoveHandler Application.Idle, Type
+                   CType(Part("fileNameComboBox"), ComboBox).Text = Path
+                   CType(Part("openSaveButton"), Button).PerformClick()
+               End Sub
+        AddHandler Application.Idle, Type
+        Act()
+    End Sub
+
     ''' <summary>Closes each message box as it opens and calls Seen for it, until the returned timer is disposed.</summary>
     Public Function CloseMessageBoxes(ByVal Seen As Action) As Timer
         Dim Watch As New Timer With {.Interval = 100}

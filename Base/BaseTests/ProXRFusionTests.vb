@@ -97,6 +97,20 @@ Public Class ProXRFusionTests
              End Sub)
     End Sub
 
+    <Fact> Public Sub UploadRestoresBothBlocksOfACell()
+        OnUI(Sub()
+                 Dim F = Fusion()
+                 Dim Path = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString)).FullName, "cells.ncd")
+                 ' Memory cell 0 is blocks 3000 (erased) and 3001.
+                 ConfigurationUtility.NCDLib.Fusion.SaveTLEEBlock(F.NCDComponent1, 3001, New Byte() {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16})
+                 Answer(F.SaveFileDialog1, Path, Sub() Click(F.Download))
+                 ConfigurationUtility.NCDLib.Fusion.SaveTLEEBlock(F.NCDComponent1, 3001, New Byte(15) {})
+                 Answer(F.OpenFileDialog1, Path, Sub() Click(F.Upload))
+                 Assert.Equal(16, CType(ConfigurationUtility.NCDLib.Fusion.LoadTLEEBlock(F.NCDComponent1, 3001), Byte())(15))
+                 IO.Directory.Delete(IO.Path.GetDirectoryName(Path), True)
+             End Sub)
+    End Sub
+
     <Fact> Public Sub DetailMapAndOverrideControllerShowTheRelays()
         OnUI(Sub()
                  Dim F = Fusion()

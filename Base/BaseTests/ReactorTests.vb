@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ConfigurationUtility
 
 ''' <summary>The Reactor hub as frmBASE opens it: data sources, the four evaluator setups, backup and restore.</summary>
@@ -25,25 +24,6 @@ Public Class ReactorTests
         Act()
         Tm.Dispose()
         If Failure IsNot Nothing Then Throw New Exception(Failure.ToString, Failure)
-    End Sub
-
-    ''' <summary>
-    ''' Runs Act, which shows the file dialog D, and answers it with Path as a user types it, once the
-    ''' dialog waits. The dialog opens in Path's folder, which holds no pictures: Mono's dialog hangs
-    ''' when it closes while drawing their thumbnails.
-    ''' </summary>
-    Private Shared Sub Answer(ByVal D As FileDialog, ByVal Path As String, ByVal Act As Action)
-        D.InitialDirectory = IO.Path.GetDirectoryName(Path)
-        Dim Part = Function(N As String) GetType(FileDialog).GetField(N, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(D)
-        Dim Type As EventHandler = Nothing
-        Type = Sub()
-                   If Not CType(Part("form"), Form).Visible Then Return
-                   RemoveHandler Application.Idle, Type
-                   CType(Part("fileNameComboBox"), ComboBox).Text = Path
-                   CType(Part("openSaveButton"), Button).PerformClick()
-               End Sub
-        AddHandler Application.Idle, Type
-        Act()
     End Sub
 
     ''' <summary>Picks the hub's command that starts with Start, after a blank line so that it changes.</summary>

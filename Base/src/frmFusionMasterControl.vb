@@ -687,7 +687,7 @@ Public Class frmFusionMasterControl
                     readCnt = readCnt + 1
                     ProgressBar1.Value = readCnt * 16
                     Dim bufsize As Integer = 32
-                    ReDim byteVals(bufsize)
+                    ReDim byteVals(bufsize - 1)
                     Array.Copy(byteReadArray, count - 0, byteVals, 0, bufsize)
                     ConfigurationUtility.NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, count, byteVals)
                     count = count + 32
@@ -782,8 +782,8 @@ Public Class frmFusionMasterControl
 
     ''' <summary>
     ''' Restores section 2. For count = 3000 to 4020 in steps of 4 (256 passes), each pass writes
-    ''' the same 16 bytes, taken from offset (count - 3000) * 16, to both block count and block
-    ''' count + 1.
+    ''' the 16 bytes at offset (count - 3000) * 16 to block count and those at (count + 1 - 3000) *
+    ''' 16 to block count + 1, as DownloadProXRMacros stores them.
     ''' </summary>
     Private Sub UploadProXRMacros_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UploadProXRMacros.Click
 
@@ -843,6 +843,7 @@ Public Class frmFusionMasterControl
                     If Int((count - 3000) / 10.23) <= ProgressBar1.Maximum Then ProgressBar1.Value = Int((count - 3000) / 10.23)
                     Array.Copy(readBuffer, (count - 3000) * 16, tmpTLEEArray, 0, 16)
                     ConfigurationUtility.NCDLib.Fusion.SaveTLEEBlock(NCDComponent1, count, tmpTLEEArray)
+                    Array.Copy(readBuffer, (count + 1 - 3000) * 16, tmpTLEEArray, 0, 16)
                     ConfigurationUtility.NCDLib.Fusion.SaveTLEEBlock(NCDComponent1, count + 1, tmpTLEEArray)
                 Next count
             End If
@@ -1006,7 +1007,7 @@ Public Class frmFusionMasterControl
                     Dim bufsize As Integer = 32
                     If count = 1012 Then bufsize = 4
 
-                    ReDim byteVals(bufsize)
+                    ReDim byteVals(bufsize - 1)
                     Array.Copy(byteReadArray, count - 276, byteVals, 0, bufsize)
                     ConfigurationUtility.NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, count, byteVals)
                     count = count + 32
@@ -1485,7 +1486,7 @@ Public Class frmFusionMasterControl
                     readCnt = readCnt + 1
                     ProgressBar1.Value = readCnt * 16
                     Dim bufsize As Integer = 32
-                    ReDim byteVals(bufsize)
+                    ReDim byteVals(bufsize - 1)
                     Array.Copy(byteReadArray, count - 0, byteVals, 0, bufsize)
                     ConfigurationUtility.NCDLib.StoreExtendedEEPROMonCPU(NCDComponent1, count, byteVals)
                     count = count + 32
@@ -1506,6 +1507,7 @@ Public Class frmFusionMasterControl
                     If Int((i - 3000) / 10.23) <= ProgressBar1.Maximum Then ProgressBar1.Value = Int((i - 3000) / 10.23)
                     Array.Copy(byteReadArray, (i - 3000) * 16, tmpTLEEArray, 0, 16)
                     ConfigurationUtility.NCDLib.Fusion.SaveTLEEBlock(NCDComponent1, i, tmpTLEEArray)
+                    Array.Copy(byteReadArray, (i + 1 - 3000) * 16, tmpTLEEArray, 0, 16)
                     ConfigurationUtility.NCDLib.Fusion.SaveTLEEBlock(NCDComponent1, i + 1, tmpTLEEArray)
                 Next i
 

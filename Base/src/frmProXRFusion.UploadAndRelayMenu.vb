@@ -85,10 +85,10 @@ Partial Public Class frmProXRFusion
                 Dim a(15) As Byte
 
 
-                ' q runs 3000, 3004, ... 4020, which is 256 passes. Each pass takes 16 bytes from
-                ' Tledata at (q - 3000) * 16, i.e. offsets 0, 64, ... 16320. It writes that same
-                ' block to both block q and block q + 1. Blocks q + 2 and q + 3 are not written by
-                ' this loop.
+                ' q runs 3000, 3004, ... 4020, which is 256 passes. Each pass writes the 16 bytes
+                ' of Tledata at (q - 3000) * 16, i.e. offsets 0, 64, ... 16320, to block q, and
+                ' those at (q + 1 - 3000) * 16 to block q + 1, as the download stores them. Blocks
+                ' q + 2 and q + 3 are not written by this loop.
                 For q = 3000 To 4023 Step 4
 
                     ' (q - 3000) / 10.23 runs from 0 up to Int(1020 / 10.23) = 99. The check keeps
@@ -96,6 +96,7 @@ Partial Public Class frmProXRFusion
                     If Int((q - 3000) / 10.23) <= ProgressBar2.Maximum Then ProgressBar2.Value = Int((q - 3000) / 10.23)
                     Array.Copy(Tledata, (q - 3000) * 16, a, 0, 16)
                     NCDLib.Fusion.SaveTLEEBlock(NCDComponent1, (q), a)
+                    Array.Copy(Tledata, (q + 1 - 3000) * 16, a, 0, 16)
                     NCDLib.Fusion.SaveTLEEBlock(NCDComponent1, (q + 1), a)
                 Next
 
