@@ -175,6 +175,16 @@ Public Class ProXRFusionTests
              End Sub)
     End Sub
 
+    <Fact> Public Sub MacroScreenNumbersBanks97To128WithMoreThan128Banks()
+        OnUI(Sub()
+                 Dim Main = Connect()
+                 ConfigurationUtility.NCDLib.WriteBytesAPI(Main.NcdComponent1, True, 254, 54, 10, 140)
+                 ConfigurationUtility.NCDLib.ReadByteAPI(Main.NcdComponent1, True)
+                 Dim D = Open(Of frmProXRMacro)(Main)
+                 Assert.Equal(97, CInt(D.DataTable.Item(9, 0).Value))
+             End Sub)
+    End Sub
+
     <Fact> Public Sub GroupingSwitchesTheGroupOnFusion()
         OnUI(Sub()
                  Dim F = Fusion()

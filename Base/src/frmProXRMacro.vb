@@ -116,7 +116,7 @@ Public Class frmProXRMacro
         ' Banks fill the grid in four column groups of 32 rows: group starts are columns 0, 3, 6
         ' and 9 (Bank, Dec, Binary). The checks run from the highest limit down so the smallest
         ' matching limit wins. For example, bank 70 gives D = 6 and row 5.
-        For B = 1 To AttachedBanks
+        For B = 1 To System.Math.Min(AttachedBanks, 128)
             With DataTable
                 If B < 129 Then D = 9
                 If B < 97 Then D = 6
