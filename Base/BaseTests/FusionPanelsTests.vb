@@ -87,6 +87,8 @@ Public Class FusionPanelsTests
                  Assert.Equal(7D, F.PubMem1.Value)
                  Assert.True(F.IncludeHeader.Checked And F.IncludeRelayStatus.Checked And F.PushPort2.Checked)
                  Assert.False(F.IncludeSensor1.Checked)
+                 F.Close() ' before any tick: the stored length still follows the options
+                 Assert.Equal(8, CType(ConfigurationUtility.NCDLib.Fusion.LoadTLEEBlock(Main.NcdComponent1, 2680), Byte())(6))
              End Sub)
     End Sub
 
@@ -104,6 +106,9 @@ Public Class FusionPanelsTests
                  F = Open(Of frmSensorNode)(Main)
                  Assert.Equal(9D, F.PubMem2.Value)
                  Assert.True(F.IncludeSensor1.Checked)
+                 F.IncludeRelayStatus.Checked = True
+                 F.Close() ' before any tick: the stored length follows the options, 4 + 4
+                 Assert.Equal(8, CType(ConfigurationUtility.NCDLib.Fusion.LoadTLEEBlock(Main.NcdComponent1, 2680), Byte())(6))
              End Sub)
     End Sub
 

@@ -263,13 +263,14 @@ Partial Public Class frmPush
         ' Flag byte: bit 0 is the header, bits 1 to 4 are sensors 1 to 4, and bit 5 is relay
         ' status. For example, header + sensor 2 + relay status = 1 + 4 + 32 = 37.
         C = 0
-        If IncludeHeader.Checked = True Then C = C + 1
+        PacketSize = 0
+        If IncludeHeader.Checked = True Then C = C + 1 : PacketSize = PacketSize + 4
 
-        If IncludeSensor1.Checked = True Then C = C + 2
-        If IncludeSensor2.Checked = True Then C = C + 4
-        If IncludeSensor3.Checked = True Then C = C + 8
-        If IncludeSensor4.Checked = True Then C = C + 16
-        If IncludeRelayStatus.Checked = True Then C = C + 32
+        If IncludeSensor1.Checked = True Then C = C + 2 : PacketSize = PacketSize + 4
+        If IncludeSensor2.Checked = True Then C = C + 4 : PacketSize = PacketSize + 4
+        If IncludeSensor3.Checked = True Then C = C + 8 : PacketSize = PacketSize + 8
+        If IncludeSensor4.Checked = True Then C = C + 16 : PacketSize = PacketSize + 16
+        If IncludeRelayStatus.Checked = True Then C = C + 32 : PacketSize = PacketSize + 4
 
         D(5) = C
         D(6) = PacketSize

@@ -86,8 +86,8 @@ Public Class frmSensorNode 'Push Notification Setup
 #End Region
 
     ''' <summary>
-    ''' Every close writes the current header values, option bits and last computed PacketSize to
-    ''' block 2680, whether or not anything was changed. The timer is stopped first, so no further
+    ''' Every close writes the current header values, option bits and the PacketSize for those bits
+    ''' to block 2680, whether or not anything was changed. The timer is stopped first, so no further
     ''' tick polls the device after the store.
     ''' </summary>
     Private Sub frmDataCollector_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -290,7 +290,8 @@ Public Class frmSensorNode 'Push Notification Setup
             Dim MyText As New StringBuilder
 
             ' These six option weights are the same bits that StorePushSettings writes to slot 5
-            ' and LoadPushSettings tests, so a change to one table must be made in all three.
+            ' and LoadPushSettings tests, and StorePushSettings adds up the same lengths for slot
+            ' 6, so a change to one table must be made in all three.
             ' DataLength counts two bytes per sensor: sensors 1-2 and 3-4 add 4 each, sensors 5-8
             ' add 8, and sensors 9-16 add 16. Example: header plus relay status gives DataSet 1 +
             ' 32 = 33 and DataLength 4 + 4 = 8. All six together give 63 and 40.
@@ -321,8 +322,8 @@ Public Class frmSensorNode 'Push Notification Setup
             ByteCounter += 1
             PacketByteSum += DataLength
             ' PacketSize follows DataLength only on ticks that get this far. A failed relay poll,
-            ' or a DataSet of 0, returns earlier and leaves the previous value in place, and
-            ' StorePushSettings then writes that value to slot 6.
+            ' or a DataSet of 0, returns earlier and leaves the previous value in place;
+            ' StorePushSettings computes its own from the check boxes before writing slot 6.
             PacketSize = DataLength
 
             If IncludeHeader.Checked = True Then
@@ -1892,16 +1893,17 @@ Public Class frmSensorNode 'Push Notification Setup
         Data(3) = System.Convert.ToInt32(PubMem4.Value)
 
         Dim Bits As Integer = 0
+        PacketSize = 0
 
-        If IncludeHeader.Checked = True Then Bits = Bits + 1  'Option 1
-        If IncludeSensor1.Checked = True Then Bits = Bits + 2  'Option 2
-        If IncludeSensor2.Checked = True Then Bits = Bits + 4  'Option 4
-        If IncludeSensor3.Checked = True Then Bits = Bits + 8  'Option 8
-        If IncludeSensor4.Checked = True Then Bits = Bits + 16  'Option 16
-        If IncludeRelayStatus.Checked = True Then Bits = Bits + 32  'Option 32
+        If IncludeHeader.Checked = True Then Bits = Bits + 1 : PacketSize = PacketSize + 4 'Option 1
+        If IncludeSensor1.Checked = True Then Bits = Bits + 2 : PacketSize = PacketSize + 4 'Option 2
+        If IncludeSensor2.Checked = True Then Bits = Bits + 4 : PacketSize = PacketSize + 4 'Option 4
+        If IncludeSensor3.Checked = True Then Bits = Bits + 8 : PacketSize = PacketSize + 8 'Option 8
+        If IncludeSensor4.Checked = True Then Bits = Bits + 16 : PacketSize = PacketSize + 16 'Option 16
+        If IncludeRelayStatus.Checked = True Then Bits = Bits + 32 : PacketSize = PacketSize + 4 'Option 32
 
         Data(5) = Bits
-        ' PacketSize is the DataLength from the last tick that built a sample, 0 to 40.
+        ' PacketSize is the DataLength that Timer1_Tick builds for these same options, 0 to 40.
         Data(6) = PacketSize
 
         Data(7) = 0
@@ -1915,8 +1917,7 @@ Public Class frmSensorNode 'Push Notification Setup
         Data(15) = 0
 
         ' Values are only clamped from below. Staying within 255 depends on the header controls'
-        ' Maximum, the option bits (at most 63) and the PacketSize computed by Timer1_Tick (at
-        ' most 40).
+        ' Maximum, the option bits (at most 63) and the PacketSize computed above (at most 40).
         For k = 0 To 15
             If Data(k) < 0 Then Data(k) = 0
         Next
