@@ -276,7 +276,7 @@ Public Class frmTunnel
 
     Private Sub RDC_On_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RDC_On.CheckedChanged
         Dim RS As Integer
-        If Not LoadingForm Then
+        If Not LoadingForm AndAlso RDC_On.Checked Then
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HE9, &HF5, &H1})
             RS = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
             CMD_Data("Turn On Remote Data Collection:", "")
@@ -285,7 +285,7 @@ Public Class frmTunnel
 
     Private Sub RDC_Off_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RDC_Off.CheckedChanged
         Dim RS As Integer
-        If Not LoadingForm Then
+        If Not LoadingForm AndAlso RDC_Off.Checked Then
             ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HE9, &HF5, &H0})
             RS = ConfigurationUtility.NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
             CMD_Data("Turn Off Remote Data Collection:", "")
