@@ -52,6 +52,28 @@ Public Class MainWindowTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub E3CDiscoveryStopsWhenItsDialogIsClosed()
+        OnUI(Sub()
+                 Dim F = Open(Of frmE3C)(Connect())
+                 ConfigurationUtility.NCDLib.WriteBytesAPI(F.NCDComponent1, F.UsingAPI, 254, 255, 23) ' store E3C number 23
+                 Dim Found As String() = Nothing
+                 Dim Act As EventHandler = Nothing
+                 Act = Sub()
+                           Dim D = Application.OpenForms.OfType(Of frmE3CDiscovery).FirstOrDefault
+                           If D Is Nothing Then Return
+                           RemoveHandler Application.Idle, Act
+                           D.BeginInvoke(New Action(AddressOf D.Close)) ' closed while the search runs
+                           Click(D.Discover2)
+                           Found = D.Devices.Items.Cast(Of String).ToArray
+                       End Sub
+                 AddHandler Application.Idle, Act
+                 Click(F.DiscoverE3C)
+                 ' The search ends at the close, before the record of device 0 is read.
+                 Assert.Equal({"023   RELAY CONTROLLER"}, Found)
+             End Sub)
+    End Sub
+
     ''' <summary>Each relay-board test screen, paused until a tick has passed, steps bank 1 again once resumed.</summary>
     <Fact>
     Public Sub RelayBoardTestsGoOnSteppingAfterResume()

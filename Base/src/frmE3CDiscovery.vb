@@ -49,7 +49,7 @@ Public Class frmE3CDiscovery
             End If
 
 
-            ' DoEvents lets the CancelDiscovery click set Cancel. Without it, the loop ends only
+            ' DoEvents lets the CancelDiscovery click or a close set Cancel. Without it, the loop ends only
             ' on a reply from device 0.
             Application.DoEvents()
             Me.Refresh()
@@ -71,6 +71,10 @@ Public Class frmE3CDiscovery
     End Function
 
     Private Sub CancelDiscovery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelDiscovery.Click
+        Cancel = True
+    End Sub
+
+    Private Sub frmE3CDiscovery_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Cancel = True
     End Sub
 
