@@ -49,8 +49,8 @@ Public Class frmE3CDiscovery
             End If
 
 
-            ' DoEvents lets the CancelDiscovery click or a close set Cancel. Without it, the loop ends only
-            ' on a reply from device 0.
+            ' DoEvents lets the CancelDiscovery click or a close set Cancel. Without it, the loop
+            ' ends only on a reply from device 0.
             Application.DoEvents()
             Me.Refresh()
         Loop Until Cancel = True

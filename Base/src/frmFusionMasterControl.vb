@@ -377,7 +377,7 @@ Public Class frmFusionMasterControl
     ''' leading bytes with 2 to query the state.
     ''' </summary>
     Private Sub IxbelioOn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IxbelioOn.CheckedChanged
-        If Not ControlsFunction Then Exit Sub
+        If Not ControlsFunction OrElse Not IxbelioOn.Checked Then Exit Sub
         ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&H41, &HF6, 1})
 
         CMD_Data("Turn On Ixbelio Processing:", "", False)
@@ -385,7 +385,7 @@ Public Class frmFusionMasterControl
     End Sub
 
     Private Sub IxbelioOff_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IxbelioOff.CheckedChanged
-        If Not ControlsFunction Then Exit Sub
+        If Not ControlsFunction OrElse Not IxbelioOff.Checked Then Exit Sub
         ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&H41, &HF6, 0})
 
         CMD_Data("Turn Off Ixbelio Processing:", "", False)
@@ -396,7 +396,7 @@ Public Class frmFusionMasterControl
     ''' Handles ReactorOn, whatever its name says.
     ''' </summary>
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReactorOn.CheckedChanged
-        If Not ControlsFunction Then Exit Sub
+        If Not ControlsFunction OrElse Not ReactorOn.Checked Then Exit Sub
         ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HE9, &HF6, 1})
 
         CMD_Data("Turn On Reactor Processing:", "", False)
@@ -407,7 +407,7 @@ Public Class frmFusionMasterControl
     ''' Handles ReactorOff, whatever its name says.
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReactorOff.CheckedChanged
-        If Not ControlsFunction Then Exit Sub
+        If Not ControlsFunction OrElse Not ReactorOff.Checked Then Exit Sub
         ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HE9, &HF6, 0})
 
         CMD_Data("Turn Off Reactor Processing:", "", False)
@@ -415,7 +415,7 @@ Public Class frmFusionMasterControl
     End Sub
 
     Private Sub RDC_On_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RDC_On.CheckedChanged
-        If Not ControlsFunction Then Exit Sub
+        If Not ControlsFunction OrElse Not RDC_On.Checked Then Exit Sub
         Dim Answer As Integer
 
         ' Unlike the Ixbelio and Reactor handlers, this one reads a reply byte after the command
@@ -429,7 +429,7 @@ Public Class frmFusionMasterControl
     End Sub
 
     Private Sub RDC_Off_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RDC_Off.CheckedChanged
-        If Not ControlsFunction Then Exit Sub
+        If Not ControlsFunction OrElse Not RDC_Off.Checked Then Exit Sub
         Dim Answer As Integer
 
         ConfigurationUtility.NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {&HE9, &HF5, 0})
