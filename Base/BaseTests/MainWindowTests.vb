@@ -28,24 +28,32 @@ Public Class MainWindowTests
              End Sub)
     End Sub
 
+    ''' <summary>Opens frmE3C with E3C number 23 stored, opens its discovery dialog and runs Act on it once it waits.</summary>
+    Private Shared Function Discovery(ByVal Act As Action(Of frmE3CDiscovery)) As frmE3C
+        Dim F = Open(Of frmE3C)(Connect())
+        ConfigurationUtility.NCDLib.WriteBytesAPI(F.NCDComponent1, F.UsingAPI, 254, 255, 23) ' store E3C number 23
+        Dim Run As EventHandler = Nothing
+        Run = Sub()
+                  Dim D = Application.OpenForms.OfType(Of frmE3CDiscovery).FirstOrDefault
+                  If D Is Nothing Then Return
+                  RemoveHandler Application.Idle, Run
+                  Act(D)
+              End Sub
+        AddHandler Application.Idle, Run
+        Click(F.DiscoverE3C)
+        Return F
+    End Function
+
     <Fact>
     Public Sub E3CDiscoveryListsTheControllerAndPickingItSetsItsNumber()
         OnUI(Sub()
-                 Dim F = Open(Of frmE3C)(Connect())
-                 ConfigurationUtility.NCDLib.WriteBytesAPI(F.NCDComponent1, F.UsingAPI, 254, 255, 23) ' store E3C number 23
                  Dim Found As String() = Nothing
-                 Dim Act As EventHandler = Nothing
-                 Act = Sub()
-                           Dim D = Application.OpenForms.OfType(Of frmE3CDiscovery).FirstOrDefault
-                           If D Is Nothing Then Return
-                           RemoveHandler Application.Idle, Act
-                           Click(D.Discover2)
-                           Found = D.Devices.Items.Cast(Of String).ToArray
-                           D.Devices.SelectedIndex = 0
-                           D.Close()
-                       End Sub
-                 AddHandler Application.Idle, Act
-                 Click(F.DiscoverE3C)
+                 Dim F = Discovery(Sub(D)
+                                       Click(D.Discover2)
+                                       Found = D.Devices.Items.Cast(Of String).ToArray
+                                       D.Devices.SelectedIndex = 0
+                                       D.Close()
+                                   End Sub)
                  Assert.Equal("023   RELAY CONTROLLER", Found(0))
                  Assert.Equal(23, F.E3C.Value)
                  Assert.Equal("23", F.TextBox3.Text)
@@ -55,20 +63,12 @@ Public Class MainWindowTests
     <Fact>
     Public Sub E3CDiscoveryStopsWhenItsDialogIsClosed()
         OnUI(Sub()
-                 Dim F = Open(Of frmE3C)(Connect())
-                 ConfigurationUtility.NCDLib.WriteBytesAPI(F.NCDComponent1, F.UsingAPI, 254, 255, 23) ' store E3C number 23
                  Dim Found As String() = Nothing
-                 Dim Act As EventHandler = Nothing
-                 Act = Sub()
-                           Dim D = Application.OpenForms.OfType(Of frmE3CDiscovery).FirstOrDefault
-                           If D Is Nothing Then Return
-                           RemoveHandler Application.Idle, Act
-                           D.BeginInvoke(New Action(AddressOf D.Close)) ' closed while the search runs
-                           Click(D.Discover2)
-                           Found = D.Devices.Items.Cast(Of String).ToArray
-                       End Sub
-                 AddHandler Application.Idle, Act
-                 Click(F.DiscoverE3C)
+                 Discovery(Sub(D)
+                               D.BeginInvoke(New Action(AddressOf D.Close)) ' closed while the search runs
+                               Click(D.Discover2)
+                               Found = D.Devices.Items.Cast(Of String).ToArray
+                           End Sub)
                  ' The search ends at the close, before the record of device 0 is read.
                  Assert.Equal({"023   RELAY CONTROLLER"}, Found)
              End Sub)
