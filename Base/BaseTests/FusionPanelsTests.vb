@@ -289,6 +289,13 @@ Public Class FusionPanelsTests
                  Answer(F.OpenFileDialog1, Path, Sub() Click(F.UploadAll))
                  Assert.Equal(16, CType(ConfigurationUtility.NCDLib.Fusion.LoadTLEEBlock(C, 3001), Byte())(15))
                  Assert.Equal(77, ConfigurationUtility.NCDLib.ReadExtendedEEPROMonCPU(C, 192, 1)(0))
+                 ' A file too short to read is reported, and the screen stays open.
+                 IO.File.WriteAllBytes(Path, {1, 2, 3})
+                 Dim Message As Boolean
+                 Dim Watch = CloseMessageBoxes(Sub() Message = True)
+                 Answer(F.OpenFileDialog1, Path, Sub() Click(F.UploadAll))
+                 Watch.Dispose()
+                 Assert.True(Message)
                  IO.Directory.Delete(IO.Path.GetDirectoryName(Path), True)
              End Sub)
     End Sub

@@ -107,6 +107,13 @@ Public Class ProXRFusionTests
                  ConfigurationUtility.NCDLib.Fusion.SaveTLEEBlock(F.NCDComponent1, 3001, New Byte(15) {})
                  Answer(F.OpenFileDialog1, Path, Sub() Click(F.Upload))
                  Assert.Equal(16, CType(ConfigurationUtility.NCDLib.Fusion.LoadTLEEBlock(F.NCDComponent1, 3001), Byte())(15))
+                 ' A file too short to read is reported, and the screen stays open.
+                 IO.File.WriteAllBytes(Path, {1, 2, 3})
+                 Dim Message As Boolean
+                 Dim Watch = CloseMessageBoxes(Sub() Message = True)
+                 Answer(F.OpenFileDialog1, Path, Sub() Click(F.Upload))
+                 Watch.Dispose()
+                 Assert.True(Message)
                  IO.Directory.Delete(IO.Path.GetDirectoryName(Path), True)
              End Sub)
     End Sub

@@ -651,8 +651,8 @@ Public Class frmFusionMasterControl
             SetLastUsedFilename_Device(OpenFileDialog1.FileName)
             Dim FileName As String = OpenFileDialog1.FileName
             Try
-                ' Any failure while reading is rethrown as "Corrupt NCD File", and the original
-                ' exception is not kept. BinaryReader.ReadBytes returns fewer bytes at end of
+                ' Any failure while reading shows "Corrupt NCD File" with its cause, and nothing is
+                ' sent. BinaryReader.ReadBytes returns fewer bytes at end of
                 ' stream instead of throwing, so a short file only shows up as short arrays after
                 ' this block.
                 Using binReader As New BinaryReader(File.Open(FileName, FileMode.Open))
@@ -668,7 +668,8 @@ Public Class frmFusionMasterControl
                     binReader.Close()
                 End Using
             Catch ex As Exception
-                Throw New Exception("Corrupt NCD File")
+                MsgBox("Corrupt NCD File: " & ex.Message)
+                Exit Sub
             End Try
 
             If readVals(1) = 1 Then
@@ -824,7 +825,8 @@ Public Class frmFusionMasterControl
                     binReader.Close()
                 End Using
             Catch ex As Exception
-                Throw New Exception("Corrupt NCD File")
+                MsgBox("Corrupt NCD File: " & ex.Message)
+                Exit Sub
             End Try
 
             If readVals(2) = 1 And frmBASE.TLEEExpansionModuleInstalled Then
@@ -986,7 +988,8 @@ Public Class frmFusionMasterControl
                     binReader.Close()
                 End Using
             Catch ex As Exception
-                Throw New Exception("Corrupt NCD File")
+                MsgBox("Corrupt NCD File: " & ex.Message)
+                Exit Sub
             End Try
 
             If readVals(4) = 1 Then
@@ -1179,7 +1182,8 @@ Public Class frmFusionMasterControl
                     binReader.Close()
                 End Using
             Catch ex As Exception
-                Throw New Exception("Corrupt NCD File")
+                MsgBox("Corrupt NCD File: " & ex.Message)
+                Exit Sub
             End Try
 
             If readVals(6) = 1 And frmBASE.TLEEExpansionModuleInstalled Then
@@ -1328,7 +1332,8 @@ Public Class frmFusionMasterControl
                     binReader.Close()
                 End Using
             Catch ex As Exception
-                Throw New Exception("Corrupt NCD File")
+                MsgBox("Corrupt NCD File: " & ex.Message)
+                Exit Sub
             End Try
 
             If readVals(3) = 1 And frmBASE.TLEEExpansionModuleInstalled Then
@@ -1468,7 +1473,8 @@ Public Class frmFusionMasterControl
                     binReader.Close()
                 End Using
             Catch ex As Exception
-                Throw New Exception("Corrupt NCD File")
+                MsgBox("Corrupt NCD File: " & ex.Message)
+                Exit Sub
             End Try
 
             If readVals(1) = 1 Then

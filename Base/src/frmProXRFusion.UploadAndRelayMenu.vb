@@ -58,9 +58,10 @@ Partial Public Class frmProXRFusion
                 End Using
 
             Catch ex As Exception
-                ' Any failure while opening or reading the file surfaces as this single message.
-                ' The original exception is not kept.
-                Throw New Exception("Corrupt NCD File")
+                ' Any failure while opening or reading the file shows this message with its cause,
+                ' and nothing is sent.
+                MsgBox("Corrupt NCD File: " & ex.Message)
+                Exit Sub
             End Try
 
 

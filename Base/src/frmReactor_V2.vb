@@ -314,7 +314,8 @@ Public Class frmReactor_V2
                 fs1.Close()
                 End Using
             Catch ex As Exception
-                Throw New Exception("Corrupt NCD File")
+                MsgBox("Corrupt NCD File: " & ex.Message)
+                Exit Sub
             End Try
 
             'Upload User Configuration  

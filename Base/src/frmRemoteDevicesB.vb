@@ -526,7 +526,8 @@ Public Class frmRemoteDevicesB
                     br.Close()
                 End Using
             Catch ex As Exception
-                Throw New Exception("Corrupt NCD File")
+                MsgBox("Corrupt NCD File: " & ex.Message)
+                Exit Sub
             End Try
             ' If the flag or the module is missing, no block is written, but the current page is
             ' still reloaded from the controller below.
