@@ -223,6 +223,31 @@ Public Class IxbelioTests
                          End Sub)
                  Click(F.btnMidnightBackupBuffer)
                  Assert.True(R3)
+
+                 ' A controller that does not answer: the holiday flag is unknown, and the box stays clear.
+                 Dim G = Open(Of frmIxbelioIIB)(Main)
+                 Dim Silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+                 Silent.Start()
+                 G.NCDComponent1 = New NCD.NCDComponent
+                 G.NCDComponent1.OpenTcp("127.0.0.1", CType(Silent.LocalEndpoint, Net.IPEndPoint).Port)
+                 Dim Holiday As Boolean = True
+                 Dim Watch = CloseMessageBoxes(Sub() Return)
+                 ' The dialog's Load waits on the replies, so the box is read once the dialog shows.
+                 Dim Look As EventHandler = Nothing
+                 Look = Sub()
+                            Dim B = Application.OpenForms.OfType(Of frmMidnightBufferB).FirstOrDefault
+                            If B Is Nothing Then Return
+                            RemoveHandler Application.Idle, Look
+                            AddHandler B.Shown, Sub()
+                                                    Holiday = B.Holiday.Checked
+                                                    B.Close()
+                                                End Sub
+                        End Sub
+                 AddHandler Application.Idle, Look
+                 Click(G.btnMidnightBackupBuffer)
+                 Watch.Dispose()
+                 Silent.Stop()
+                 Assert.False(Holiday)
              End Sub)
     End Sub
 

@@ -39,11 +39,11 @@ Public Class frmMidnightBufferB
             Text = Text & " (API Mode)"
         End If
 
-        ' Address 142 holds the holiday flag, and any nonzero value counts as on. Only a user's
-        ' click on the box writes the flag back to the controller.
+        ' Address 142 holds the holiday flag, and any nonzero value read counts as on; a failed
+        ' read (-1) leaves the box clear. Only a user's click on the box writes the flag back.
         Dim hol As Integer = GetEE(142)
 
-        If hol = 0 Then
+        If hol <= 0 Then
             Holiday.Checked = False
         Else
             Holiday.Checked = True

@@ -55,7 +55,7 @@ Public Class frmMidnightBufferFusion
         Dim h As Integer
 
         h = GetEE(142)
-        If h = 0 Then
+        If h <= 0 Then
             Holiday.Checked = False
         Else
             Holiday.Checked = True
